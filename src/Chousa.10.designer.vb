@@ -1,0 +1,63 @@
+Partial Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents K127 As System.Windows.Forms.TextBox
+    Friend WithEvents K129 As System.Windows.Forms.TextBox
+    Friend WithEvents K126 As System.Windows.Forms.TextBox
+    Friend WithEvents K125 As System.Windows.Forms.TextBox
+    Friend WithEvents K124 As System.Windows.Forms.TextBox
+    Friend WithEvents K123 As System.Windows.Forms.TextBox
+    Friend WithEvents K122 As System.Windows.Forms.TextBox
+    Friend WithEvents K121 As System.Windows.Forms.TextBox
+    Friend WithEvents K120 As System.Windows.Forms.TextBox
+    Friend WithEvents K119 As System.Windows.Forms.TextBox
+    Friend WithEvents K118 As System.Windows.Forms.TextBox
+    Friend WithEvents K117 As System.Windows.Forms.TextBox
+    Friend WithEvents K116 As System.Windows.Forms.TextBox
+    Friend WithEvents K115 As System.Windows.Forms.TextBox
+    Friend WithEvents K114 As System.Windows.Forms.TextBox
+    Friend WithEvents K113 As System.Windows.Forms.TextBox
+    Friend WithEvents K112 As System.Windows.Forms.TextBox
+    Friend WithEvents K111 As System.Windows.Forms.TextBox
+    Friend WithEvents K110 As System.Windows.Forms.TextBox
+    Friend WithEvents K109 As System.Windows.Forms.TextBox
+    Friend WithEvents K108 As System.Windows.Forms.TextBox
+    Friend WithEvents K107 As System.Windows.Forms.TextBox
+    Friend WithEvents K106 As System.Windows.Forms.TextBox
+    Friend WithEvents K105 As System.Windows.Forms.TextBox
+    Friend WithEvents K104 As System.Windows.Forms.TextBox
+    Friend WithEvents K103 As System.Windows.Forms.TextBox
+    Friend WithEvents K102 As System.Windows.Forms.TextBox
+    Friend WithEvents K101 As System.Windows.Forms.TextBox
+
+    Friend WithEvents 行動209 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動309 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動210 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動310 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動206 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動306 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動207 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動307 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動208 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動308 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動201 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動305 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動205 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動304 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動204 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動303 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動203 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動302 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動301 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動202 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動108 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動107 As System.Windows.Forms.CheckBox
+    Friend WithEvents 行動106 As System.Windows.Forms.CheckBox
+    Friend WithEvents SN36 As System.Windows.Forms.TextBox
+    Friend WithEvents SN32 As System.Windows.Forms.TextBox
+    Friend WithEvents SN28 As System.Windows.Forms.TextBox
+    Friend WithEvents SN35 As System.Windows.Forms.TextBox
+    Friend WithEvents SN31 As System.Windows.Forms.TextBox
+    Friend WithEvents SN34 As System.Windows.Forms.TextBox
+    Friend WithEvents SN30 As System.Windows.Forms.TextBox
+End Class

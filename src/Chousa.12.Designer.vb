@@ -1,0 +1,50 @@
+Partial Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SN10 As System.Windows.Forms.TextBox
+    Friend WithEvents SN9 As System.Windows.Forms.TextBox
+    Friend WithEvents SN8 As System.Windows.Forms.TextBox
+    Friend WithEvents SN7 As System.Windows.Forms.TextBox
+    Friend WithEvents 欠数3 As System.Windows.Forms.TextBox
+    Friend WithEvents 欠数2 As System.Windows.Forms.TextBox
+    Friend WithEvents 欠数1 As System.Windows.Forms.TextBox
+    Friend WithEvents コース As System.Windows.Forms.TextBox
+    Friend WithEvents 校長名CB As System.Windows.Forms.ComboBox
+    Friend WithEvents 欠理由1 As System.Windows.Forms.TextBox
+    Friend WithEvents その他1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 性別CB As System.Windows.Forms.ComboBox
+    Friend WithEvents 出願種別CB As System.Windows.Forms.ComboBox
+    Friend WithEvents LL7 As System.Windows.Forms.Label
+    Friend WithEvents 受検学科CB As System.Windows.Forms.ComboBox
+    Friend WithEvents 課程CB As System.Windows.Forms.ComboBox
+    Friend WithEvents LL6 As System.Windows.Forms.Label
+    Friend WithEvents 出願校CB As System.Windows.Forms.ComboBox
+    Friend WithEvents 印鑑TB1 As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 印鑑Lb1 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb2 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑TB2 As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb3 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑TB3 As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb4 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑TB4 As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑削除BT As System.Windows.Forms.Button
+    Friend WithEvents SN6 As System.Windows.Forms.TextBox
+    Friend WithEvents SN5 As System.Windows.Forms.TextBox
+    Friend WithEvents SN18 As System.Windows.Forms.TextBox
+    Friend WithEvents SN3 As System.Windows.Forms.TextBox
+    Friend WithEvents SN15 As System.Windows.Forms.TextBox
+    Friend WithEvents SN2 As System.Windows.Forms.TextBox
+    Friend WithEvents SN16 As System.Windows.Forms.TextBox
+    Friend WithEvents SN4 As System.Windows.Forms.TextBox
+    Friend WithEvents SN1 As System.Windows.Forms.TextBox
+    Friend WithEvents 記載日 As System.Windows.Forms.TextBox
+    Friend WithEvents 記載月 As System.Windows.Forms.TextBox
+    Friend WithEvents 記載年 As System.Windows.Forms.TextBox
+    Friend WithEvents 現住所TB As System.Windows.Forms.TextBox
+    Friend WithEvents 氏名 As System.Windows.Forms.TextBox
+    Friend WithEvents ふりがな As System.Windows.Forms.TextBox
+    Friend WithEvents T309 As System.Windows.Forms.TextBox
+    Friend WithEvents T308 As System.Windows.Forms.TextBox
+    Friend WithEvents T307 As System.Windows.Forms.TextBox
+End Class

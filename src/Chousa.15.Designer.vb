@@ -1,0 +1,56 @@
+Partial Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BT8 As System.Windows.Forms.Button
+    Friend WithEvents BT7 As System.Windows.Forms.Button
+    Friend WithEvents BT6 As System.Windows.Forms.Button
+    Friend WithEvents BT5 As System.Windows.Forms.Button
+    Friend WithEvents BT4 As System.Windows.Forms.Button
+    Friend WithEvents BT3 As System.Windows.Forms.Button
+    Friend WithEvents BT2 As System.Windows.Forms.Button
+    Friend WithEvents BT1 As System.Windows.Forms.Button
+    Friend WithEvents TB一覧クラス10 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス9 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス8 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス7 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス6 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス5 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス4 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス3 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス2 As System.Windows.Forms.TextBox
+    Friend WithEvents TB一覧クラス1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents 印鑑上下Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 印鑑左右Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 画面TSL As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents LＢ5 As System.Windows.Forms.Label
+    Friend WithEvents 番TB As System.Windows.Forms.TextBox
+    Friend WithEvents 組TB As System.Windows.Forms.TextBox
+    Friend WithEvents 全員4BT As System.Windows.Forms.Button
+    Friend WithEvents 全員3BT As System.Windows.Forms.Button
+    Friend WithEvents 組G As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 一年1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 高校No As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 受検高校名 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 学科名10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出願種別No As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出願種別 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 課程No As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 課程 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents クラスNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents クラス名 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 人数 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 担任名 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 平成CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 令和CHB As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SN42 As System.Windows.Forms.TextBox
+    Friend WithEvents SN38 As System.Windows.Forms.TextBox
+    Friend WithEvents SN45 As System.Windows.Forms.TextBox
+    Friend WithEvents SN41 As System.Windows.Forms.TextBox
+    Friend WithEvents SN37 As System.Windows.Forms.TextBox
+    Friend WithEvents 転学名TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転日 As System.Windows.Forms.TextBox
+    Friend WithEvents 転月 As System.Windows.Forms.TextBox
+    Friend WithEvents 転学CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 転編入学CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 転LB As System.Windows.Forms.Label
+    Friend WithEvents 卒見込CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 卒業CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents K337 As System.Windows.Forms.TextBox
+    Friend WithEvents K336 As System.Windows.Forms.TextBox
+    Friend WithEvents K335 As System.Windows.Forms.TextBox
+    Friend WithEvents K334 As System.Windows.Forms.TextBox
+    Friend WithEvents K333 As System.Windows.Forms.TextBox
+    Friend WithEvents K332 As System.Windows.Forms.TextBox
+    Friend WithEvents K331 As System.Windows.Forms.TextBox
+    Friend WithEvents K330 As System.Windows.Forms.TextBox
+    Friend WithEvents K329 As System.Windows.Forms.TextBox
+    Friend WithEvents K328 As System.Windows.Forms.TextBox
+    Friend WithEvents K327 As System.Windows.Forms.TextBox
+    Friend WithEvents K326 As System.Windows.Forms.TextBox
+    Friend WithEvents K325 As System.Windows.Forms.TextBox
+    Friend WithEvents K324 As System.Windows.Forms.TextBox
+    Friend WithEvents K323 As System.Windows.Forms.TextBox
+    Friend WithEvents K314 As System.Windows.Forms.TextBox
+    Friend WithEvents K322 As System.Windows.Forms.TextBox
+    Friend WithEvents K321 As System.Windows.Forms.TextBox
+    Friend WithEvents K320 As System.Windows.Forms.TextBox
+    Friend WithEvents K319 As System.Windows.Forms.TextBox
+    Friend WithEvents K318 As System.Windows.Forms.TextBox
+    Friend WithEvents K317 As System.Windows.Forms.TextBox
+    Friend WithEvents K316 As System.Windows.Forms.TextBox
+    Friend WithEvents K315 As System.Windows.Forms.TextBox
+    Friend WithEvents K313 As System.Windows.Forms.TextBox
+    Friend WithEvents K312 As System.Windows.Forms.TextBox
+    Friend WithEvents K311 As System.Windows.Forms.TextBox
+    Friend WithEvents K310 As System.Windows.Forms.TextBox
+    Friend WithEvents K309 As System.Windows.Forms.TextBox
+    Friend WithEvents K308 As System.Windows.Forms.TextBox
+    Friend WithEvents K307 As System.Windows.Forms.TextBox
+    Friend WithEvents K306 As System.Windows.Forms.TextBox
+    Friend WithEvents K305 As System.Windows.Forms.TextBox
+    Friend WithEvents K304 As System.Windows.Forms.TextBox
+    Friend WithEvents K303 As System.Windows.Forms.TextBox
+End Class

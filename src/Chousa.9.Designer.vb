@@ -1,0 +1,52 @@
+Partial Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents K302 As TextBox
+    Friend WithEvents K301 As TextBox
+    Friend WithEvents K237 As TextBox
+    Friend WithEvents K236 As TextBox
+    Friend WithEvents K235 As TextBox
+    Friend WithEvents K234 As TextBox
+    Friend WithEvents K233 As TextBox
+    Friend WithEvents K232 As TextBox
+    Friend WithEvents K231 As TextBox
+    Friend WithEvents K230 As TextBox
+    Friend WithEvents K229 As TextBox
+    Friend WithEvents K228 As TextBox
+    Friend WithEvents K227 As TextBox
+    Friend WithEvents K226 As TextBox
+    Friend WithEvents K225 As TextBox
+    Friend WithEvents K224 As TextBox
+    Friend WithEvents K223 As TextBox
+    Friend WithEvents K222 As TextBox
+    Friend WithEvents K220 As TextBox
+    Friend WithEvents K221 As TextBox
+    Friend WithEvents K219 As TextBox
+    Friend WithEvents K218 As TextBox
+    Friend WithEvents K217 As TextBox
+    Friend WithEvents K216 As TextBox
+    Friend WithEvents K215 As TextBox
+    Friend WithEvents K214 As TextBox
+    Friend WithEvents K213 As TextBox
+    Friend WithEvents K212 As TextBox
+    Friend WithEvents K211 As TextBox
+    Friend WithEvents K210 As TextBox
+    Friend WithEvents K209 As TextBox
+    Friend WithEvents K208 As TextBox
+    Friend WithEvents K207 As TextBox
+    Friend WithEvents K206 As TextBox
+    Friend WithEvents K205 As TextBox
+    Friend WithEvents K204 As TextBox
+    Friend WithEvents K203 As TextBox
+    Friend WithEvents K202 As TextBox
+    Friend WithEvents K201 As TextBox
+    Friend WithEvents K137 As TextBox
+    Friend WithEvents K136 As TextBox
+    Friend WithEvents K135 As TextBox
+    Friend WithEvents K134 As TextBox
+    Friend WithEvents K133 As TextBox
+    Friend WithEvents K132 As TextBox
+    Friend WithEvents K131 As TextBox
+    Friend WithEvents K130 As TextBox
+    Friend WithEvents K128 As TextBox
+End Class

@@ -1,0 +1,793 @@
+Partial Public Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Copies grades, activities and remarks from each loaded class row (XX, rows 1 to ZENNIN) into
+    ''' the master row (X) with the same name. The data goes into the block for the year given in
+    ''' XX(K, 0). All loaded class data is then cleared and the screen reloaded.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles 取込開始BT.Click
+        Dim WW32 As Integer
+        WW32 = 0
+
+        KK = 1
+        ' Master rows 1 to 1000 are scanned every time, whatever the number of students, and rows
+        ' with an empty name are skipped.
+        Do
+            If X(KK, 2) = "" Then
+            Else
+                Dim aaa1 As String
+                ' Names are compared with all full-width and half-width spaces removed, so a name
+                ' split by either kind of space matches the unsplit form.
+                aaa1 = X(KK, 2).Replace("　", "")
+                aaa1 = aaa1.Replace(" ", "")
+                ' The inner loop does not stop at the first match. Every class row with a matching
+                ' name is copied, and a later row for the same year overwrites an earlier one.
+                ' Master rows that share a name each receive the same data.
+                For K = 1 To ZENNIN
+
+
+                    If XX(K, 4) = "" Then
+                    Else
+
+                        Dim aaa2 As String
+                        aaa2 = XX(K, 4).Replace("　", "")
+
+                        aaa2 = aaa2.Replace(" ", "")
+
+                        If aaa1 = aaa2 Then
+
+                            ' A row with no year, or whose year text holds none of the digits 1 to
+                            ' 3, is skipped and not counted.
+                            If XX(K, 0) = "" Then GoTo ORE1
+
+                            ' The digit tests run in the order 1, 2, 3, and Contains matches
+                            ' anywhere in the text. The first digit found in that order decides
+                            ' the year, so "12" and "21" both go to year 1. Half-width and
+                            ' full-width digits count alike.
+                            If XX(K, 0).Contains("1") = True Or XX(K, 0).Contains("１") = True Then
+                                WW32 = 1
+                            ElseIf XX(K, 0).Contains("2") = True Or XX(K, 0).Contains("２") = True Then
+                                WW32 = 2
+                            ElseIf XX(K, 0).Contains("3") = True Or XX(K, 0).Contains("３") = True Then
+                                WW32 = 3
+                            Else
+                                GoTo ORE1
+                            End If
+
+                            ' Each target block has its own stride per year. Here year 1 writes 4
+                            ' and 5, year 2 writes 6 and 7, and year 3 writes 8 and 9. The next
+                            ' two lines use stride 4: 66 and 67, then 70 and 71, then 74 and 75.
+                            X(KK, 4 + (WW32 - 1) * 2) = XX(K, 2)
+                            X(KK, 5 + (WW32 - 1) * 2) = XX(K, 3)
+                            X(KK, 66 + (WW32 - 1) * 4) = XX(K, 66)
+                            X(KK, 67 + (WW32 - 1) * 4) = XX(K, 67)
+
+                            ' Six slots per year: I 0 to 4 plus the line after the loop fill 467
+                            ' to 472 for year 1, 473 to 478 for year 2 and 479 to 484 for year 3.
+                            For I = 0 To 4
+                                X(KK, 467 + (WW32 - 1) * 6 + I) = XX(K, 479 + I)
+                            Next
+
+                            X(KK, 472 + (WW32 - 1) * 6) = XX(K, 486)
+                            ' This group uses stride 3. Year 1 uses 410 and 411 here and 401 and
+                            ' 403 below. Year 2 uses 413, 414, 404 and 406, and year 3 uses 416,
+                            ' 417, 407 and 409. The mark is cleared when the source is empty, so a
+                            ' new import overwrites an earlier ○.
+                            If XX(K, 535) <> "" Then
+                                X(KK, 411 + (WW32 - 1) * 3) = "○"
+                            Else
+                                X(KK, 411 + (WW32 - 1) * 3) = ""
+                            End If
+                            If XX(K, 536) <> "" Or XX(K, 537) <> "" Then
+                                X(KK, 410 + (WW32 - 1) * 3) = "○"
+                            Else
+                                X(KK, 410 + (WW32 - 1) * 3) = ""
+                            End If
+
+                            ' Ten slots per year: 419 to 428, 429 to 438 and 439 to 448.
+                            For I = 0 To 9
+                                X(KK, 419 + (WW32 - 1) * 10 + I) = XX(K, 520 + I)
+                            Next
+
+                            X(KK, 401 + (WW32 - 1) * 3) = XX(K, 448)
+                            X(KK, 403 + (WW32 - 1) * 3) = XX(K, 449)
+
+
+                            ' 46 columns per year at stride 100: 101 to 146, 201 to 246 and 301 to
+                            ' 346. The block below starts right after, at 147.
+                            For I = 1 To 46
+                                X(KK, 100 + (WW32 - 1) * 100 + I) = XX(K, 400 + I)
+                            Next
+
+                            Dim COUNT As Object = 0
+                            ' Column example for year 1: I 1 to 4 land in 147 to 150 and I 5 to 8
+                            ' in 152 to 155, so 151 stays unwritten. A one-column gap follows
+                            ' every four items up to I 28, at 151, 156 and so on up to 181.
+                            ' Setting COUNT to 7 again at I 34 adds no gap, so I 29 to 38 fill 182
+                            ' to 191. Years 2 and 3 add 100 and 200.
+                            For I = 1 To 38
+                                If I = 5 Then COUNT = 1
+                                If I = 9 Then COUNT = 2
+                                If I = 13 Then COUNT = 3
+                                If I = 17 Then COUNT = 4
+                                If I = 21 Then COUNT = 5
+                                If I = 25 Then COUNT = 6
+                                If I = 29 Then COUNT = 7
+                                If I = 34 Then COUNT = 7
+
+                                ' When both parts are present they are joined with a comma and
+                                ' converted to half-width, so "A" and "3" give "A,3". Otherwise
+                                ' the two are concatenated as they are, which yields whichever one
+                                ' is set, or "". Either way the target is overwritten.
+                                If XX(K, 146 + I) <> "" And XX(K, 246 + I) <> "" Then
+                                    X(KK, 146 + (WW32 - 1) * 100 + I + COUNT) = StrConv(XX(K, 146 + I) + "," + XX(K, 246 + I), VbStrConv.Narrow)
+                                Else
+                                    X(KK, 146 + (WW32 - 1) * 100 + I + COUNT) = XX(K, 146 + I) + XX(K, 246 + I)
+                                End If
+                            Next
+
+                            ' COUNTNIN counts copied class rows, not distinct students, so one
+                            ' student matched by two rows counts twice.
+                            COUNTNIN = COUNTNIN + 1
+
+                            TB該当者.Text = COUNTNIN.ToString
+
+
+                        End If
+                    End If
+' Both skip jumps land here and move on to the next class row.
+ORE1:
+                Next
+            End If
+            KK = KK + 1
+        Loop Until KK = 1001
+
+
+        取込開始BT.Visible = False
+        MsgBox("取込みは完了しました。")
+        ' After the copy, all loaded class data, file names and counters are reset, so the class
+        ' files must be loaded again before another import.
+        For I = 1 To 46
+            NINZU(I) = 0
+        Next
+        For I = 1 To 45
+            FILEN(I) = ""
+        Next
+        For I = 1 To 3000
+            For J = 1 To 550
+                XX(I, J) = ""
+            Next
+        Next
+
+        ZENNIN = 0
+        COUNTNIN = 0
+        TB一覧クラス1.Text = ""
+        TB一覧クラス2.Text = ""
+        TB一覧クラス3.Text = ""
+        TB一覧クラス4.Text = ""
+        TB一覧クラス5.Text = ""
+        TB一覧クラス6.Text = ""
+        TB一覧クラス7.Text = ""
+        TB一覧クラス8.Text = ""
+        TB一覧クラス9.Text = ""
+        TB一覧クラス10.Text = ""
+        TB一覧クラス11.Text = ""
+        TB一覧クラス12.Text = ""
+        TB一覧クラス13.Text = ""
+        TB一覧クラス14.Text = ""
+        TB一覧クラス15.Text = ""
+        TB一覧クラス16.Text = ""
+        TB一覧クラス17.Text = ""
+        TB一覧クラス18.Text = ""
+        TB一覧クラス19.Text = ""
+        TB一覧クラス20.Text = ""
+        TB一覧クラス21.Text = ""
+        TB一覧クラス22.Text = ""
+        TB一覧クラス23.Text = ""
+        TB一覧クラス24.Text = ""
+        TB一覧クラス25.Text = ""
+        TB一覧クラス26.Text = ""
+        TB一覧クラス27.Text = ""
+        TB一覧クラス28.Text = ""
+        TB一覧クラス29.Text = ""
+        TB一覧クラス30.Text = ""
+        TB一覧クラス31.Text = ""
+        TB一覧クラス32.Text = ""
+        TB一覧クラス33.Text = ""
+        TB一覧クラス34.Text = ""
+        TB一覧クラス35.Text = ""
+        TB一覧クラス36.Text = ""
+        TB一覧クラス37.Text = ""
+        TB一覧クラス38.Text = ""
+        TB一覧クラス39.Text = ""
+        TB一覧クラス40.Text = ""
+        TB一覧クラス41.Text = ""
+        TB一覧クラス42.Text = ""
+        TB一覧クラス43.Text = ""
+        TB一覧クラス44.Text = ""
+        TB一覧クラス45.Text = ""
+        TBN1.Text = ""
+        TBN2.Text = ""
+        TBN3.Text = ""
+        TBN4.Text = ""
+        TBN5.Text = ""
+        TBN6.Text = ""
+        TBN7.Text = ""
+        TBN8.Text = ""
+        TBN9.Text = ""
+        TBN10.Text = ""
+        TBN11.Text = ""
+        TBN12.Text = ""
+        TBN13.Text = ""
+        TBN14.Text = ""
+        TBN15.Text = ""
+        TBN16.Text = ""
+        TBN17.Text = ""
+        TBN18.Text = ""
+        TBN19.Text = ""
+        TBN20.Text = ""
+        TBN21.Text = ""
+        TBN22.Text = ""
+        TBN23.Text = ""
+        TBN24.Text = ""
+        TBN25.Text = ""
+        TBN26.Text = ""
+        TBN27.Text = ""
+        TBN28.Text = ""
+        TBN29.Text = ""
+        TBN30.Text = ""
+        TBN31.Text = ""
+        TBN32.Text = ""
+        TBN33.Text = ""
+        TBN34.Text = ""
+        TBN35.Text = ""
+        TBN36.Text = ""
+        TBN37.Text = ""
+        TBN38.Text = ""
+        TBN39.Text = ""
+        TBN40.Text = ""
+        TBN41.Text = ""
+        TBN42.Text = ""
+        TBN43.Text = ""
+        TBN44.Text = ""
+        TBN45.Text = ""
+        TB該当者.Text = ""
+        TB全人数.Text = ""
+        ' Val gives 0 instead of throwing when the text of NUD1 does not start with a number.
+        KN = Val(NUD1.Text)
+        DATALOAD()
+
+        画面SW = 5
+        KNB = 0
+
+        基本LOAD()
+
+        ' SelectTab takes a zero-based index, so 3 opens the fourth tab.
+        TabControl1.SelectTab(3)
+    End Sub
+
+    ''' <summary>
+    ''' Each 取消 button does the same for its own slot n, from 1 to 45. It clears that slot's list
+    ''' text, file name and count box, then calls TORIKOMI.
+    ''' </summary>
+    Private Sub BT取消1_Click(sender As Object, e As EventArgs) Handles BT取消1.Click
+        TB一覧クラス1.Text = ""
+        FILEN(1) = ""
+        TBN1.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消2_Click(sender As Object, e As EventArgs) Handles BT取消2.Click
+        TB一覧クラス2.Text = ""
+        FILEN(2) = ""
+        TBN2.Text = ""
+        TORIKOMI()
+    End Sub
+    Private Sub BT取消3_Click(sender As Object, e As EventArgs) Handles BT取消3.Click
+        TB一覧クラス3.Text = ""
+        FILEN(3) = ""
+        TBN3.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消4_Click(sender As Object, e As EventArgs) Handles BT取消4.Click
+        TB一覧クラス4.Text = ""
+        FILEN(4) = ""
+        TBN4.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消5_Click(sender As Object, e As EventArgs) Handles BT取消5.Click
+        TB一覧クラス5.Text = ""
+        FILEN(5) = ""
+        TBN5.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消6_Click(sender As Object, e As EventArgs) Handles BT取消6.Click
+        TB一覧クラス6.Text = ""
+        FILEN(6) = ""
+        TBN6.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消7_Click(sender As Object, e As EventArgs) Handles BT取消7.Click
+        TB一覧クラス7.Text = ""
+        FILEN(7) = ""
+        TBN7.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消8_Click(sender As Object, e As EventArgs) Handles BT取消8.Click
+        TB一覧クラス8.Text = ""
+        FILEN(8) = ""
+        TBN8.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消9_Click(sender As Object, e As EventArgs) Handles BT取消9.Click
+        TB一覧クラス9.Text = ""
+        FILEN(9) = ""
+        TBN9.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消10_Click(sender As Object, e As EventArgs) Handles BT取消10.Click
+        TB一覧クラス10.Text = ""
+        FILEN(10) = ""
+        TBN10.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消11_Click(sender As Object, e As EventArgs) Handles BT取消11.Click
+        TB一覧クラス11.Text = ""
+        FILEN(11) = ""
+        TBN11.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消12_Click(sender As Object, e As EventArgs) Handles BT取消12.Click
+        TB一覧クラス12.Text = ""
+        FILEN(12) = ""
+        TBN12.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消13_Click(sender As Object, e As EventArgs) Handles BT取消13.Click
+        TB一覧クラス13.Text = ""
+        FILEN(13) = ""
+        TBN13.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消14_Click(sender As Object, e As EventArgs) Handles BT取消14.Click
+        TB一覧クラス14.Text = ""
+        FILEN(14) = ""
+        TBN14.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消15_Click(sender As Object, e As EventArgs) Handles BT取消15.Click
+        TB一覧クラス15.Text = ""
+        FILEN(15) = ""
+        TBN15.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消16_Click(sender As Object, e As EventArgs) Handles BT取消16.Click
+        TB一覧クラス16.Text = ""
+        FILEN(16) = ""
+        TBN16.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消17_Click(sender As Object, e As EventArgs) Handles BT取消17.Click
+        TB一覧クラス17.Text = ""
+        FILEN(17) = ""
+        TBN17.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消18_Click(sender As Object, e As EventArgs) Handles BT取消18.Click
+        TB一覧クラス18.Text = ""
+        FILEN(18) = ""
+        TBN18.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消19_Click(sender As Object, e As EventArgs) Handles BT取消19.Click
+        TB一覧クラス19.Text = ""
+        FILEN(19) = ""
+        TBN19.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消20_Click(sender As Object, e As EventArgs) Handles BT取消20.Click
+        TB一覧クラス20.Text = ""
+        FILEN(20) = ""
+        TBN20.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消21_Click(sender As Object, e As EventArgs) Handles BT取消21.Click
+        TB一覧クラス21.Text = ""
+        FILEN(21) = ""
+        TBN21.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消22_Click(sender As Object, e As EventArgs) Handles BT取消22.Click
+        TB一覧クラス22.Text = ""
+        FILEN(22) = ""
+        TBN22.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消23_Click(sender As Object, e As EventArgs) Handles BT取消23.Click
+        TB一覧クラス23.Text = ""
+        FILEN(23) = ""
+        TBN23.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消24_Click(sender As Object, e As EventArgs) Handles BT取消24.Click
+        TB一覧クラス24.Text = ""
+        FILEN(24) = ""
+        TBN24.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消25_Click(sender As Object, e As EventArgs) Handles BT取消25.Click
+        TB一覧クラス25.Text = ""
+        FILEN(25) = ""
+        TBN25.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消26_Click(sender As Object, e As EventArgs) Handles BT取消26.Click
+        TB一覧クラス26.Text = ""
+        FILEN(26) = ""
+        TBN26.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消27_Click(sender As Object, e As EventArgs) Handles BT取消27.Click
+        TB一覧クラス27.Text = ""
+        FILEN(27) = ""
+        TBN27.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消28_Click(sender As Object, e As EventArgs) Handles BT取消28.Click
+        TB一覧クラス28.Text = ""
+        FILEN(28) = ""
+        TBN28.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消29_Click(sender As Object, e As EventArgs) Handles BT取消29.Click
+        TB一覧クラス29.Text = ""
+        FILEN(29) = ""
+        TBN29.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消30_Click(sender As Object, e As EventArgs) Handles BT取消30.Click
+        TB一覧クラス30.Text = ""
+        FILEN(30) = ""
+        TBN30.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消31_Click(sender As Object, e As EventArgs) Handles BT取消31.Click
+        TB一覧クラス31.Text = ""
+        FILEN(31) = ""
+        TBN31.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消32_Click(sender As Object, e As EventArgs) Handles BT取消32.Click
+        TB一覧クラス32.Text = ""
+        FILEN(32) = ""
+        TBN32.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消33_Click(sender As Object, e As EventArgs) Handles BT取消33.Click
+        TB一覧クラス33.Text = ""
+        FILEN(33) = ""
+        TBN33.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消34_Click(sender As Object, e As EventArgs) Handles BT取消34.Click
+        TB一覧クラス34.Text = ""
+        FILEN(34) = ""
+        TBN34.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消35_Click(sender As Object, e As EventArgs) Handles BT取消35.Click
+        TB一覧クラス35.Text = ""
+        FILEN(35) = ""
+        TBN35.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消36_Click(sender As Object, e As EventArgs) Handles BT取消36.Click
+        TB一覧クラス36.Text = ""
+        FILEN(36) = ""
+        TBN36.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消37_Click(sender As Object, e As EventArgs) Handles BT取消37.Click
+        TB一覧クラス37.Text = ""
+        FILEN(37) = ""
+        TBN37.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消38_Click(sender As Object, e As EventArgs) Handles BT取消38.Click
+        TB一覧クラス38.Text = ""
+        FILEN(38) = ""
+        TBN38.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消39_Click(sender As Object, e As EventArgs) Handles BT取消39.Click
+        TB一覧クラス39.Text = ""
+        FILEN(39) = ""
+        TBN39.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消40_Click(sender As Object, e As EventArgs) Handles BT取消40.Click
+        TB一覧クラス40.Text = ""
+        FILEN(40) = ""
+        TBN40.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消41_Click(sender As Object, e As EventArgs) Handles BT取消41.Click
+        TB一覧クラス41.Text = ""
+        FILEN(41) = ""
+        TBN41.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消42_Click(sender As Object, e As EventArgs) Handles BT取消42.Click
+        TB一覧クラス42.Text = ""
+        FILEN(42) = ""
+        TBN42.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消43_Click(sender As Object, e As EventArgs) Handles BT取消43.Click
+        TB一覧クラス43.Text = ""
+        FILEN(43) = ""
+        TBN43.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消44_Click(sender As Object, e As EventArgs) Handles BT取消44.Click
+        TB一覧クラス44.Text = ""
+        FILEN(44) = ""
+        TBN44.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub BT取消45_Click(sender As Object, e As EventArgs) Handles BT取消45.Click
+        TB一覧クラス45.Text = ""
+        FILEN(45) = ""
+        TBN45.Text = ""
+        TORIKOMI()
+    End Sub
+
+    Private Sub 画面TSL_Click(sender As Object, e As EventArgs) Handles 画面TSL.Click
+
+        ' Cycles through seven themes, 0 to 6, and wraps from 6 back to 0. The first click from 0
+        ' gives SteelBlue.
+        mecolor = mecolor + 1
+        If mecolor > 6 Then mecolor = 0
+        If mecolor = 0 Then
+
+            Panel1.BackColor = Color.White
+            Panel2.BackColor = Color.White
+            Panel3.BackColor = Color.White
+
+            Tab学籍.BackColor = Color.White
+            Tab指導表.BackColor = Color.White
+            Tab指導裏.BackColor = Color.White
+            印鑑Lb9.BackColor = Color.White
+            印鑑Lb10.BackColor = Color.White
+
+            印鑑Lb19.BackColor = Color.White
+            印鑑Lb20.BackColor = Color.White
+
+            印鑑Lb29.BackColor = Color.White
+            印鑑Lb30.BackColor = Color.White
+        End If
+        If mecolor = 1 Then
+
+            Panel1.BackColor = Color.SteelBlue
+            Panel2.BackColor = Color.SteelBlue
+            Panel3.BackColor = Color.SteelBlue
+
+            Tab学籍.BackColor = Color.SteelBlue
+            Tab指導表.BackColor = Color.SteelBlue
+            Tab指導裏.BackColor = Color.SteelBlue
+            印鑑Lb9.BackColor = Color.SteelBlue
+            印鑑Lb10.BackColor = Color.SteelBlue
+
+            印鑑Lb19.BackColor = Color.SteelBlue
+            印鑑Lb20.BackColor = Color.SteelBlue
+
+            印鑑Lb29.BackColor = Color.SteelBlue
+            印鑑Lb30.BackColor = Color.SteelBlue
+        End If
+        If mecolor = 2 Then
+
+            Panel1.BackColor = Color.Linen
+            Panel2.BackColor = Color.Linen
+            Panel3.BackColor = Color.Linen
+
+            Tab学籍.BackColor = Color.Linen
+            Tab指導表.BackColor = Color.Linen
+            Tab指導裏.BackColor = Color.Linen
+            印鑑Lb9.BackColor = Color.Linen
+            印鑑Lb10.BackColor = Color.Linen
+
+            印鑑Lb19.BackColor = Color.Linen
+            印鑑Lb20.BackColor = Color.Linen
+
+            印鑑Lb29.BackColor = Color.Linen
+            印鑑Lb30.BackColor = Color.Linen
+
+        End If
+        If mecolor = 3 Then
+
+            Panel1.BackColor = Color.DarkSeaGreen
+            Panel2.BackColor = Color.DarkSeaGreen
+            Panel3.BackColor = Color.DarkSeaGreen
+
+            Tab学籍.BackColor = Color.DarkSeaGreen
+            Tab指導表.BackColor = Color.DarkSeaGreen
+            Tab指導裏.BackColor = Color.DarkSeaGreen
+            印鑑Lb9.BackColor = Color.DarkSeaGreen
+            印鑑Lb10.BackColor = Color.DarkSeaGreen
+
+            印鑑Lb19.BackColor = Color.DarkSeaGreen
+            印鑑Lb20.BackColor = Color.DarkSeaGreen
+
+            印鑑Lb29.BackColor = Color.DarkSeaGreen
+            印鑑Lb30.BackColor = Color.DarkSeaGreen
+
+        End If
+        If mecolor = 4 Then
+
+            Panel1.BackColor = Color.MediumAquamarine
+            Panel2.BackColor = Color.MediumAquamarine
+            Panel3.BackColor = Color.MediumAquamarine
+
+            Tab学籍.BackColor = Color.MediumAquamarine
+            Tab指導表.BackColor = Color.MediumAquamarine
+            Tab指導裏.BackColor = Color.MediumAquamarine
+            印鑑Lb9.BackColor = Color.MediumAquamarine
+            印鑑Lb10.BackColor = Color.MediumAquamarine
+
+            印鑑Lb19.BackColor = Color.MediumAquamarine
+            印鑑Lb20.BackColor = Color.MediumAquamarine
+
+            印鑑Lb29.BackColor = Color.MediumAquamarine
+            印鑑Lb30.BackColor = Color.MediumAquamarine
+
+        End If
+        If mecolor = 5 Then
+
+            Panel1.BackColor = Color.CornflowerBlue
+            Panel2.BackColor = Color.CornflowerBlue
+            Panel3.BackColor = Color.CornflowerBlue
+
+            Tab学籍.BackColor = Color.CornflowerBlue
+            Tab指導表.BackColor = Color.CornflowerBlue
+            Tab指導裏.BackColor = Color.CornflowerBlue
+            印鑑Lb9.BackColor = Color.CornflowerBlue
+            印鑑Lb10.BackColor = Color.CornflowerBlue
+
+            印鑑Lb19.BackColor = Color.CornflowerBlue
+            印鑑Lb20.BackColor = Color.CornflowerBlue
+
+            印鑑Lb29.BackColor = Color.CornflowerBlue
+            印鑑Lb30.BackColor = Color.CornflowerBlue
+        End If
+        If mecolor = 6 Then
+
+            Panel1.BackColor = Color.MediumSeaGreen
+            Panel2.BackColor = Color.MediumSeaGreen
+            Panel3.BackColor = Color.MediumSeaGreen
+
+            Tab学籍.BackColor = Color.MediumSeaGreen
+            Tab指導表.BackColor = Color.MediumSeaGreen
+            Tab指導裏.BackColor = Color.MediumSeaGreen
+            印鑑Lb9.BackColor = Color.MediumSeaGreen
+            印鑑Lb10.BackColor = Color.MediumSeaGreen
+
+            印鑑Lb19.BackColor = Color.MediumSeaGreen
+            印鑑Lb20.BackColor = Color.MediumSeaGreen
+
+            印鑑Lb29.BackColor = Color.MediumSeaGreen
+            印鑑Lb30.BackColor = Color.MediumSeaGreen
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Leaving any of the six grids commits pending cell edits in all six, so typed but unconfirmed
+    ''' values reach the grids before another control is used.
+    ''' </summary>
+    Private Sub 基本GC(sender As Object, e As EventArgs) Handles 基本G.MouseLeave, 成績1G.MouseLeave, 成績2G.MouseLeave, 成績3G.MouseLeave, 選択教科G.MouseLeave, 総合学習G.MouseLeave
+        基本G.EndEdit()
+        成績1G.EndEdit()
+        成績2G.EndEdit()
+        成績3G.EndEdit()
+        総合学習G.EndEdit()
+        選択教科G.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' The three frame boxes are kept equal. Setting Checked to its current value raises no
+    ''' CheckedChanged, so the chain through c101, c102 and c103 stops once all three agree.
+    ''' </summary>
+    Private Sub c101(sender As Object, e As EventArgs) Handles 印刷外枠CHB.CheckedChanged
+        If 印刷外枠CHB.Checked = True Then
+            印刷外枠2CHB.Checked = True
+            印刷外枠3CHB.Checked = True
+        End If
+        If 印刷外枠CHB.Checked = False Then
+            印刷外枠2CHB.Checked = False
+            印刷外枠3CHB.Checked = False
+        End If
+    End Sub
+    Private Sub c102(sender As Object, e As EventArgs) Handles 印刷外枠2CHB.CheckedChanged
+        If 印刷外枠2CHB.Checked = True Then
+            印刷外枠CHB.Checked = True
+            印刷外枠3CHB.Checked = True
+        End If
+        If 印刷外枠2CHB.Checked = False Then
+            印刷外枠CHB.Checked = False
+            印刷外枠3CHB.Checked = False
+        End If
+    End Sub
+    Private Sub c103(sender As Object, e As EventArgs) Handles 印刷外枠3CHB.CheckedChanged
+        If 印刷外枠3CHB.Checked = True Then
+            印刷外枠CHB.Checked = True
+            印刷外枠2CHB.Checked = True
+        End If
+        If 印刷外枠3CHB.Checked = False Then
+            印刷外枠CHB.Checked = False
+            印刷外枠2CHB.Checked = False
+        End If
+    End Sub
+    ''' <summary>
+    ''' The two student-name boxes are paired the same way. There is no endless loop, because the
+    ''' second change finds the first box already set.
+    ''' </summary>
+    Private Sub c1015(sender As Object, e As EventArgs) Handles 印刷生徒名CHB.CheckedChanged
+        If 印刷生徒名CHB.Checked = True Then
+            印刷生徒名2CHB.Checked = True
+        End If
+        If 印刷生徒名CHB.Checked = False Then
+            印刷生徒名2CHB.Checked = False
+        End If
+    End Sub
+    Private Sub c1016(sender As Object, e As EventArgs) Handles 印刷生徒名2CHB.CheckedChanged
+        If 印刷生徒名2CHB.Checked = True Then
+            印刷生徒名CHB.Checked = True
+        End If
+        If 印刷生徒名2CHB.Checked = False Then
+            印刷生徒名CHB.Checked = False
+        End If
+    End Sub
+End Class

@@ -1,0 +1,51 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 学級ﾌｧｲﾙ取込BT As System.Windows.Forms.Button
+    Friend WithEvents 学級編成BT As System.Windows.Forms.Button
+    Friend WithEvents 新学級ﾌｧｲﾙ作成BT As System.Windows.Forms.Button
+    Friend WithEvents 氏名2TB As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab登録 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab学籍 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents 退学年号TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転学年号TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転入学年号TB As System.Windows.Forms.TextBox
+    Friend WithEvents 変更住所CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 担任33TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長33TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間33TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間33TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任期間1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転入学事由TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転入学所在地TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転入学校TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長期間1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 坦任３全員BT As System.Windows.Forms.Button
+    Friend WithEvents 坦任２全員BT As System.Windows.Forms.Button
+    Friend WithEvents 坦任１全員BT As System.Windows.Forms.Button
+    Friend WithEvents 転学先学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転学先学校TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転学退学所在地TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印刷外枠CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 分校住所2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 分校住所1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 分校名称TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb29 As System.Windows.Forms.Label
+    Friend WithEvents TXB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb10 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb20 As System.Windows.Forms.Label
+End Class

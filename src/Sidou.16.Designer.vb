@@ -1,0 +1,51 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 転学月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校上下３年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 性別CB As System.Windows.Forms.ComboBox
+    Friend WithEvents 印削校３年BT As System.Windows.Forms.Button
+    Friend WithEvents 入学事由TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担上下２年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 印鑑担左右２年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 入学式年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 退学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担２年PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 保護者住所2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb15 As System.Windows.Forms.Label
+    Friend WithEvents ふりがなTB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb16 As System.Windows.Forms.Label
+    Friend WithEvents 担任2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担サイズ２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb17 As System.Windows.Forms.Label
+    Friend WithEvents 校長1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担左右２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 入学式月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb18 As System.Windows.Forms.Label
+    Friend WithEvents 入学年号TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担上下２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 入学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印削担２年BT As System.Windows.Forms.Button
+    Friend WithEvents 卒業式日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校上下２年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 保護者ふりTB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校左右２年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 生年号TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 退学日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校２年PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 就職先TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb11 As System.Windows.Forms.Label
+    Friend WithEvents 校長2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb12 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校サイズ２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb13 As System.Windows.Forms.Label
+    Friend WithEvents 校長3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校左右２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 進学住所TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb14 As System.Windows.Forms.Label
+    Friend WithEvents 進学先TB As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 印鑑校上下２年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印削校２年BT As System.Windows.Forms.Button
+    Friend WithEvents 転学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担上下１年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 転学退学事由TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担左右１年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 転入学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転入学学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担１年PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 生日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb5 As System.Windows.Forms.Label
+    Friend WithEvents 保護者氏名TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb6 As System.Windows.Forms.Label
+    Friend WithEvents 卒業式月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担サイズ１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 略称LB As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb7 As System.Windows.Forms.Label
+    Friend WithEvents 退学月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担左右１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学級1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb8 As System.Windows.Forms.Label
+    Friend WithEvents 学級2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑担上下１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学級3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印削担１年BT As System.Windows.Forms.Button
+    Friend WithEvents 番号3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校上下１年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 番号2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校左右１年Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 番号1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 入学月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校１年PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 入学日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb1 As System.Windows.Forms.Label
+    Friend WithEvents 編入学年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb2 As System.Windows.Forms.Label
+    Friend WithEvents 入学式日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校サイズ１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents LB3 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb3 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校左右１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 上下TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb4 As System.Windows.Forms.Label
+    Friend WithEvents LB2 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校上下１年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 左右TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印削校１年BT As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 上下Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 左右Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 進学就職事由TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents NUD1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 生徒住所2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 生徒郵便TB As System.Windows.Forms.TextBox
+    Friend WithEvents 保護者郵便TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 保護者住所1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 入学前経歴TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 入学前小学校TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年号3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学校名称TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年号2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学校住所1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度年号1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学校住所2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 転退CB As System.Windows.Forms.ComboBox
+    Friend WithEvents LBL1 As System.Windows.Forms.Label
+    Friend WithEvents Tab指導表 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents 道徳3TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents 道徳2TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents 道徳1TB_Multi As System.Windows.Forms.TextBox
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents RBT75 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBT76 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents RBT73 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBT74 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents RBT71 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBT72 As System.Windows.Forms.RadioButton
+    Friend WithEvents 印刷生徒名CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents RBT37 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBT38 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents RBT27 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBT28 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents RBT17 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,57 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 必観328 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観128 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評27 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観228 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評36 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観229 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評26 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観130 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評35 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観129 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評25 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観231 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評34 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観331 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評24 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観332 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評33 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観232 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評23 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観132 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評32 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観333 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評22 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観233 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評31 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観133 As System.Windows.Forms.TextBox
+    Friend WithEvents 選評21 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観334 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評39 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観134 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評29 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観234 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評38 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観235 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評28 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観335 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評37 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観336 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評27 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観337 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評36 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観237 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評26 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観137 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評35 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観236 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評25 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観136 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評34 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観135 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評24 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評33 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観227 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Sidou
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 欠席日数1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 出席べき1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 出席停止1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 授業日数1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 行動30 As System.Windows.Forms.TextBox
+    Friend WithEvents 備考3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 行動20 As System.Windows.Forms.TextBox
+    Friend WithEvents 備考2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 行動11 As System.Windows.Forms.TextBox
+    Friend WithEvents 備考1TB As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents 上下TB3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents 総合36 As System.Windows.Forms.TextBox
+    Friend WithEvents 左右TB3 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合26 As System.Windows.Forms.TextBox
+    Friend WithEvents 上下Num3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 総合16 As System.Windows.Forms.TextBox
+    Friend WithEvents 左右Num3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 総合35 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合13 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合34 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合33 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動12 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合32 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動21 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動31 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合25 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動13 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合24 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動22 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合23 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動32 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合22 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動14 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合15 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動23 As System.Windows.Forms.TextBox
+    Friend WithEvents 総合14 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動33 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動39 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動15 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動29 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動24 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動10 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動34 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動38 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動16 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動28 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動25 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動19 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動35 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動37 As System.Windows.Forms.TextBox
+    Friend WithEvents 行動17 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 学校TSB As System.Windows.Forms.ToolStripButton
+    Public WithEvents DBPrintPreviewDialog2 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents TB4 As System.Windows.Forms.TextBox
+    Friend WithEvents 番号表1TB As System.Windows.Forms.TextBox
+    Friend WithEvents TB3 As System.Windows.Forms.TextBox
+    Friend WithEvents 学級表1TB As System.Windows.Forms.TextBox
+    Friend WithEvents TXB2 As System.Windows.Forms.TextBox
+    Friend WithEvents 氏名2TB As System.Windows.Forms.TextBox
+    Friend WithEvents NUD2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab登録 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab表紙 As System.Windows.Forms.TabPage
+    Friend WithEvents 略称LB As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents 修了証書＿中学名 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb10 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校長上下Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 印鑑校長左右Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 印鑑校長TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑校１年PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 印鑑Lb1 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb2 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校長サイズTB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb3 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校長左右TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb4 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑校長上下TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印削校長BT As System.Windows.Forms.Button
+    Friend WithEvents 通知表＿中学名 As System.Windows.Forms.Label
+    Friend WithEvents 校是ｻﾝﾌﾟﾙBT As System.Windows.Forms.Button
+    Friend WithEvents 生徒名2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是32TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是31TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是21TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是12TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校是11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 生日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 生月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 生年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学年2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 修了日TB As System.Windows.Forms.TextBox
+    Friend WithEvents 氏名TB As System.Windows.Forms.TextBox
+    Friend WithEvents 修了月TB As System.Windows.Forms.TextBox
+    Friend WithEvents 担任1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 修了年TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校長1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 学年1TB As System.Windows.Forms.TextBox
+End Class

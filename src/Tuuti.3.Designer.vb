@@ -1,0 +1,53 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 学級1TB As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents 番号1TB As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LB3 As System.Windows.Forms.Label
+    Friend WithEvents TXB As System.Windows.Forms.TextBox
+    Friend WithEvents 上下TB As System.Windows.Forms.TextBox
+    Friend WithEvents 先頭者BT As System.Windows.Forms.Button
+    Friend WithEvents LB2 As System.Windows.Forms.Label
+    Friend WithEvents クラスCB As System.Windows.Forms.ComboBox
+    Friend WithEvents 左右TB As System.Windows.Forms.TextBox
+    Friend WithEvents 修了証CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 上下Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 通知表CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 左右Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 表紙外枠CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents NUD1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 担任全員BT As System.Windows.Forms.Button
+    Friend WithEvents 学校名1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校章上下Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 学校名2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校章左右Num As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 校長2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校章TB As System.Windows.Forms.TextBox
+    Friend WithEvents 年度TB As System.Windows.Forms.TextBox
+    Friend WithEvents 校章PB As System.Windows.Forms.PictureBox
+    Friend WithEvents 校章BT As System.Windows.Forms.Button
+    Friend WithEvents 印鑑Lb11 As System.Windows.Forms.Label
+    Friend WithEvents 校章上下TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb12 As System.Windows.Forms.Label
+    Friend WithEvents 印鑑Lb14 As System.Windows.Forms.Label
+    Friend WithEvents 校章サイズTB As System.Windows.Forms.TextBox
+    Friend WithEvents 校章左右TB As System.Windows.Forms.TextBox
+    Friend WithEvents 印鑑Lb13 As System.Windows.Forms.Label
+    Friend WithEvents LB5 As System.Windows.Forms.Label
+    Friend WithEvents Tab学習状況 As System.Windows.Forms.TabPage
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents 標準観点項目の表示BT As System.Windows.Forms.Button
+    Friend WithEvents 観点項目取込BT As System.Windows.Forms.Button
+    Friend WithEvents 観点項目保存BT As System.Windows.Forms.Button
+    Friend WithEvents 観点37TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点36TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点35TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点34TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点33TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点32TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点31TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点30TB As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 観点29TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点28TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点27TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点26TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点25TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点24TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点23TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点22TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点21TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点20TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点19TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点18TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点17TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点16TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点15TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点14TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点13TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点12TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点10TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点9TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点8TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点7TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点6TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点5TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点4TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 観点1TB As System.Windows.Forms.TextBox
+    Friend WithEvents 必観401 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観410 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評34 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評24 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評14 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評33 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評23 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評13 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評15 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評35 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評25 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観436 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観336 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観236 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観136 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観437 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観337 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観237 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観137 As System.Windows.Forms.TextBox
+End Class

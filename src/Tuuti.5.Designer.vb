@@ -1,0 +1,52 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 必評39 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評29 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評19 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評48 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評38 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評28 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評18 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評37 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評27 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評17 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評16 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評36 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評26 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観406 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観306 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観206 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観303 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観403 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評31 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評21 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観333 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観231 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観331 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観430 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観329 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観414 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観314 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観214 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観105 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観205 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観305 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観405 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観404 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観304 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観204 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観104 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観207 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観307 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観407 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観107 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評32 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評22 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評12 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観427 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観428 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観328 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評41 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評45 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 必観432 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観431 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観232 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観332 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観334 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観434 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観106 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評43 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評44 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観418 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観318 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観218 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観320 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観420 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評42 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観408 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観309 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観209 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観109 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観110 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観210 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観310 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観313 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観213 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観113 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観114 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観217 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観317 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観315 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観316 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観416 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観221 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観321 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観424 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観325 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観225 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観131 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観132 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観133 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観134 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観135 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観235 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観234 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観233 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観330 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観335 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観435 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観301 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 必観202 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観103 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観101 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観201 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観302 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観402 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観415 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観412 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観411 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観312 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観311 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観211 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観212 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観215 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観216 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観219 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観220 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観319 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観419 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観102 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評11 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観203 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観308 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観208 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観108 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観111 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観112 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観224 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観324 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観327 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観227 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観228 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観229 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観230 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観129 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観130 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観128 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観127 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観125 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観115 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観116 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観117 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観118 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観119 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観120 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観121 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観122 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観222 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 必観322 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観422 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観423 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観323 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観223 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観123 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観124 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観126 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観226 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観326 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観426 As System.Windows.Forms.TextBox
+    Friend WithEvents 印刷氏名CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 選択CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 印刷外枠CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents 必観429 As System.Windows.Forms.TextBox
+    Friend WithEvents 上下TB2 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観425 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents 必観421 As System.Windows.Forms.TextBox
+    Friend WithEvents 左右TB2 As System.Windows.Forms.TextBox
+    Friend WithEvents 必観417 As System.Windows.Forms.TextBox
+    Friend WithEvents 上下Num2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 必観413 As System.Windows.Forms.TextBox
+    Friend WithEvents 左右Num2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 必観409 As System.Windows.Forms.TextBox
+    Friend WithEvents 印刷３学期CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 印刷２学期CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 印刷１学期CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents 必観433 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評49 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評47 As System.Windows.Forms.TextBox
+    Friend WithEvents 必評46 As System.Windows.Forms.TextBox
+    Friend WithEvents LBL2 As System.Windows.Forms.Label
+    Friend WithEvents Tab出欠活動行動 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents 標準項目の表示BT As System.Windows.Forms.Button
+    Friend WithEvents 授業日数全員BT As System.Windows.Forms.Button
+    Friend WithEvents 活動項目取込BT As System.Windows.Forms.Button
+    Friend WithEvents 活動項目保存BT As System.Windows.Forms.Button
+    Friend WithEvents 様子13TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子11TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子12TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子9TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子10TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子8TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子7TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子6TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子5TB As System.Windows.Forms.TextBox
+    Friend WithEvents TB448 As System.Windows.Forms.TextBox
+    Friend WithEvents 出欠備考CHB As System.Windows.Forms.CheckBox
+    Friend WithEvents TB451 As System.Windows.Forms.TextBox
+    Friend WithEvents 様子4TB As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class Tuuti
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 様子3TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子2TB As System.Windows.Forms.TextBox
+    Friend WithEvents 様子1TB As System.Windows.Forms.TextBox
+    Friend WithEvents TB542 As System.Windows.Forms.TextBox
+    Friend WithEvents TB541 As System.Windows.Forms.TextBox
+    Friend WithEvents TB540 As System.Windows.Forms.TextBox
+    Friend WithEvents TB539 As System.Windows.Forms.TextBox
+    Friend WithEvents TB538 As System.Windows.Forms.TextBox
+    Friend WithEvents TB537 As System.Windows.Forms.TextBox
+    Friend WithEvents TB528 As System.Windows.Forms.TextBox
+    Friend WithEvents TB480 As System.Windows.Forms.TextBox
+    Friend WithEvents TB474 As System.Windows.Forms.TextBox
+    Friend WithEvents TB468 As System.Windows.Forms.TextBox
+    Friend WithEvents TB522 As System.Windows.Forms.TextBox
+    Friend WithEvents TB516 As System.Windows.Forms.TextBox
+    Friend WithEvents TB510 As System.Windows.Forms.TextBox
+    Friend WithEvents TB504 As System.Windows.Forms.TextBox
+    Friend WithEvents TB492 As System.Windows.Forms.TextBox
+    Friend WithEvents TB498 As System.Windows.Forms.TextBox
+    Friend WithEvents TB486 As System.Windows.Forms.TextBox
+    Friend WithEvents TB534 As System.Windows.Forms.TextBox
+    Friend WithEvents TB500 As System.Windows.Forms.TextBox
+    Friend WithEvents TB499 As System.Windows.Forms.TextBox
+    Friend WithEvents TB493 As System.Windows.Forms.TextBox
+    Friend WithEvents TB494 As System.Windows.Forms.TextBox
+    Friend WithEvents TB487 As System.Windows.Forms.TextBox
+    Friend WithEvents TB488 As System.Windows.Forms.TextBox
+    Friend WithEvents TB481 As System.Windows.Forms.TextBox
+    Friend WithEvents TB482 As System.Windows.Forms.TextBox
+    Friend WithEvents TB475 As System.Windows.Forms.TextBox
+    Friend WithEvents TB476 As System.Windows.Forms.TextBox
+    Friend WithEvents TB470 As System.Windows.Forms.TextBox
+    Friend WithEvents TB469 As System.Windows.Forms.TextBox
+    Friend WithEvents TB529 As System.Windows.Forms.TextBox
+    Friend WithEvents TB530 As System.Windows.Forms.TextBox
+    Friend WithEvents TB523 As System.Windows.Forms.TextBox
+    Friend WithEvents TB524 As System.Windows.Forms.TextBox
+    Friend WithEvents TB517 As System.Windows.Forms.TextBox
+    Friend WithEvents TB518 As System.Windows.Forms.TextBox
+    Friend WithEvents TB512 As System.Windows.Forms.TextBox
+    Friend WithEvents TB511 As System.Windows.Forms.TextBox
+    Friend WithEvents TB506 As System.Windows.Forms.TextBox
+    Friend WithEvents TB505 As System.Windows.Forms.TextBox
+    Friend WithEvents TB536 As System.Windows.Forms.TextBox
+    Friend WithEvents TB535 As System.Windows.Forms.TextBox
+    Friend WithEvents TB533 As System.Windows.Forms.TextBox
+End Class

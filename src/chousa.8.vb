@@ -1,0 +1,567 @@
+Imports VB = Microsoft.VisualBasic
+
+Partial Public Class Chousa
+    Inherits System.Windows.Forms.Form
+
+    Private Sub DATALOAD()
+        ' Any failing assignment below is skipped and the next line runs, so a control whose
+        ' assignment fails keeps whatever value it showed for the previous student.
+        On Error Resume Next
+        組TB.Text = X(KN, 1)
+        番TB.Text = X(KN, 2)
+        氏名.Text = X(KN, 3)
+        ふりがな.Text = X(KN, 4)
+        性別CB.Text = X(KN, 5)
+        生年.Text = X(KN, 7)
+        生月.Text = X(KN, 8)
+        生日.Text = X(KN, 9)
+
+        課程CB.Text = X(KN, 10)
+        出願種別CB.Text = X(KN, 11)
+        出願校CB.Text = X(KN, 12)
+        受検学科CB.Text = X(KN, 13)
+
+        コース.Text = X(KN, 14)
+        受検番号TB.Text = X(KN, 15)
+        一覧表番号TB.Text = X(KN, 16)
+        卒年.Text = X(KN, 18)
+
+        卒月.Text = X(KN, 19)
+        卒日.Text = X(KN, 20)
+        ' Empty clears both era boxes. If the value holds both characters, the 平 test runs last
+        ' and wins. A non-empty value with neither character leaves both boxes as they were.
+        If X(KN, 17) <> "" Then
+            If X(KN, 17).Contains("令") = True Then
+                令和CHB.Checked = True
+                平成CHB.Checked = False
+            End If
+            If X(KN, 17).Contains("平") = True Then
+                平成CHB.Checked = True
+                令和CHB.Checked = False
+            End If
+        Else
+            令和CHB.Checked = False
+            平成CHB.Checked = False
+        End If
+        If X(KN, 21) <> "" Then
+            ' Graduated only when 卒 appears with neither 見 nor 込.
+            If X(KN, 21).Contains("卒") = True And X(KN, 21).Contains("見") = False And X(KN, 21).Contains("込") = False Then
+                卒業CHB.Checked = True
+                卒見込CHB.Checked = False
+            End If
+            ' Either 見 or 込 alone is enough to mark expected graduation, even without 卒. This test
+            ' runs after the one above, so it decides any overlap.
+            If X(KN, 21).Contains("見") = True Or X(KN, 21).Contains("込") = True Then
+                卒業CHB.Checked = False
+                卒見込CHB.Checked = True
+            End If
+        Else
+            卒業CHB.Checked = False
+            卒見込CHB.Checked = False
+        End If
+
+        欠数1.Text = X(KN, 22)
+        欠数2.Text = X(KN, 23)
+        欠数3.Text = X(KN, 24)
+        欠理由1.Text = X(KN, 25)
+        欠理由2.Text = X(KN, 26)
+        欠理由3.Text = X(KN, 27)
+
+        If X(KN, 32) <> "" Then
+            ' When the value is non-empty, exactly one of the two boxes ends up checked: 入 means
+            ' 転編入学, and anything else means 転学.
+            If X(KN, 32).Contains("入") = True Then
+                転編入学CHB.Checked = True
+                転学CHB.Checked = False
+            End If
+            If X(KN, 32).Contains("入") = False Then
+                転学CHB.Checked = True
+                転編入学CHB.Checked = False
+            End If
+        Else
+            転学CHB.Checked = False
+            転編入学CHB.Checked = False
+        End If
+        転月.Text = X(KN, 30)
+        転日.Text = X(KN, 31)
+        転学名TB.Text = X(KN, 33)
+
+        '支援チェック
+        If X(KN, 34) = "" Then
+            支援CHB.Checked = False
+        Else
+            ' Both the white circle and the ideographic zero count as a mark, because the two look
+            ' alike when typed. Any other non-empty text leaves the box unchecked.
+            If X(KN, 34).Contains("○") = True Or X(KN, 34).Contains("〇") = True Then
+                支援CHB.Checked = True
+            Else
+                支援CHB.Checked = False
+            End If
+        End If
+
+
+        現住所TB.Text = X(KN, 36)
+        学校名CB.Text = X(KN, 38)
+        校長名CB.Text = X(KN, 40)
+
+        記載年.Text = X(KN, 41)
+        記載月.Text = X(KN, 42)
+        記載日.Text = X(KN, 43)
+        'A
+        T101.Text = X(KN, 44)
+        T102.Text = X(KN, 45)
+        T103.Text = X(KN, 46)
+        T104.Text = X(KN, 47)
+        T105.Text = X(KN, 48)
+        T106.Text = X(KN, 49)
+        T107.Text = X(KN, 50)
+        T108.Text = X(KN, 51)
+        T109.Text = X(KN, 52)
+
+        ' Each year's block is 46 columns wide: 9 T values, then 37 K values. Year 2 therefore
+        ' starts at 44 + 46 = 90.
+        T201.Text = X(KN, 90)
+        T202.Text = X(KN, 91)
+        T203.Text = X(KN, 92)
+        T204.Text = X(KN, 93)
+        T205.Text = X(KN, 94)
+        T206.Text = X(KN, 95)
+        T207.Text = X(KN, 96)
+        T208.Text = X(KN, 97)
+        T209.Text = X(KN, 98)
+
+        ' Year 3 T values start at 44 + 2 × 46 = 136.
+        T301.Text = X(KN, 136)
+        T302.Text = X(KN, 137)
+        T303.Text = X(KN, 138)
+        T304.Text = X(KN, 139)
+        T305.Text = X(KN, 140)
+        T306.Text = X(KN, 141)
+        T307.Text = X(KN, 142)
+        T308.Text = X(KN, 143)
+        T309.Text = X(KN, 144)
+        'K
+        K101.Text = X(KN, 53)
+        ' Year 1 K values fill columns 53 to 89, between the year 1 and year 2 T blocks. K1nn
+        ' reads column 52 + nn.
+        K102.Text = X(KN, 54)
+        K103.Text = X(KN, 55)
+        K104.Text = X(KN, 56)
+        K105.Text = X(KN, 57)
+        K106.Text = X(KN, 58)
+        K107.Text = X(KN, 59)
+        K108.Text = X(KN, 60)
+        K109.Text = X(KN, 61)
+        K110.Text = X(KN, 62)
+        K111.Text = X(KN, 63)
+        K112.Text = X(KN, 64)
+        K113.Text = X(KN, 65)
+        K114.Text = X(KN, 66)
+        K115.Text = X(KN, 67)
+        K116.Text = X(KN, 68)
+        K117.Text = X(KN, 69)
+        K118.Text = X(KN, 70)
+        K119.Text = X(KN, 71)
+        K120.Text = X(KN, 72)
+        K121.Text = X(KN, 73)
+        K122.Text = X(KN, 74)
+        K123.Text = X(KN, 75)
+        K124.Text = X(KN, 76)
+        K125.Text = X(KN, 77)
+        K126.Text = X(KN, 78)
+        K127.Text = X(KN, 79)
+        K128.Text = X(KN, 80)
+        K129.Text = X(KN, 81)
+        K130.Text = X(KN, 82)
+        K131.Text = X(KN, 83)
+        K132.Text = X(KN, 84)
+        K133.Text = X(KN, 85)
+        K134.Text = X(KN, 86)
+        K135.Text = X(KN, 87)
+        K136.Text = X(KN, 88)
+        K137.Text = X(KN, 89)
+
+        ' K2nn reads column 98 + nn, so K237 reads 135, just before T301 at 136.
+        K201.Text = X(KN, 99)
+        K202.Text = X(KN, 100)
+        K203.Text = X(KN, 101)
+        K204.Text = X(KN, 102)
+        K205.Text = X(KN, 103)
+        K206.Text = X(KN, 104)
+        K207.Text = X(KN, 105)
+        K208.Text = X(KN, 106)
+        K209.Text = X(KN, 107)
+        K210.Text = X(KN, 108)
+        K211.Text = X(KN, 109)
+        K212.Text = X(KN, 110)
+        K213.Text = X(KN, 111)
+        K214.Text = X(KN, 112)
+        K215.Text = X(KN, 113)
+        K216.Text = X(KN, 114)
+        K217.Text = X(KN, 115)
+        K218.Text = X(KN, 116)
+        K219.Text = X(KN, 117)
+        K220.Text = X(KN, 118)
+        K221.Text = X(KN, 119)
+        K222.Text = X(KN, 120)
+        K223.Text = X(KN, 121)
+        K224.Text = X(KN, 122)
+        K225.Text = X(KN, 123)
+        K226.Text = X(KN, 124)
+        K227.Text = X(KN, 125)
+        K228.Text = X(KN, 126)
+        K229.Text = X(KN, 127)
+        K230.Text = X(KN, 128)
+        K231.Text = X(KN, 129)
+        K232.Text = X(KN, 130)
+        K233.Text = X(KN, 131)
+        K234.Text = X(KN, 132)
+        K235.Text = X(KN, 133)
+        K236.Text = X(KN, 134)
+        K237.Text = X(KN, 135)
+
+        ' K3nn reads column 144 + nn, ending at 181, so the SN block can start at 182.
+        K301.Text = X(KN, 145)
+        K302.Text = X(KN, 146)
+        K303.Text = X(KN, 147)
+        K304.Text = X(KN, 148)
+        K305.Text = X(KN, 149)
+        K306.Text = X(KN, 150)
+        K307.Text = X(KN, 151)
+        K308.Text = X(KN, 152)
+        K309.Text = X(KN, 153)
+        K310.Text = X(KN, 154)
+        K311.Text = X(KN, 155)
+        K312.Text = X(KN, 156)
+        K313.Text = X(KN, 157)
+        K314.Text = X(KN, 158)
+        K315.Text = X(KN, 159)
+        K316.Text = X(KN, 160)
+        K317.Text = X(KN, 161)
+        K318.Text = X(KN, 162)
+        K319.Text = X(KN, 163)
+        K320.Text = X(KN, 164)
+        K321.Text = X(KN, 165)
+        K322.Text = X(KN, 166)
+        K323.Text = X(KN, 167)
+        K324.Text = X(KN, 168)
+        K325.Text = X(KN, 169)
+        K326.Text = X(KN, 170)
+        K327.Text = X(KN, 171)
+        K328.Text = X(KN, 172)
+        K329.Text = X(KN, 173)
+        K330.Text = X(KN, 174)
+        K331.Text = X(KN, 175)
+        K332.Text = X(KN, 176)
+        K333.Text = X(KN, 177)
+        K334.Text = X(KN, 178)
+        K335.Text = X(KN, 179)
+        K336.Text = X(KN, 180)
+        K337.Text = X(KN, 181)
+
+        'S
+        SN1.Text = X(KN, 182)
+        ' SNn reads column 181 + n, so SN1 to SN48 cover columns 182 to 229.
+        SN2.Text = X(KN, 183)
+        SN3.Text = X(KN, 184)
+        SN4.Text = X(KN, 185)
+        SN5.Text = X(KN, 186)
+        SN6.Text = X(KN, 187)
+        SN7.Text = X(KN, 188)
+        SN8.Text = X(KN, 189)
+        SN9.Text = X(KN, 190)
+        SN10.Text = X(KN, 191)
+        SN11.Text = X(KN, 192)
+        SN12.Text = X(KN, 193)
+        SN13.Text = X(KN, 194)
+        SN14.Text = X(KN, 195)
+        SN15.Text = X(KN, 196)
+        SN16.Text = X(KN, 197)
+        SN17.Text = X(KN, 198)
+        SN18.Text = X(KN, 199)
+        SN19.Text = X(KN, 200)
+        SN20.Text = X(KN, 201)
+        SN21.Text = X(KN, 202)
+        SN22.Text = X(KN, 203)
+        SN23.Text = X(KN, 204)
+        SN24.Text = X(KN, 205)
+        SN25.Text = X(KN, 206)
+        SN26.Text = X(KN, 207)
+        SN27.Text = X(KN, 208)
+        SN28.Text = X(KN, 209)
+        SN29.Text = X(KN, 210)
+        SN30.Text = X(KN, 211)
+        SN31.Text = X(KN, 212)
+        SN32.Text = X(KN, 213)
+        SN33.Text = X(KN, 214)
+        SN34.Text = X(KN, 215)
+        SN35.Text = X(KN, 216)
+        SN36.Text = X(KN, 217)
+        SN37.Text = X(KN, 218)
+        SN38.Text = X(KN, 219)
+        SN39.Text = X(KN, 220)
+        SN40.Text = X(KN, 221)
+        SN41.Text = X(KN, 222)
+        SN42.Text = X(KN, 223)
+        SN43.Text = X(KN, 224)
+        SN44.Text = X(KN, 225)
+        SN45.Text = X(KN, 226)
+        SN46.Text = X(KN, 227)
+        SN47.Text = X(KN, 228)
+        SN48.Text = X(KN, 229)
+
+        '活動
+        総合学習TB.Text = X(KN, 230)
+        学級活動1TB.Text = X(KN, 231)
+        学級活動2TB.Text = X(KN, 232)
+        学級活動3TB.Text = X(KN, 233)
+        生徒会1TB.Text = X(KN, 234)
+        生徒会2TB.Text = X(KN, 235)
+        生徒会3TB.Text = X(KN, 236)
+        学校行事1TB.Text = X(KN, 237)
+        学校行事2TB.Text = X(KN, 238)
+        学校行事3TB.Text = X(KN, 239)
+        その他1TB.Text = X(KN, 240)
+        その他2TB.Text = X(KN, 241)
+        その他3TB.Text = X(KN, 242)
+
+        ' The marks are stored item by item, with each item's three years in consecutive columns.
+        ' For column c, the item is (c − 243) \ 3 + 1 and the year is (c − 243) Mod 3 + 1. For
+        ' example, column 250 gives item 3, year 2, which is 行動203. An empty value simply leaves
+        ' the box unchecked.
+        If X(KN, 243).Contains("○") = True Or X(KN, 243).Contains("〇") = True Then
+            行動101.Checked = True
+        Else
+            行動101.Checked = False
+        End If
+
+        If X(KN, 244).Contains("○") = True Or X(KN, 244).Contains("〇") = True Then
+            行動201.Checked = True
+        Else
+            行動201.Checked = False
+        End If
+
+        If X(KN, 245).Contains("○") = True Or X(KN, 245).Contains("〇") = True Then
+            行動301.Checked = True
+        Else
+            行動301.Checked = False
+        End If
+
+        If X(KN, 246).Contains("○") = True Or X(KN, 246).Contains("〇") = True Then
+            行動102.Checked = True
+        Else
+            行動102.Checked = False
+        End If
+
+        If X(KN, 247).Contains("○") = True Or X(KN, 247).Contains("〇") = True Then
+            行動202.Checked = True
+        Else
+            行動202.Checked = False
+        End If
+
+        If X(KN, 248).Contains("○") = True Or X(KN, 248).Contains("〇") = True Then
+            行動302.Checked = True
+        Else
+            行動302.Checked = False
+        End If
+
+        If X(KN, 249).Contains("○") = True Or X(KN, 249).Contains("〇") = True Then
+            行動103.Checked = True
+        Else
+            行動103.Checked = False
+        End If
+
+        If X(KN, 250).Contains("○") = True Or X(KN, 250).Contains("〇") = True Then
+            行動203.Checked = True
+        Else
+            行動203.Checked = False
+        End If
+
+        If X(KN, 251).Contains("○") = True Or X(KN, 251).Contains("〇") = True Then
+            行動303.Checked = True
+        Else
+            行動303.Checked = False
+        End If
+
+        If X(KN, 252).Contains("○") = True Or X(KN, 252).Contains("〇") = True Then
+            行動104.Checked = True
+        Else
+            行動104.Checked = False
+        End If
+
+        If X(KN, 253).Contains("○") = True Or X(KN, 253).Contains("〇") = True Then
+            行動204.Checked = True
+        Else
+            行動204.Checked = False
+        End If
+
+        If X(KN, 254).Contains("○") = True Or X(KN, 254).Contains("〇") = True Then
+            行動304.Checked = True
+        Else
+            行動304.Checked = False
+        End If
+
+        If X(KN, 255).Contains("○") = True Or X(KN, 255).Contains("〇") = True Then
+            行動105.Checked = True
+        Else
+            行動105.Checked = False
+        End If
+
+        If X(KN, 256).Contains("○") = True Or X(KN, 256).Contains("〇") = True Then
+            行動205.Checked = True
+        Else
+            行動205.Checked = False
+        End If
+
+        If X(KN, 257).Contains("○") = True Or X(KN, 257).Contains("〇") = True Then
+            行動305.Checked = True
+        Else
+            行動305.Checked = False
+        End If
+
+        If X(KN, 258).Contains("○") = True Or X(KN, 258).Contains("〇") = True Then
+            行動106.Checked = True
+        Else
+            行動106.Checked = False
+        End If
+
+        If X(KN, 259).Contains("○") = True Or X(KN, 259).Contains("〇") = True Then
+            行動206.Checked = True
+        Else
+            行動206.Checked = False
+        End If
+
+        If X(KN, 260).Contains("○") = True Or X(KN, 260).Contains("〇") = True Then
+            行動306.Checked = True
+        Else
+            行動306.Checked = False
+        End If
+
+        If X(KN, 261).Contains("○") = True Or X(KN, 261).Contains("〇") = True Then
+            行動107.Checked = True
+        Else
+            行動107.Checked = False
+        End If
+
+        If X(KN, 262).Contains("○") = True Or X(KN, 262).Contains("〇") = True Then
+            行動207.Checked = True
+        Else
+            行動207.Checked = False
+        End If
+
+        If X(KN, 263).Contains("○") = True Or X(KN, 263).Contains("〇") = True Then
+            行動307.Checked = True
+        Else
+            行動307.Checked = False
+        End If
+
+        If X(KN, 264).Contains("○") = True Or X(KN, 264).Contains("〇") = True Then
+            行動108.Checked = True
+        Else
+            行動108.Checked = False
+        End If
+
+        If X(KN, 265).Contains("○") = True Or X(KN, 265).Contains("〇") = True Then
+            行動208.Checked = True
+        Else
+            行動208.Checked = False
+        End If
+
+        If X(KN, 266).Contains("○") = True Or X(KN, 266).Contains("〇") = True Then
+            行動308.Checked = True
+        Else
+            行動308.Checked = False
+        End If
+
+        If X(KN, 267).Contains("○") = True Or X(KN, 267).Contains("〇") = True Then
+            行動109.Checked = True
+        Else
+            行動109.Checked = False
+        End If
+
+        If X(KN, 268).Contains("○") = True Or X(KN, 268).Contains("〇") = True Then
+            行動209.Checked = True
+        Else
+            行動209.Checked = False
+        End If
+
+        If X(KN, 269).Contains("○") = True Or X(KN, 269).Contains("〇") = True Then
+            行動309.Checked = True
+        Else
+            行動309.Checked = False
+        End If
+
+        If X(KN, 270).Contains("○") = True Or X(KN, 270).Contains("〇") = True Then
+            行動110.Checked = True
+        Else
+            行動110.Checked = False
+        End If
+
+        If X(KN, 271).Contains("○") = True Or X(KN, 271).Contains("〇") = True Then
+            行動210.Checked = True
+        Else
+            行動210.Checked = False
+        End If
+
+        If X(KN, 272).Contains("○") = True Or X(KN, 272).Contains("〇") = True Then
+            行動310.Checked = True
+        Else
+            行動310.Checked = False
+        End If
+
+        '参考事項
+        参考事項TB.Text = X(KN, 273)
+
+
+        '総評タブ
+        RBTSW(1) = X(KN, 275)
+        'ラジオボタン初期値
+        If RBTSW(1) <> "8" And RBTSW(1) <> "9" And RBTSW(1) <> "10" And RBTSW(1) <> "11" And RBTSW(1) <> "12" Then
+            ' An empty or out-of-range rating is replaced with "8". The replacement is written
+            ' back into RBTSW, so later reads of RBTSW(1) see "8" while X is left unchanged.
+            RBTSW(1) = "8"
+        End If
+
+        ' After the normalisation above, exactly one of these five tests matches.
+        If RBTSW(1) = "8" Then RBT0.Checked = True
+        If RBTSW(1) = "9" Then RBT1.Checked = True
+        If RBTSW(1) = "10" Then RBT2.Checked = True
+        If RBTSW(1) = "11" Then RBT3.Checked = True
+        If RBTSW(1) = "12" Then RBT4.Checked = True
+
+
+        RBTSW(2) = X(KN, 276)
+        'ラジオボタン初期値
+        If RBTSW(2) <> "7" And RBTSW(2) <> "8" And RBTSW(2) <> "9" And RBTSW(2) <> "10" And RBTSW(2) <> "11" Then
+            ' This rating's valid range is 7 to 11, unlike the other two. Its default "8"
+            ' therefore selects the second button, RBT21, not the first.
+            RBTSW(2) = "8"
+        End If
+
+        If RBTSW(2) = "7" Then RBT20.Checked = True
+        If RBTSW(2) = "8" Then RBT21.Checked = True
+        If RBTSW(2) = "9" Then RBT22.Checked = True
+        If RBTSW(2) = "10" Then RBT23.Checked = True
+        If RBTSW(2) = "11" Then RBT24.Checked = True
+
+
+        RBTSW(3) = X(KN, 277)
+        'ラジオボタン初期値
+        If RBTSW(3) <> "8" And RBTSW(3) <> "9" And RBTSW(3) <> "10" And RBTSW(3) <> "11" And RBTSW(3) <> "12" Then
+            ' Same range and default as the first rating, 8 to 12 with "8".
+            RBTSW(3) = "8"
+        End If
+
+        If RBTSW(3) = "8" Then RBT30.Checked = True
+        If RBTSW(3) = "9" Then RBT31.Checked = True
+        If RBTSW(3) = "10" Then RBT32.Checked = True
+        If RBTSW(3) = "11" Then RBT33.Checked = True
+        If RBTSW(3) = "12" Then RBT34.Checked = True
+
+
+        ' Restores normal error raising. Errors above were swallowed, and callers get no sign that
+        ' any field failed to load.
+        On Error GoTo 0
+    End Sub
+
+End Class
