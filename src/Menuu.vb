@@ -162,10 +162,10 @@ Public Class Menuu
         End If
     End Sub
 
-    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Call 情報保管()
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
 
     End Sub

@@ -1,0 +1,50 @@
+Imports System.Runtime.CompilerServices
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Tests start behind Menuu's expiry check: this menu skips its Load (where the check stands),
+''' and every test runs in a working folder of its own, where WINFOR & ":\S4930\..." files land.
+''' </summary>
+Public Class MenuuBehindCheck
+    Inherits Menuu
+
+    Protected Overrides Sub OnLoad(e As EventArgs)
+    End Sub
+End Class
+
+Public Module Behind
+
+    ''' <summary>A new working folder and a menu behind the check as the program's default instance.</summary>
+    Public Function NewMenu() As MenuuBehindCheck
+        Dim dir = Path.Combine(Path.GetTempPath(), "part-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.CurrentDirectory = dir
+        Dim m As New MenuuBehindCheck()
+        中学校システム_群馬_.My.MyProject.Forms.m_Menuu = m
+        Return m
+    End Function
+
+    ''' <summary>Calls a member of the program that has no public way in (an event handler, a Private Sub).</summary>
+    Public Function CallOn(target As Object, name As String, ParamArray args() As Object) As Object
+        Dim t = target.GetType()
+        Do
+            Dim m = t.GetMethods(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly) _
+                .FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
+            If m IsNot Nothing Then Return m.Invoke(target, args)
+            t = t.BaseType
+        Loop While t IsNot Nothing
+        Throw New MissingMethodException(target.GetType().Name, name)
+    End Function
+
+    ''' <summary>Reads or writes a field of the program's, Private ones too.</summary>
+    Public Function FieldOf(target As Object, name As String) As FieldInfo
+        Dim t = target.GetType()
+        Do
+            Dim f = t.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f
+            t = t.BaseType
+        Loop While t IsNot Nothing
+        Throw New MissingFieldException(target.GetType().Name, name)
+    End Function
+End Module
