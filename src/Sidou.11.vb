@@ -737,6 +737,131 @@ ORE1:
     End Sub
 
     ''' <summary>
+    ''' The X field that column C of the grid on screen SW shows (5 基本G, 6-8 成績1-3G, 10 総合学習G,
+    ''' 11 総合G), or 0 for none. The maps follow the column tables of MDIParent_Load.
+    ''' </summary>
+    Private Function 列の項目(ByVal SW As Integer, ByVal C As Integer) As Integer
+        Select Case SW
+            Case 5, 11
+                If C >= 1 And C <= 24 Then Return C + 1
+                If C >= 25 And C <= 30 Then Return C + 2
+                If C >= 31 And C <= 47 Then Return C + 5
+                If C >= 48 And C <= 54 Then Return C + 6
+                If C >= 55 And C <= 85 Then Return C + 8
+                If SW = 11 And C >= 86 And C <= 223 Then Return ((C - 86) \ 46 + 1) * 100 + (C - 86) Mod 46 + 1
+                If SW = 11 And C >= 224 Then Return 列の項目(10, C - 216)
+            Case 6, 7, 8
+                If C = 1 Or C = 2 Then Return 2 * (SW - 5) + C + 1
+                If C = 3 Then Return 2
+                If C >= 4 And C <= 49 Then Return (SW - 5) * 100 + C - 3
+            Case 10
+                If C >= 1 And C <= 6 Then Return C + 3
+                If C = 7 Then Return 2
+                If C >= 8 And C <= 19 Then Return C + 390
+                If C >= 20 And C <= 22 Then Return C + 75
+                If C >= 23 And C <= 61 Then Return C + 387
+                If C >= 62 And C <= 64 Then Return 449 + (C - 62) * 6
+                If C >= 65 And C <= 82 Then Return C + 402
+        End Select
+        Return 0
+    End Function
+
+    Private Function 画面の表(ByVal SW As Integer) As DataGridView
+        Select Case SW
+            Case 5 : Return 基本G
+            Case 6 : Return 成績1G
+            Case 7 : Return 成績2G
+            Case 8 : Return 成績3G
+            Case 10 : Return 総合学習G
+            Case 11 : Return 総合G
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The grid of the current screen into X, each row a student; ChrW(2) in a cell stands for a line
+    ''' break.
+    ''' </summary>
+    Private Sub 個人学籍SAVE(ByVal E)
+        Dim G As DataGridView = 画面の表(画面SW)
+        If G Is Nothing Then Exit Sub
+        G.EndEdit()
+        For C As Integer = 1 To G.Columns.Count - 1
+            Dim F As Integer = 列の項目(画面SW, C)
+            If F > 0 Then
+                For R As Integer = 1 To 1000
+                    X(R, F) = (G.Item(C, R - 1).Value & "").Replace(ChrW(2), vbCrLf)
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The way back of 個人学籍SAVE: X into the grid of screen SW.
+    ''' </summary>
+    Private Sub 表LOAD(ByVal SW As Integer)
+        Dim G As DataGridView = 画面の表(SW)
+        For C As Integer = 1 To G.Columns.Count - 1
+            Dim F As Integer = 列の項目(SW, C)
+            If F > 0 Then
+                For R As Integer = 1 To 1000
+                    G.Item(C, R - 1).Value = (X(R, F) & "").Replace(vbCrLf, ChrW(2))
+                Next
+            End If
+        Next
+    End Sub
+
+    Private Sub 基本LOAD()
+        表LOAD(5)
+    End Sub
+
+    Private Sub TabControl1_Click(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged, TabControl1.Click
+        画面チェンジ(0)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the screen being left (not after a file is read, E = -1), sets 画面SW from the tab, loads
+    ''' the new screen and shows the commands it uses.
+    ''' </summary>
+    Private Sub 画面チェンジ(ByVal E)
+        If X Is Nothing Or TabControl1.SelectedTab Is Nothing Then Exit Sub
+        If E <> -1 Then
+            If 画面SW >= 2 And 画面SW <= 4 Then DATASAVE(0)
+            If 画面SW >= 5 And 画面SW <= 11 Then 個人学籍SAVE(0)
+        End If
+        Select Case TabControl1.SelectedTab.Name
+            Case "Tab学籍" : 画面SW = 2
+            Case "Tab指導表" : 画面SW = 3
+            Case "Tab指導裏" : 画面SW = 4
+            Case "Tab基本データ" : 画面SW = 5
+            Case "Tab1年成績" : 画面SW = 6
+            Case "Tab2年成績" : 画面SW = 7
+            Case "Tab3年成績" : 画面SW = 8
+            Case "Tab総合学習" : 画面SW = 10
+            Case "Tab総合" : 画面SW = 11
+        End Select
+        Dim 個人 As Boolean = 画面SW <= 4
+        If 個人 Then
+            DATALOAD()
+        Else
+            表LOAD(画面SW)
+        End If
+        PrintB.Visible = 個人
+        PrintTSMI.Visible = 個人
+        PreviewB.Visible = 個人
+        PreviewTSMI.Visible = 個人
+        NUD2.Visible = 個人
+        氏名2TB.Visible = 個人
+        切取B.Visible = Not 個人
+        コピB.Visible = Not 個人
+        貼付B.Visible = Not 個人
+        学級ﾌｧｲﾙ取込BT.Visible = 画面SW = 11
+        学級編成BT.Visible = 画面SW = 11
+        新学級ﾌｧｲﾙ作成BT.Visible = 画面SW = 11
+        Me.Text = "指導要録 － " & FileName2
+    End Sub
+
+    ''' <summary>
     ''' The three frame boxes are kept equal. Setting Checked to its current value raises no
     ''' CheckedChanged, so the chain through c101, c102 and c103 stops once all three agree.
     ''' </summary>

@@ -3,7 +3,7 @@ Partial Public Class Sidou
 
 #Region "生徒数変更"
 
-	Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		' Without KeyPreview the form's KeyDown would not see keys aimed at the focused control,
 		' so Enter would never be turned into Tab.
 		KeyPreview = True

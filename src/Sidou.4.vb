@@ -6,7 +6,7 @@ Partial Public Class Sidou
     ''' then restores print, seal and window settings from the settings file. The first pass fills
     ''' the per-area grids. The second pass appends everything again onto 総合G.
     ''' </summary>
-    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Tab取込.Dispose() '取込を消す
         空文字セット()
         GRA3()
@@ -860,5 +860,141 @@ Partial Public Class Sidou
         貼付B.Visible = False
         切取B.Visible = False
         コピB.Visible = False
+    End Sub
+    ''' <summary>
+    ''' Makes the arrays on the first call and empties the students (X, XH) on every call, so New and
+    ''' Open keep FILEN and RBTSW.
+    ''' </summary>
+    Private Sub 空文字セット()
+        If RBTSW Is Nothing Then
+            ReDim RBTSW(20)
+            ReDim FILEN(45)
+            ReDim NINZU(46)
+            ReDim MODO(550, 1000)
+            ReDim XX(3000, 550)
+        End If
+        ReDim X(1000, 550)
+        ReDim XH(1000, 550)
+        For K = 0 To 1000
+            For J = 0 To 550
+                X(K, J) = ""
+                XH(K, J) = ""
+            Next
+        Next
+        CHR34 = Chr(34)
+        CHR344 = ChrW(&HFF02)
+    End Sub
+
+    ' The print code turns 0.1 mm into 1/100 inch with these.
+    Private Sub GRA3()
+        H254 = 2.54
+        B254 = 2.54
+        BAIRITU = 1
+    End Sub
+
+    Private Sub 印鑑表示111()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑校１年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME1 <> "" Then
+            印鑑校１年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME1)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    Private Sub 印鑑表示211()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑担１年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME2 <> "" Then
+            印鑑担１年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME2)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    Private Sub 印鑑表示112()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑校２年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME3 <> "" Then
+            印鑑校２年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME3)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    Private Sub 印鑑表示212()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑担２年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME4 <> "" Then
+            印鑑担２年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME4)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    Private Sub 印鑑表示113()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑校３年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME5 <> "" Then
+            印鑑校３年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME5)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    Private Sub 印鑑表示213()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑担３年PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME6 <> "" Then
+            印鑑担３年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME6)
+        End If
+10:
+        On Error GoTo 0
+    End Sub
+
+    ' Writes the settings file in the order MDIParent_Load reads it.
+    Private Sub 情報保管()
+        Dim sw As System.IO.StreamWriter = Nothing
+        On Error Resume Next
+        RBTSW(1) = IIf(印刷１年CHB.Checked, "1", "0")
+        RBTSW(2) = IIf(印刷２年CHB.Checked, "1", "0")
+        RBTSW(3) = IIf(印刷３年CHB.Checked, "1", "0")
+        RBTSW(4) = IIf(印刷転退CHB.Checked, "1", "0")
+        RBTSW(5) = IIf(印刷１年表CHB.Checked, "1", "0")
+        RBTSW(6) = IIf(印刷２年表CHB.Checked, "1", "0")
+        RBTSW(7) = IIf(印刷３年表CHB.Checked, "1", "0")
+        RBTSW(8) = IIf(印刷１年裏CHB.Checked, "1", "0")
+        RBTSW(9) = IIf(印刷２年裏CHB.Checked, "1", "0")
+        RBTSW(10) = IIf(印刷３年裏CHB.Checked, "1", "0")
+        RBTSW(11) = IIf(印刷外枠CHB.Checked, "1", "0")
+        RBTSW(12) = IIf(印刷生徒名CHB.Checked, "1", "0")
+        RBTSW(15) = IIf(縦型RDB.Checked, "1", "0")
+        sw = New System.IO.StreamWriter(WINFOR & ":\S4930\fileTyuGakuDormevoSidou.txt", False, System.Text.Encoding.Default)
+        sw.WriteLine(FileName1)
+        sw.WriteLine(FileName2)
+        sw.WriteLine(IMGNAME1) : sw.WriteLine(IMGBIG1) : sw.WriteLine(印鑑校左右１年TB.Text) : sw.WriteLine(印鑑校上下１年TB.Text)
+        sw.WriteLine(IMGNAME2) : sw.WriteLine(IMGBIG2) : sw.WriteLine(印鑑担左右１年TB.Text) : sw.WriteLine(印鑑担上下１年TB.Text)
+        sw.WriteLine(IMGNAME3) : sw.WriteLine(IMGBIG3) : sw.WriteLine(印鑑校左右２年TB.Text) : sw.WriteLine(印鑑校上下２年TB.Text)
+        sw.WriteLine(IMGNAME4) : sw.WriteLine(IMGBIG4) : sw.WriteLine(印鑑担左右２年TB.Text) : sw.WriteLine(印鑑担上下２年TB.Text)
+        sw.WriteLine(IMGNAME5) : sw.WriteLine(IMGBIG5) : sw.WriteLine(印鑑校左右３年TB.Text) : sw.WriteLine(印鑑校上下３年TB.Text)
+        sw.WriteLine(IMGNAME6) : sw.WriteLine(IMGBIG6) : sw.WriteLine(印鑑担左右３年TB.Text) : sw.WriteLine(印鑑担上下３年TB.Text)
+        For I = 1 To 20
+            sw.WriteLine(RBTSW(I))
+        Next
+        sw.WriteLine(上下TB.Text) : sw.WriteLine(左右TB.Text)
+        sw.WriteLine(上下TB2.Text) : sw.WriteLine(左右TB2.Text)
+        sw.WriteLine(上下TB3.Text) : sw.WriteLine(左右TB3.Text)
+        sw.WriteLine(IIf(Me.WindowState = FormWindowState.Maximized, 1, 0))
+        sw.WriteLine(mecolor)
+        sw.WriteLine(印刷選択SW)
+        sw.Close()
+        sw.Dispose()
+        On Error GoTo 0
     End Sub
 End Class

@@ -348,7 +348,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         Me.Close()
     End Sub
 
-    Private Sub MAINFORM_FORMCLOSING(SENDER As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(SENDER As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim r, W As DialogResult
         情報保管()
         保存済みかどうか確認()

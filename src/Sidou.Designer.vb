@@ -1050,4 +1050,880 @@ Partial Class Sidou
         Me.InitializeComponentPart13()
         Me.InitializeComponentPart14()
     End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart2()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Sidou))
+        Me.Tab指導裏.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Tab基本データ.SuspendLayout()
+        Me.Tab1年成績.SuspendLayout()
+        Me.Tab2年成績.SuspendLayout()
+        Me.Tab3年成績.SuspendLayout()
+        Me.Tab選択教科.SuspendLayout()
+        Me.Tab総合学習.SuspendLayout()
+        Me.Tab総合.SuspendLayout()
+        Me.Tab取込.SuspendLayout()
+        Me.学級ﾌｧｲﾙ取込Panel.SuspendLayout()
+        Me.編成Panel.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        CType(Me.上下Num2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.左右Num2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.上下Num3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.左右Num3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.基本G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.成績1G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.成績2G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.成績3G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.選択教科G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.総合学習G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.総合G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStrip
+        '
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.ToolStripTextBox1})
+        Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip.Name = "MenuStrip"
+        Me.MenuStrip.Size = New System.Drawing.Size(936, 26)
+        Me.MenuStrip.TabIndex = 5
+        Me.MenuStrip.Text = "MenuStrip"
+        '
+        'FileMenu
+        '
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTSMI, Me.OpenTSMI, Me.ToolStripSeparator3, Me.SaveTSMI, Me.SaveAsTSMI, Me.ToolStripSeparator4, Me.PrintTSMI, Me.PreviewTSMI, Me.ToolStripSeparator5, Me.前回使用ファイルTSMI, Me.ToolStripSeparator10, Me.ExitTSMI})
+        Me.FileMenu.Name = "FileMenu"
+        Me.FileMenu.Size = New System.Drawing.Size(85, 22)
+        Me.FileMenu.Text = "ファイル(&F)"
+        '
+        'NewTSMI
+        '
+        Me.NewTSMI.Name = "NewTSMI"
+        Me.NewTSMI.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
+        Me.NewTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.NewTSMI.Text = "新規作成(&N)"
+        '
+        'OpenTSMI
+        '
+        Me.OpenTSMI.Name = "OpenTSMI"
+        Me.OpenTSMI.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.OpenTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.OpenTSMI.Text = "開く(&O)"
+        '
+        'SaveTSMI
+        '
+        Me.SaveTSMI.Name = "SaveTSMI"
+        Me.SaveTSMI.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SaveTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.SaveTSMI.Text = "上書き保存(&S)"
+        '
+        'SaveAsTSMI
+        '
+        Me.SaveAsTSMI.Name = "SaveAsTSMI"
+        Me.SaveAsTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.SaveAsTSMI.Text = "名前を付けて保存(&A)"
+        '
+        'PrintTSMI
+        '
+        Me.PrintTSMI.Name = "PrintTSMI"
+        Me.PrintTSMI.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PrintTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.PrintTSMI.Text = "印刷(&P)"
+        '
+        'PreviewTSMI
+        '
+        Me.PreviewTSMI.Name = "PreviewTSMI"
+        Me.PreviewTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.PreviewTSMI.Text = "印刷プレビュー(&V)"
+        '
+        '前回使用ファイルTSMI
+        '
+        Me.前回使用ファイルTSMI.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.なしToolStripMenuItem, Me.なしToolStripMenuItem1})
+        Me.前回使用ファイルTSMI.Name = "前回使用ファイルTSMI"
+        Me.前回使用ファイルTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.前回使用ファイルTSMI.Text = "前回使用ファイル"
+        '
+        'ExitTSMI
+        '
+        Me.ExitTSMI.Name = "ExitTSMI"
+        Me.ExitTSMI.Size = New System.Drawing.Size(220, 22)
+        Me.ExitTSMI.Text = "メニューに戻る(&X)"
+        '
+        'なしToolStripMenuItem
+        '
+        Me.なしToolStripMenuItem.Name = "なしToolStripMenuItem"
+        Me.なしToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.なしToolStripMenuItem.Text = "なし"
+        '
+        'なしToolStripMenuItem1
+        '
+        Me.なしToolStripMenuItem1.Name = "なしToolStripMenuItem1"
+        Me.なしToolStripMenuItem1.Size = New System.Drawing.Size(220, 22)
+        Me.なしToolStripMenuItem1.Text = "なし"
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(217, 6)
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(217, 6)
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(217, 6)
+        Me.ToolStripSeparator10.Name = "ToolStripSeparator10"
+        Me.ToolStripSeparator10.Size = New System.Drawing.Size(217, 6)
+        '
+        'ToolStripTextBox1
+        '
+        Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
+        Me.ToolStripTextBox1.Size = New System.Drawing.Size(100, 22)
+        Me.ToolStripTextBox1.Visible = False
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.元戻ToolStripMenuItem, Me.ToolStripSeparator11, Me.切り取りToolStripMenuItem, Me.コピーToolStripMenuItem, Me.貼り付けToolStripMenuItem, Me.ToolStripSeparator12, Me.削除ToolStripMenuItem})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(144, 126)
+        Me.元戻ToolStripMenuItem.Name = "元戻ToolStripMenuItem"
+        Me.元戻ToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.元戻ToolStripMenuItem.Text = "元に戻す(&U)"
+        Me.切り取りToolStripMenuItem.Name = "切り取りToolStripMenuItem"
+        Me.切り取りToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.切り取りToolStripMenuItem.Text = "切り取り(&T)"
+        Me.コピーToolStripMenuItem.Name = "コピーToolStripMenuItem"
+        Me.コピーToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.コピーToolStripMenuItem.Text = "コピー(&C)"
+        Me.貼り付けToolStripMenuItem.Name = "貼り付けToolStripMenuItem"
+        Me.貼り付けToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.貼り付けToolStripMenuItem.Text = "貼り付け(&P)"
+        Me.削除ToolStripMenuItem.Name = "削除ToolStripMenuItem"
+        Me.削除ToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.削除ToolStripMenuItem.Text = "削除(&D)"
+        Me.ToolStripSeparator11.Name = "ToolStripSeparator11"
+        Me.ToolStripSeparator11.Size = New System.Drawing.Size(140, 6)
+        Me.ToolStripSeparator12.Name = "ToolStripSeparator12"
+        Me.ToolStripSeparator12.Size = New System.Drawing.Size(140, 6)
+        '
+        'PageSetupDialog1
+        '
+        Me.PageSetupDialog1.Document = Me.DBPrintDocument
+        Me.PageSetupDialog1.EnableMetric = True
+        Me.PageSetupDialog2.Document = Me.DBPrintDocument2
+        Me.PrintDialog1.AllowSomePages = True
+        Me.PrintDialog1.Document = Me.DBPrintDocument
+        Me.PrintDialog1.UseEXDialog = True
+        Me.PrintDialog2.Document = Me.DBPrintDocument2
+        Me.DBPrintPreviewDialog.Document = Me.DBPrintDocument
+        Me.DBPrintPreviewDialog.Name = "DBPrintPreviewDialog"
+        Me.DBPrintPreviewDialog.Visible = False
+        '
+        'StatusStrip
+        '
+        Me.StatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel})
+        Me.StatusStrip.Location = New System.Drawing.Point(0, 651)
+        Me.StatusStrip.Name = "StatusStrip"
+        Me.StatusStrip.Size = New System.Drawing.Size(936, 22)
+        Me.StatusStrip.TabIndex = 7
+        Me.StatusStrip.Text = "StatusStrip"
+        Me.ToolStripStatusLabel.Name = "ToolStripStatusLabel"
+        Me.ToolStripStatusLabel.Size = New System.Drawing.Size(29, 17)
+        Me.ToolStripStatusLabel.Text = "状態"
+        '
+        'ToolStrip
+        '
+        Me.ToolStrip.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ToolStrip.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackTSB, Me.NewB, Me.OpenB, Me.SaveB, Me.ToolStripSeparator1, Me.PrintB, Me.印刷選択BT, Me.PreviewB, Me.ToolStripLabel1, Me.切取B, Me.コピB, Me.貼付B, Me.画面TSL, Me.学校TSB})
+        Me.ToolStrip.Location = New System.Drawing.Point(0, 26)
+        Me.ToolStrip.Name = "ToolStrip"
+        Me.ToolStrip.Size = New System.Drawing.Size(936, 27)
+        Me.ToolStrip.TabIndex = 6
+        Me.ToolStrip.Text = "ToolStrip"
+        '
+        'BackTSB
+        '
+        Me.BackTSB.Image = CType(resources.GetObject("BackTSB.Image"), System.Drawing.Image)
+        Me.BackTSB.Name = "BackTSB"
+        Me.BackTSB.Size = New System.Drawing.Size(67, 24)
+        Me.BackTSB.Text = "戻る   "
+        '
+        'NewB
+        '
+        Me.NewB.Image = CType(resources.GetObject("NewB.Image"), System.Drawing.Image)
+        Me.NewB.Name = "NewB"
+        Me.NewB.Size = New System.Drawing.Size(72, 24)
+        Me.NewB.Text = "新規作成"
+        '
+        'OpenB
+        '
+        Me.OpenB.Image = CType(resources.GetObject("OpenB.Image"), System.Drawing.Image)
+        Me.OpenB.Name = "OpenB"
+        Me.OpenB.Size = New System.Drawing.Size(52, 24)
+        Me.OpenB.Text = "開く"
+        '
+        'SaveB
+        '
+        Me.SaveB.Image = CType(resources.GetObject("SaveB.Image"), System.Drawing.Image)
+        Me.SaveB.Name = "SaveB"
+        Me.SaveB.Size = New System.Drawing.Size(94, 24)
+        Me.SaveB.Text = "上書き保存　"
+        '
+        'PrintB
+        '
+        Me.PrintB.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PrintB.Image = CType(resources.GetObject("PrintB.Image"), System.Drawing.Image)
+        Me.PrintB.Name = "PrintB"
+        Me.PrintB.Size = New System.Drawing.Size(23, 24)
+        Me.PrintB.Text = "印刷　"
+        '
+        'PreviewB
+        '
+        Me.PreviewB.Image = CType(resources.GetObject("PreviewB.Image"), System.Drawing.Image)
+        Me.PreviewB.Name = "PreviewB"
+        Me.PreviewB.Size = New System.Drawing.Size(106, 24)
+        Me.PreviewB.Text = "印刷ﾌﾟﾚﾋﾞｭｰ　"
+        '
+        '切取B
+        '
+        Me.切取B.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.切取B.Image = CType(resources.GetObject("切取B.Image"), System.Drawing.Image)
+        Me.切取B.Name = "切取B"
+        Me.切取B.Size = New System.Drawing.Size(23, 24)
+        Me.切取B.Text = "切り取り"
+        '
+        'コピB
+        '
+        Me.コピB.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.コピB.Image = CType(resources.GetObject("コピB.Image"), System.Drawing.Image)
+        Me.コピB.Name = "コピB"
+        Me.コピB.Size = New System.Drawing.Size(23, 24)
+        Me.コピB.Text = "コピー"
+        '
+        '貼付B
+        '
+        Me.貼付B.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.貼付B.Image = CType(resources.GetObject("貼付B.Image"), System.Drawing.Image)
+        Me.貼付B.Name = "貼付B"
+        Me.貼付B.Size = New System.Drawing.Size(23, 24)
+        Me.貼付B.Text = "貼り付け"
+        '
+        '学校TSB
+        '
+        Me.学校TSB.Image = CType(resources.GetObject("学校TSB.Image"), System.Drawing.Image)
+        Me.学校TSB.Name = "学校TSB"
+        Me.学校TSB.Size = New System.Drawing.Size(80, 24)
+        Me.学校TSB.Text = "学校情報"
+        Me.BackTSB.ToolTipText = "メニューに戻る"
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 27)
+        '
+        '印刷選択BT
+        '
+        Me.印刷選択BT.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.印刷選択BT.Items.AddRange(New Object() {"表のみ", "表と裏"})
+        Me.印刷選択BT.Name = "印刷選択BT"
+        Me.印刷選択BT.Size = New System.Drawing.Size(75, 27)
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(20, 24)
+        Me.ToolStripLabel1.Text = "  "
+        '
+        '画面TSL
+        '
+        Me.画面TSL.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.画面TSL.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.画面TSL.Image = My.Resources.Resources.黄
+        Me.画面TSL.Name = "画面TSL"
+        Me.画面TSL.Size = New System.Drawing.Size(16, 24)
+        Me.画面TSL.Text = "画面TSL"
+        '
+        'NUD2
+        '
+        Me.NUD2.BackColor = System.Drawing.Color.PaleGreen
+        Me.NUD2.Font = New System.Drawing.Font("ＭＳ 明朝", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.NUD2.Location = New System.Drawing.Point(500, 30)
+        Me.NUD2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NUD2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NUD2.Name = "NUD2"
+        Me.NUD2.Size = New System.Drawing.Size(69, 23)
+        Me.NUD2.TabIndex = 1812
+        Me.NUD2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NUD2.UpDownAlign = System.Windows.Forms.LeftRightAlignment.Left
+        Me.NUD2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'TXB2
+        '
+        Me.TXB2.Location = New System.Drawing.Point(517, 30)
+        Me.TXB2.Name = "TXB2"
+        Me.TXB2.Size = New System.Drawing.Size(52, 23)
+        Me.TXB2.TabIndex = 5025
+        Me.TXB2.Visible = False
+        '
+        '氏名2TB
+        '
+        Me.氏名2TB.BackColor = System.Drawing.Color.Linen
+        Me.氏名2TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.氏名2TB.Location = New System.Drawing.Point(570, 30)
+        Me.氏名2TB.Name = "氏名2TB"
+        Me.氏名2TB.ReadOnly = True
+        Me.氏名2TB.Size = New System.Drawing.Size(154, 22)
+        Me.氏名2TB.TabIndex = 5087
+        Me.氏名2TB.TabStop = False
+        Me.氏名2TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '学級ﾌｧｲﾙ取込BT
+        '
+        Me.学級ﾌｧｲﾙ取込BT.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.学級ﾌｧｲﾙ取込BT.Location = New System.Drawing.Point(728, 29)
+        Me.学級ﾌｧｲﾙ取込BT.Name = "学級ﾌｧｲﾙ取込BT"
+        Me.学級ﾌｧｲﾙ取込BT.Size = New System.Drawing.Size(70, 23)
+        Me.学級ﾌｧｲﾙ取込BT.TabIndex = 5190
+        Me.学級ﾌｧｲﾙ取込BT.Text = "学級ﾌｧｲﾙ取込"
+        Me.学級ﾌｧｲﾙ取込BT.UseVisualStyleBackColor = True
+        Me.学級ﾌｧｲﾙ取込BT.Visible = False
+        '
+        '学級編成BT
+        '
+        Me.学級編成BT.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.学級編成BT.Location = New System.Drawing.Point(800, 29)
+        Me.学級編成BT.Name = "学級編成BT"
+        Me.学級編成BT.Size = New System.Drawing.Size(58, 23)
+        Me.学級編成BT.TabIndex = 5191
+        Me.学級編成BT.Text = "学級編成"
+        Me.学級編成BT.UseVisualStyleBackColor = True
+        Me.学級編成BT.Visible = False
+        '
+        '新学級ﾌｧｲﾙ作成BT
+        '
+        Me.新学級ﾌｧｲﾙ作成BT.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.新学級ﾌｧｲﾙ作成BT.Location = New System.Drawing.Point(860, 29)
+        Me.新学級ﾌｧｲﾙ作成BT.Name = "新学級ﾌｧｲﾙ作成BT"
+        Me.新学級ﾌｧｲﾙ作成BT.Size = New System.Drawing.Size(76, 23)
+        Me.新学級ﾌｧｲﾙ作成BT.TabIndex = 5192
+        Me.新学級ﾌｧｲﾙ作成BT.Text = "新学級ﾌｧｲﾙ作成"
+        Me.新学級ﾌｧｲﾙ作成BT.UseVisualStyleBackColor = True
+        Me.新学級ﾌｧｲﾙ作成BT.Visible = False
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.Tab登録)
+        Me.TabControl1.Controls.Add(Me.Tab学籍)
+        Me.TabControl1.Controls.Add(Me.Tab指導表)
+        Me.TabControl1.Controls.Add(Me.Tab指導裏)
+        Me.TabControl1.Controls.Add(Me.Tab基本データ)
+        Me.TabControl1.Controls.Add(Me.Tab1年成績)
+        Me.TabControl1.Controls.Add(Me.Tab2年成績)
+        Me.TabControl1.Controls.Add(Me.Tab3年成績)
+        Me.TabControl1.Controls.Add(Me.Tab選択教科)
+        Me.TabControl1.Controls.Add(Me.Tab総合学習)
+        Me.TabControl1.Controls.Add(Me.Tab総合)
+        Me.TabControl1.Controls.Add(Me.Tab取込)
+        Me.TabControl1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TabControl1.ItemSize = New System.Drawing.Size(60, 20)
+        Me.TabControl1.Location = New System.Drawing.Point(0, 54)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(936, 594)
+        Me.TabControl1.TabIndex = 20
+        '
+        'Tab登録
+        '
+        Me.Tab登録.Location = New System.Drawing.Point(4, 24)
+        Me.Tab登録.Name = "Tab登録"
+        Me.Tab登録.Size = New System.Drawing.Size(928, 566)
+        Me.Tab登録.TabIndex = 0
+        Me.Tab登録.Text = "　登録　"
+        Me.Tab登録.UseVisualStyleBackColor = True
+        '
+        'Tab学籍
+        '
+        Me.Tab学籍.AutoScroll = True
+        Me.Tab学籍.BackColor = System.Drawing.Color.White
+        Me.Tab学籍.Controls.Add(Me.Panel1)
+        Me.Tab学籍.Location = New System.Drawing.Point(4, 24)
+        Me.Tab学籍.Name = "Tab学籍"
+        Me.Tab学籍.Size = New System.Drawing.Size(928, 566)
+        Me.Tab学籍.TabIndex = 10
+        Me.Tab学籍.Text = " 学籍の記録 "
+        Me.Tab学籍.UseVisualStyleBackColor = True
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.Controls.Add(Me.退学年号TB)
+        Me.Panel1.Controls.Add(Me.転学年号TB)
+        Me.Panel1.Controls.Add(Me.転入学年号TB)
+        Me.Panel1.Controls.Add(Me.変更住所CHB)
+        Me.Panel1.Controls.Add(Me.担任33TB)
+        Me.Panel1.Controls.Add(Me.担任22TB)
+        Me.Panel1.Controls.Add(Me.校長33TB)
+        Me.Panel1.Controls.Add(Me.担任期間33TB)
+        Me.Panel1.Controls.Add(Me.担任期間3TB)
+        Me.Panel1.Controls.Add(Me.校長期間33TB)
+        Me.Panel1.Controls.Add(Me.校長期間3TB)
+        Me.Panel1.Controls.Add(Me.担任期間22TB)
+        Me.Panel1.Controls.Add(Me.担任期間2TB)
+        Me.Panel1.Controls.Add(Me.担任11TB)
+        Me.Panel1.Controls.Add(Me.担任期間11TB)
+        Me.Panel1.Controls.Add(Me.担任期間1TB)
+        Me.Panel1.Controls.Add(Me.転入学事由TB)
+        Me.Panel1.Controls.Add(Me.転入学所在地TB)
+        Me.Panel1.Controls.Add(Me.転入学校TB)
+        Me.Panel1.Controls.Add(Me.校長22TB)
+        Me.Panel1.Controls.Add(Me.校長期間2TB)
+        Me.Panel1.Controls.Add(Me.校長期間22TB)
+        Me.Panel1.Controls.Add(Me.校長期間11TB)
+        Me.Panel1.Controls.Add(Me.校長11TB)
+        Me.Panel1.Controls.Add(Me.校長期間1TB)
+        Me.Panel1.Controls.Add(Me.坦任３全員BT)
+        Me.Panel1.Controls.Add(Me.坦任２全員BT)
+        Me.Panel1.Controls.Add(Me.坦任１全員BT)
+        Me.Panel1.Controls.Add(Me.転学先学年TB)
+        Me.Panel1.Controls.Add(Me.転学先学校TB)
+        Me.Panel1.Controls.Add(Me.転学退学所在地TB)
+        Me.Panel1.Controls.Add(Me.印刷外枠CHB)
+        Me.Panel1.Controls.Add(Me.分校住所2TB)
+        Me.Panel1.Controls.Add(Me.分校住所1TB)
+        Me.Panel1.Controls.Add(Me.分校名称TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb29)
+        Me.Panel1.Controls.Add(Me.TXB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb10)
+        Me.Panel1.Controls.Add(Me.印鑑Lb20)
+        Me.Panel1.Controls.Add(Me.先頭者BT)
+        Me.Panel1.Controls.Add(Me.印鑑Lb9)
+        Me.Panel1.Controls.Add(Me.転入学月TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb19)
+        Me.Panel1.Controls.Add(Me.クラスCB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb30)
+        Me.Panel1.Controls.Add(Me.生年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担上下３年Num)
+        Me.Panel1.Controls.Add(Me.学年CB)
+        Me.Panel1.Controls.Add(Me.印鑑担左右３年Num)
+        Me.Panel1.Controls.Add(Me.卒業日TB)
+        Me.Panel1.Controls.Add(Me.印鑑担３年TB)
+        Me.Panel1.Controls.Add(Me.印刷転退CHB)
+        Me.Panel1.Controls.Add(Me.印鑑担３年PB)
+        Me.Panel1.Controls.Add(Me.卒業年TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb25)
+        Me.Panel1.Controls.Add(Me.印刷３年CHB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb26)
+        Me.Panel1.Controls.Add(Me.卒業式年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担サイズ３年TB)
+        Me.Panel1.Controls.Add(Me.印刷２年CHB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb27)
+        Me.Panel1.Controls.Add(Me.転入学日TB)
+        Me.Panel1.Controls.Add(Me.印鑑担左右３年TB)
+        Me.Panel1.Controls.Add(Me.印刷１年CHB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb28)
+        Me.Panel1.Controls.Add(Me.生月TB)
+        Me.Panel1.Controls.Add(Me.印鑑担上下３年TB)
+        Me.Panel1.Controls.Add(Me.生号全員BT)
+        Me.Panel1.Controls.Add(Me.印削担３年BT)
+        Me.Panel1.Controls.Add(Me.卒業月TB)
+        Me.Panel1.Controls.Add(Me.印鑑校上下３年Num)
+        Me.Panel1.Controls.Add(Me.年度全員BT)
+        Me.Panel1.Controls.Add(Me.印鑑校左右３年Num)
+        Me.Panel1.Controls.Add(Me.卒業年号TB)
+        Me.Panel1.Controls.Add(Me.印鑑校３年TB)
+        Me.Panel1.Controls.Add(Me.入学全員BT)
+        Me.Panel1.Controls.Add(Me.印鑑校３年PB)
+        Me.Panel1.Controls.Add(Me.卒業式年号TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb21)
+        Me.Panel1.Controls.Add(Me.卒業全員BT)
+        Me.Panel1.Controls.Add(Me.印鑑Lb22)
+        Me.Panel1.Controls.Add(Me.氏名TB)
+        Me.Panel1.Controls.Add(Me.印鑑校サイズ３年TB)
+        Me.Panel1.Controls.Add(Me.校長全員BT)
+        Me.Panel1.Controls.Add(Me.印鑑Lb23)
+        Me.Panel1.Controls.Add(Me.転学日TB)
+        Me.Panel1.Controls.Add(Me.印鑑校左右３年TB)
+        Me.Panel1.Controls.Add(Me.生徒住所1TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb24)
+        Me.Panel1.Controls.Add(Me.転学月TB)
+        Me.Panel1.Controls.Add(Me.印鑑校上下３年TB)
+        Me.Panel1.Controls.Add(Me.性別CB)
+        Me.Panel1.Controls.Add(Me.印削校３年BT)
+        Me.Panel1.Controls.Add(Me.入学事由TB_Multi)
+        Me.Panel1.Controls.Add(Me.印鑑担上下２年Num)
+        Me.Panel1.Controls.Add(Me.印鑑担左右２年Num)
+        Me.Panel1.Controls.Add(Me.入学式年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担２年TB)
+        Me.Panel1.Controls.Add(Me.退学年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担２年PB)
+        Me.Panel1.Controls.Add(Me.保護者住所2TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb15)
+        Me.Panel1.Controls.Add(Me.ふりがなTB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb16)
+        Me.Panel1.Controls.Add(Me.担任2TB)
+        Me.Panel1.Controls.Add(Me.印鑑担サイズ２年TB)
+        Me.Panel1.Controls.Add(Me.担任1TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb17)
+        Me.Panel1.Controls.Add(Me.校長1TB)
+        Me.Panel1.Controls.Add(Me.印鑑担左右２年TB)
+        Me.Panel1.Controls.Add(Me.入学式月TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb18)
+        Me.Panel1.Controls.Add(Me.入学年号TB)
+        Me.Panel1.Controls.Add(Me.印鑑担上下２年TB)
+        Me.Panel1.Controls.Add(Me.入学年TB)
+        Me.Panel1.Controls.Add(Me.印削担２年BT)
+        Me.Panel1.Controls.Add(Me.卒業式日TB)
+        Me.Panel1.Controls.Add(Me.印鑑校上下２年Num)
+        Me.Panel1.Controls.Add(Me.保護者ふりTB)
+        Me.Panel1.Controls.Add(Me.印鑑校左右２年Num)
+        Me.Panel1.Controls.Add(Me.生年号TB)
+        Me.Panel1.Controls.Add(Me.印鑑校２年TB)
+        Me.Panel1.Controls.Add(Me.退学日TB)
+        Me.Panel1.Controls.Add(Me.印鑑校２年PB)
+        Me.Panel1.Controls.Add(Me.就職先TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb11)
+        Me.Panel1.Controls.Add(Me.校長2TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb12)
+        Me.Panel1.Controls.Add(Me.印鑑校サイズ２年TB)
+        Me.Panel1.Controls.Add(Me.担任3TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb13)
+        Me.Panel1.Controls.Add(Me.校長3TB)
+        Me.Panel1.Controls.Add(Me.印鑑校左右２年TB)
+        Me.Panel1.Controls.Add(Me.進学住所TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb14)
+        Me.Panel1.Controls.Add(Me.進学先TB)
+        Me.Panel1.Controls.Add(Me.印鑑校上下２年TB)
+        Me.Panel1.Controls.Add(Me.印削校２年BT)
+        Me.Panel1.Controls.Add(Me.転学年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担上下１年Num)
+        Me.Panel1.Controls.Add(Me.転学退学事由TB)
+        Me.Panel1.Controls.Add(Me.印鑑担左右１年Num)
+        Me.Panel1.Controls.Add(Me.転入学年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担１年TB)
+        Me.Panel1.Controls.Add(Me.転入学学年TB)
+        Me.Panel1.Controls.Add(Me.印鑑担１年PB)
+        Me.Panel1.Controls.Add(Me.生日TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb5)
+        Me.Panel1.Controls.Add(Me.保護者氏名TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb6)
+        Me.Panel1.Controls.Add(Me.卒業式月TB)
+        Me.Panel1.Controls.Add(Me.印鑑担サイズ１年TB)
+        Me.Panel1.Controls.Add(Me.略称LB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb7)
+        Me.Panel1.Controls.Add(Me.退学月TB)
+        Me.Panel1.Controls.Add(Me.印鑑担左右１年TB)
+        Me.Panel1.Controls.Add(Me.学級1TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb8)
+        Me.Panel1.Controls.Add(Me.学級2TB)
+        Me.Panel1.Controls.Add(Me.印鑑担上下１年TB)
+        Me.Panel1.Controls.Add(Me.学級3TB)
+        Me.Panel1.Controls.Add(Me.印削担１年BT)
+        Me.Panel1.Controls.Add(Me.番号3TB)
+        Me.Panel1.Controls.Add(Me.印鑑校上下１年Num)
+        Me.Panel1.Controls.Add(Me.番号2TB)
+        Me.Panel1.Controls.Add(Me.印鑑校左右１年Num)
+        Me.Panel1.Controls.Add(Me.番号1TB)
+        Me.Panel1.Controls.Add(Me.印鑑校１年TB)
+        Me.Panel1.Controls.Add(Me.入学月TB)
+        Me.Panel1.Controls.Add(Me.印鑑校１年PB)
+        Me.Panel1.Controls.Add(Me.入学日TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb1)
+        Me.Panel1.Controls.Add(Me.編入学年TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb2)
+        Me.Panel1.Controls.Add(Me.入学式日TB)
+        Me.Panel1.Controls.Add(Me.印鑑校サイズ１年TB)
+        Me.Panel1.Controls.Add(Me.LB3)
+        Me.Panel1.Controls.Add(Me.印鑑Lb3)
+        Me.Panel1.Controls.Add(Me.印鑑校左右１年TB)
+        Me.Panel1.Controls.Add(Me.上下TB)
+        Me.Panel1.Controls.Add(Me.印鑑Lb4)
+        Me.Panel1.Controls.Add(Me.LB2)
+        Me.Panel1.Controls.Add(Me.印鑑校上下１年TB)
+        Me.Panel1.Controls.Add(Me.左右TB)
+        Me.Panel1.Controls.Add(Me.印削校１年BT)
+        Me.Panel1.Controls.Add(Me.上下Num)
+        Me.Panel1.Controls.Add(Me.左右Num)
+        Me.Panel1.Controls.Add(Me.進学就職事由TB_Multi)
+        Me.Panel1.Controls.Add(Me.NUD1)
+        Me.Panel1.Controls.Add(Me.生徒住所2TB)
+        Me.Panel1.Controls.Add(Me.生徒郵便TB)
+        Me.Panel1.Controls.Add(Me.保護者郵便TB)
+        Me.Panel1.Controls.Add(Me.年度年3TB)
+        Me.Panel1.Controls.Add(Me.保護者住所1TB)
+        Me.Panel1.Controls.Add(Me.年度年2TB)
+        Me.Panel1.Controls.Add(Me.入学前経歴TB_Multi)
+        Me.Panel1.Controls.Add(Me.年度年1TB)
+        Me.Panel1.Controls.Add(Me.入学前小学校TB)
+        Me.Panel1.Controls.Add(Me.年度年号3TB)
+        Me.Panel1.Controls.Add(Me.学校名称TB)
+        Me.Panel1.Controls.Add(Me.年度年号2TB)
+        Me.Panel1.Controls.Add(Me.学校住所1TB)
+        Me.Panel1.Controls.Add(Me.年度年号1TB)
+        Me.Panel1.Controls.Add(Me.学校住所2TB)
+        Me.Panel1.Controls.Add(Me.転退CB)
+        Me.Panel1.Controls.Add(Me.LBL1)
+        Me.Panel1.Location = New System.Drawing.Point(3, 3)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(905, 1270)
+        Me.Panel1.TabIndex = 0
+        '
+        '転入学年号TB
+        '
+        Me.転入学年号TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.転入学年号TB.Location = New System.Drawing.Point(504, 217)
+        Me.転入学年号TB.MaxLength = 100
+        Me.転入学年号TB.Name = "転入学年号TB"
+        Me.転入学年号TB.Size = New System.Drawing.Size(34, 19)
+        Me.転入学年号TB.TabIndex = 41
+        Me.転入学年号TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '転入学校TB
+        '
+        Me.転入学校TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.転入学校TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.転入学校TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.転入学校TB.Location = New System.Drawing.Point(536, 242)
+        Me.転入学校TB.MaxLength = 100
+        Me.転入学校TB.Name = "転入学校TB"
+        Me.転入学校TB.Size = New System.Drawing.Size(231, 12)
+        Me.転入学校TB.TabIndex = 46
+        '
+        '転入学所在地TB
+        '
+        Me.転入学所在地TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.転入学所在地TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.転入学所在地TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.転入学所在地TB.Location = New System.Drawing.Point(536, 256)
+        Me.転入学所在地TB.MaxLength = 100
+        Me.転入学所在地TB.Name = "転入学所在地TB"
+        Me.転入学所在地TB.Size = New System.Drawing.Size(231, 12)
+        Me.転入学所在地TB.TabIndex = 47
+        '
+        '転入学事由TB
+        '
+        Me.転入学事由TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.転入学事由TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.転入学事由TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.転入学事由TB.Location = New System.Drawing.Point(536, 270)
+        Me.転入学事由TB.MaxLength = 100
+        Me.転入学事由TB.Name = "転入学事由TB"
+        Me.転入学事由TB.Size = New System.Drawing.Size(231, 12)
+        Me.転入学事由TB.TabIndex = 48
+        '
+        '転学年号TB
+        '
+        Me.転学年号TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.転学年号TB.Location = New System.Drawing.Point(563, 289)
+        Me.転学年号TB.MaxLength = 100
+        Me.転学年号TB.Name = "転学年号TB"
+        Me.転学年号TB.Size = New System.Drawing.Size(34, 19)
+        Me.転学年号TB.TabIndex = 50
+        Me.転学年号TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '退学年号TB
+        '
+        Me.退学年号TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.退学年号TB.Location = New System.Drawing.Point(563, 313)
+        Me.退学年号TB.MaxLength = 100
+        Me.退学年号TB.Name = "退学年号TB"
+        Me.退学年号TB.Size = New System.Drawing.Size(34, 19)
+        Me.退学年号TB.TabIndex = 54
+        Me.退学年号TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間1TB
+        '
+        Me.担任期間1TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間1TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間1TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間1TB.Location = New System.Drawing.Point(181, 799)
+        Me.担任期間1TB.MaxLength = 100
+        Me.担任期間1TB.Name = "担任期間1TB"
+        Me.担任期間1TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間1TB.TabIndex = 96
+        Me.担任期間1TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任11TB
+        '
+        Me.担任11TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任11TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任11TB.Location = New System.Drawing.Point(181, 815)
+        Me.担任11TB.MaxLength = 100
+        Me.担任11TB.Name = "担任11TB"
+        Me.担任11TB.Size = New System.Drawing.Size(150, 12)
+        Me.担任11TB.TabIndex = 97
+        Me.担任11TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間11TB
+        '
+        Me.担任期間11TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間11TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間11TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間11TB.Location = New System.Drawing.Point(181, 831)
+        Me.担任期間11TB.MaxLength = 100
+        Me.担任期間11TB.Name = "担任期間11TB"
+        Me.担任期間11TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間11TB.TabIndex = 98
+        Me.担任期間11TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長期間2TB
+        '
+        Me.校長期間2TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長期間2TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.校長期間2TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長期間2TB.Location = New System.Drawing.Point(386, 726)
+        Me.校長期間2TB.MaxLength = 100
+        Me.校長期間2TB.Name = "校長期間2TB"
+        Me.校長期間2TB.Size = New System.Drawing.Size(150, 11)
+        Me.校長期間2TB.TabIndex = 99
+        Me.校長期間2TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長22TB
+        '
+        Me.校長22TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長22TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長22TB.Location = New System.Drawing.Point(386, 747)
+        Me.校長22TB.MaxLength = 100
+        Me.校長22TB.Name = "校長22TB"
+        Me.校長22TB.Size = New System.Drawing.Size(150, 12)
+        Me.校長22TB.TabIndex = 100
+        Me.校長22TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長期間22TB
+        '
+        Me.校長期間22TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長期間22TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.校長期間22TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長期間22TB.Location = New System.Drawing.Point(386, 763)
+        Me.校長期間22TB.MaxLength = 100
+        Me.校長期間22TB.Name = "校長期間22TB"
+        Me.校長期間22TB.Size = New System.Drawing.Size(150, 11)
+        Me.校長期間22TB.TabIndex = 101
+        Me.校長期間22TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間2TB
+        '
+        Me.担任期間2TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間2TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間2TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間2TB.Location = New System.Drawing.Point(386, 799)
+        Me.担任期間2TB.MaxLength = 100
+        Me.担任期間2TB.Name = "担任期間2TB"
+        Me.担任期間2TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間2TB.TabIndex = 102
+        Me.担任期間2TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任22TB
+        '
+        Me.担任22TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任22TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任22TB.Location = New System.Drawing.Point(386, 815)
+        Me.担任22TB.MaxLength = 100
+        Me.担任22TB.Name = "担任22TB"
+        Me.担任22TB.Size = New System.Drawing.Size(150, 12)
+        Me.担任22TB.TabIndex = 103
+        Me.担任22TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間22TB
+        '
+        Me.担任期間22TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間22TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間22TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間22TB.Location = New System.Drawing.Point(386, 831)
+        Me.担任期間22TB.MaxLength = 100
+        Me.担任期間22TB.Name = "担任期間22TB"
+        Me.担任期間22TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間22TB.TabIndex = 104
+        Me.担任期間22TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長期間3TB
+        '
+        Me.校長期間3TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長期間3TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.校長期間3TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長期間3TB.Location = New System.Drawing.Point(596, 726)
+        Me.校長期間3TB.MaxLength = 100
+        Me.校長期間3TB.Name = "校長期間3TB"
+        Me.校長期間3TB.Size = New System.Drawing.Size(150, 11)
+        Me.校長期間3TB.TabIndex = 105
+        Me.校長期間3TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長33TB
+        '
+        Me.校長33TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長33TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長33TB.Location = New System.Drawing.Point(596, 747)
+        Me.校長33TB.MaxLength = 100
+        Me.校長33TB.Name = "校長33TB"
+        Me.校長33TB.Size = New System.Drawing.Size(150, 12)
+        Me.校長33TB.TabIndex = 106
+        Me.校長33TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '校長期間33TB
+        '
+        Me.校長期間33TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.校長期間33TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.校長期間33TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.校長期間33TB.Location = New System.Drawing.Point(596, 763)
+        Me.校長期間33TB.MaxLength = 100
+        Me.校長期間33TB.Name = "校長期間33TB"
+        Me.校長期間33TB.Size = New System.Drawing.Size(150, 11)
+        Me.校長期間33TB.TabIndex = 107
+        Me.校長期間33TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間3TB
+        '
+        Me.担任期間3TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間3TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間3TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間3TB.Location = New System.Drawing.Point(596, 799)
+        Me.担任期間3TB.MaxLength = 100
+        Me.担任期間3TB.Name = "担任期間3TB"
+        Me.担任期間3TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間3TB.TabIndex = 108
+        Me.担任期間3TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任33TB
+        '
+        Me.担任33TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任33TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任33TB.Location = New System.Drawing.Point(596, 815)
+        Me.担任33TB.MaxLength = 100
+        Me.担任33TB.Name = "担任33TB"
+        Me.担任33TB.Size = New System.Drawing.Size(150, 12)
+        Me.担任33TB.TabIndex = 109
+        Me.担任33TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '担任期間33TB
+        '
+        Me.担任期間33TB.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.担任期間33TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.担任期間33TB.ImeMode = System.Windows.Forms.ImeMode.[On]
+        Me.担任期間33TB.Location = New System.Drawing.Point(596, 831)
+        Me.担任期間33TB.MaxLength = 100
+        Me.担任期間33TB.Name = "担任期間33TB"
+        Me.担任期間33TB.Size = New System.Drawing.Size(150, 11)
+        Me.担任期間33TB.TabIndex = 110
+        Me.担任期間33TB.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '変更住所CHB
+        '
+        Me.変更住所CHB.AutoSize = True
+        Me.変更住所CHB.Location = New System.Drawing.Point(390, 290)
+        Me.変更住所CHB.Name = "変更住所CHB"
+        Me.変更住所CHB.Size = New System.Drawing.Size(72, 16)
+        Me.変更住所CHB.TabIndex = 19
+        Me.変更住所CHB.Text = "住所変更"
+        Me.変更住所CHB.UseVisualStyleBackColor = True
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 End Class
