@@ -32,6 +32,15 @@ Partial Public Class Sidou
             Next
         End If
     End Sub
+    ''' <summary>
+    ''' A change of 授業日数, 出席停止 or 欠席日数 reckons that year's 出席すべき日数 and 出席日数 as 授業日数BT does.
+    ''' </summary>
+    Private Sub 出欠計算(sender As Object, e As EventArgs) Handles 授業日数1TB.KeyUp, 出席停止1TB.KeyUp, 欠席日数1TB.KeyUp, 授業日数2TB.KeyUp, 出席停止2TB.KeyUp, 欠席日数2TB.KeyUp, 授業日数3TB.KeyUp, 出席停止3TB.KeyUp, 欠席日数3TB.KeyUp
+        Dim Y As String = Mid(sender.Name, Len(sender.Name) - 2, 1)
+        Dim 欄 = Function(S As String) Me.Controls.Find(S & Y & "TB", True)(0)
+        欄("出席べき").Text = (Val(欄("授業日数").Text) - Val(欄("出席停止").Text)).ToString
+        欄("出席日数").Text = (Val(欄("出席べき").Text) - Val(欄("欠席日数").Text)).ToString
+    End Sub
 #End Region
 #Region "先頭者"
 

@@ -73,6 +73,25 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     End Sub
 
 
+    ' The two items of 前回使用ファイル open the file they show.
+    Private Sub 前回使用ファイル_Click(sender As Object, e As EventArgs) Handles なしToolStripMenuItem.Click, なしToolStripMenuItem1.Click
+        If Not File.Exists(sender.Text) Then Exit Sub
+        保存済みかどうか確認()
+        If 保存済みSW <> 0 Then
+            Select Case MessageBox.Show("現在表示されているファイルは保存しますか？", "保存確認",
+MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                Case DialogResult.Yes
+                    UWASAVE(0)
+                Case DialogResult.No
+                Case Else
+                    Exit Sub
+            End Select
+        End If
+        FileName = sender.Text
+        FileName2 = FileName
+        FILEOPEN()
+    End Sub
+
     Private Sub FILEOPEN()
         NUD1.Text = "1"
         NUD2.Text = "1"
@@ -245,6 +264,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         Dim w As StreamWriter = Nothing
         On Error Resume Next
         w = New StreamWriter(FileName, False, System.Text.Encoding.Default)
+        w.NewLine = vbCrLf
 
         If 画面SW < 2 Then
 

@@ -1911,7 +1911,7 @@ Partial Class Sidou
         Me.変更住所CHB.Name = "変更住所CHB"
         Me.変更住所CHB.Size = New System.Drawing.Size(72, 16)
         Me.変更住所CHB.TabIndex = 19
-        Me.変更住所CHB.Text = "住所変更"
+        Me.変更住所CHB.Text = "変更住所"
         Me.変更住所CHB.UseVisualStyleBackColor = True
     End Sub
 
