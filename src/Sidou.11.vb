@@ -786,13 +786,12 @@ ORE1:
         Dim G As DataGridView = 画面の表(画面SW)
         If G Is Nothing Then Exit Sub
         G.EndEdit()
-        For C As Integer = 1 To G.Columns.Count - 1
-            Dim F As Integer = 列の項目(画面SW, C)
-            If F > 0 Then
-                For R As Integer = 1 To 1000
-                    X(R, F) = (G.Item(C, R - 1).Value & "").Replace(ChrW(2), vbCrLf)
-                Next
-            End If
+        For R As Integer = 1 To 1000
+            Dim Row As DataGridViewRow = G.Rows(R - 1)
+            For C As Integer = 1 To G.Columns.Count - 1
+                Dim F As Integer = 列の項目(画面SW, C)
+                If F > 0 Then X(R, F) = Convert.ToString(Row.Cells(C).Value).Replace(ChrW(2), vbCrLf)
+            Next
         Next
     End Sub
 
@@ -801,13 +800,13 @@ ORE1:
     ''' </summary>
     Private Sub 表LOAD(ByVal SW As Integer)
         Dim G As DataGridView = 画面の表(SW)
-        For C As Integer = 1 To G.Columns.Count - 1
-            Dim F As Integer = 列の項目(SW, C)
-            If F > 0 Then
-                For R As Integer = 1 To 1000
-                    G.Item(C, R - 1).Value = (X(R, F) & "").Replace(vbCrLf, ChrW(2))
-                Next
-            End If
+        For R As Integer = 1 To 1000
+            Dim Row As DataGridViewRow = G.Rows(R - 1)
+            For C As Integer = 1 To G.Columns.Count - 1
+                Dim F As Integer = 列の項目(SW, C)
+                ' Only changed cells are set: setting a cell costs far more than reading it.
+                If F > 0 AndAlso Convert.ToString(Row.Cells(C).Value) <> (X(R, F) & "").Replace(vbCrLf, ChrW(2)) Then Row.Cells(C).Value = (X(R, F) & "").Replace(vbCrLf, ChrW(2))
+            Next
         Next
     End Sub
 

@@ -1427,7 +1427,7 @@ Partial Class Sidou
         Me.TabControl1.ItemSize = New System.Drawing.Size(60, 20)
         Me.TabControl1.Location = New System.Drawing.Point(0, 54)
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.SelectedIndex = 1
         Me.TabControl1.Size = New System.Drawing.Size(936, 594)
         Me.TabControl1.TabIndex = 20
         '

@@ -40,6 +40,7 @@ Public Class SidouTests
         Assert.Equal({" 学籍の記録 ", " 指導の記録(表) ", " 指導の記録(裏) ", " 基本データ ", " １年成績 ", " ２年成績 ", " ３年成績 ", " 総合学習等・出欠 ", " 総合ファイル "},
                      s.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(t) t.Text).ToArray())
         Assert.Equal(2, FieldOf(s, "画面SW").GetValue(s))
+        Assert.True(s.Panel1.Visible)
         Assert.Same(s.Panel1, s.氏名TB.Parent)
         Assert.Same(s.Panel1, s.転入学校TB.Parent)
         Assert.Equal({86, 50, 50, 50, 83, 299}, {s.基本G, s.成績1G, s.成績2G, s.成績3G, s.総合学習G, s.総合G}.Select(Function(g) g.Columns.Count).ToArray())
