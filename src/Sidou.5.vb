@@ -30,6 +30,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             FileName2 = ""
             KN = 0     ' ***** クラス人数テンスウ
             DATALOAD()
+            画面チェンジ(-1)
             FileName2 = ""
         Else
 

@@ -148,7 +148,10 @@ Public Class SidouTests
         Assert.Equal(0, FieldOf(s, "保存済みSW").GetValue(s))
         MoveTo(s, 2)
         Assert.Equal("鈴木 " & ChrW(&HFF02) & "花" & ChrW(&HFF02), s.氏名TB.Text)
+        s.TabControl1.SelectedTab = s.Tab基本データ
         CallOn(s, "NewFile", s, EventArgs.Empty)
+        Assert.Equal("", s.基本G.Item(1, 1).Value)
+        s.TabControl1.SelectedTab = s.Tab学籍
         Assert.Equal("", s.氏名TB.Text)
         Assert.Equal("", FieldOf(s, "FileName2").GetValue(s))
         Assert.NotNull(FieldOf(s, "RBTSW").GetValue(s))
