@@ -11,7 +11,7 @@ Partial Public Class Chousa
     ''' twice: the first pass (総合SW = 0) fills the separate grids and the second (総合SW = 1) fills
     ''' 総合G from the same tables.
     ''' </summary>
-    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Disposing a tab page removes it from TabControl1, so SelectTab(1) further down counts
         ' only the remaining pages.
         Tab取込.Dispose()
@@ -617,6 +617,97 @@ Partial Public Class Chousa
         ' gives the Reiwa year, so 2024 yields 令和6.
         ToolStripTextBox2.Text = "　群馬県　" & StrConv(Menuu.期限DT2.Year.ToString, VbStrConv.Wide) & "年度版　"
         転LB.Text = 転LB.Text.Replace("令和**", "令和" & (Menuu.期限DT2.Year - 2018).ToString)
+    End Sub
+
+
+    ''' <summary>
+    ''' Sizes the arrays the loops index, empties every student (X and XH, row 0 too) and sets the
+    ''' quote and its stand-in that MYSAVE swaps. The setup arrays are sized only once, so a new or
+    ''' opened class file keeps the school's setup data.
+    ''' </summary>
+    Private Sub 空文字セット()
+        ReDim X(1000, 300)
+        ReDim XH(1000, 300)
+        For R As Integer = 0 To 1000
+            For C As Integer = 0 To 300
+                X(R, C) = ""
+                XH(R, C) = ""
+            Next
+        Next
+        If Hクラス Is Nothing Then
+            ReDim Hクラス(20, 3)
+            ReDim HクラスH(20, 3)
+            ReDim H高校(100, 11)
+            ReDim H高校H(100, 11)
+            ReDim H課程(3, 1)
+            ReDim H出願(5, 1)
+            ReDim RBTSW(5)
+            ReDim FILEN(15)
+            ReDim NINZU(16)
+            ReDim XX(3000, 550)
+        End If
+        CHR34 = Chr(34)
+        CHR344 = ChrW(&H201D) ' ”, the full-width stand-in for the quote
+    End Sub
+
+    Private Sub 成績1SET(ByVal 見出し As String, ByVal 区切 As String, ByVal 幅 As String, ByVal 寄せ As String, ByVal 色 As String)
+        成績SET(成績1年G, 見出し, 区切, 幅, 寄せ, 色)
+    End Sub
+    Private Sub 成績2SET(ByVal 見出し As String, ByVal 区切 As String, ByVal 幅 As String, ByVal 寄せ As String, ByVal 色 As String)
+        成績SET(成績2年G, 見出し, 区切, 幅, 寄せ, 色)
+    End Sub
+    Private Sub 成績3SET(ByVal 見出し As String, ByVal 区切 As String, ByVal 幅 As String, ByVal 寄せ As String, ByVal 色 As String)
+        成績SET(成績3年G, 見出し, 区切, 幅, 寄せ, 色)
+    End Sub
+
+    ''' <summary>
+    ''' Adds row K of the grade table as a column, with the rules of the 基本 loop: to the year's
+    ''' grid on the first pass, and on the second (総合SW = 1) to 総合G at K + 追K, leaving out the
+    ''' four leading columns that 総合G already has.
+    ''' </summary>
+    Private Sub 成績SET(ByVal G As DataGridView, ByVal 見出し As String, ByVal 区切 As String, ByVal 幅 As String, ByVal 寄せ As String, ByVal 色 As String)
+        Dim C As Integer = K
+        If 総合SW = 1 Then
+            If K <= 3 Then Exit Sub
+            G = 総合G
+            C = K + 追K
+        End If
+        G.Columns.Add("", 見出し)
+        G.Columns(C).DividerWidth = 区切
+        G.Columns(C).Width = 幅
+        If 寄せ = 0 Then G.Columns(C).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        If 色 = "WhiteSmoke" Then
+            G.Columns(C).DefaultCellStyle.BackColor = Color.WhiteSmoke
+            G.Columns(C).DefaultCellStyle.ForeColor = Color.Gray
+        End If
+        If 色 = "Honeydew" Then G.Columns(C).DefaultCellStyle.BackColor = Color.Honeydew
+        If 色 = "Lav" Then G.Columns(C).DefaultCellStyle.BackColor = Color.LavenderBlush
+        If 色 = "Cyan" Then G.Columns(C).DefaultCellStyle.BackColor = Color.LightCyan
+        G.Columns(C).SortMode = DataGridViewColumnSortMode.NotSortable
+        If 区切.Contains("+") Then G.Columns(C).ReadOnly = True
+        If 幅.Contains("+") Then G.Columns(C).Frozen = True
+    End Sub
+
+    ''' <summary>
+    ''' Fits the tab control to the window and every grid to its tab, keeping the margins the
+    ''' designer gave them.
+    ''' </summary>
+    Private Sub 画面拡縮サイズ反応(sender As Object, e As EventArgs) Handles Me.Resize
+        TabControl1.Size = New Size(ClientSize.Width, ClientSize.Height - TabControl1.Top - StatusStrip.Height - 3)
+        For Each G As DataGridView In {基本G, 成績1年G, 成績2年G, 成績3年G, 総合学習G, 総合G}
+            G.Size = New Size(TabControl1.Width - 4, TabControl1.Height - 14)
+        Next
+    End Sub
+
+    Private Sub 印鑑表示()
+        ' If loading fails, the previous image stays shown.
+        On Error GoTo 10
+        印鑑PB.SizeMode = PictureBoxSizeMode.Zoom
+        If IMGNAME <> "" Then
+            印鑑PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME)
+        End If
+10:
+        On Error GoTo 0
     End Sub
 
 

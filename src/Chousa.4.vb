@@ -569,7 +569,7 @@ Partial Public Class Chousa
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTSMI.Click, BackTSB.Click
         Me.Close()
     End Sub
-    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         情報保管()
         保存済みかどうか確認()
         If 保存済みSW = 0 Then
@@ -636,6 +636,41 @@ Partial Public Class Chousa
         End If
 4:
         Me.Hide() : Menuu.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Writes filegun1.txt in the order MDIParent_Load reads it back.
+    ''' </summary>
+    Private Sub 情報保管()
+        On Error Resume Next
+        If Me.WindowState = FormWindowState.Maximized Then
+            MAXMIN = 1
+        Else
+            MAXMIN = 0
+        End If
+        If 様式CHB.Checked = True Then
+            RBTSW(5) = "1"
+        Else
+            RBTSW(5) = "0"
+        End If
+        Dim sw As System.IO.StreamWriter = Nothing
+        sw = New System.IO.StreamWriter(WINFOR & ":\S4930\filegun1.txt", False, System.Text.Encoding.Default)
+        sw.WriteLine(FileName1)
+        sw.WriteLine(FileName2)
+        sw.WriteLine(IMGNAME)
+        sw.WriteLine(IMGBIG)
+        sw.WriteLine(IMGSAYUU)
+        sw.WriteLine(IMGUESITA)
+        sw.WriteLine(上下TB.Text)
+        sw.WriteLine(左右TB.Text)
+        For I = 1 To 5
+            sw.WriteLine(RBTSW(I))
+        Next
+        sw.WriteLine(MAXMIN)
+        sw.WriteLine(mecolor)
+        sw.Close()
+        sw.Dispose()
+        On Error GoTo 0
     End Sub
 
 End Class

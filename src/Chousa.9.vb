@@ -329,7 +329,138 @@ Partial Public Class Chousa
 
     End Sub
 
+    ''' <summary>
+    ''' Puts a value of X into a grid cell, CR LF shown as Chr(2) as 個人調査書SAVE expects. A cell
+    ''' that already shows the value is left alone, so a reload costs only the cells that differ.
+    ''' </summary>
+    Private Sub セル表示(ByVal G As DataGridView, ByVal C As Integer, ByVal R As Integer, ByVal V As String)
+        If V <> "" Then V = V.Replace(vbCrLf, Chr(2))
+        If G.Item(C, R).Value <> V Then G.Item(C, R).Value = V
+    End Sub
+
+    ''' <summary>
+    ''' The offset within a year's 46 fields of grade-grid column C (4 to 49), as 個人調査書SAVE
+    ''' lays them out: 評定 at 4, 10, 15 ... 45 give 0 to 8; 国語's five 観点 (5 to 9) give 9 to 13
+    ''' and each later subject's four follow from 14.
+    ''' </summary>
+    Private Function 成績列(ByVal C As Integer) As Integer
+        If C = 4 Then Return 0
+        If C < 10 Then Return C + 4
+        If C Mod 5 = 0 Then Return C \ 5 - 1
+        Return 14 + (C \ 5 - 2) * 4 + C Mod 5 - 1
+    End Function
+
+    Private Sub 基本LOAD()
+        For R As Integer = 0 To 999
+            For C As Integer = 1 To 43
+                セル表示(基本G, C, R, X(R + 1, C))
+            Next
+        Next
+    End Sub
+
+    Private Sub 成績LOAD(ByVal G As DataGridView, ByVal 学年 As Integer)
+        For R As Integer = 0 To 999
+            For C As Integer = 1 To 3
+                セル表示(G, C, R, X(R + 1, C))
+            Next
+            For C As Integer = 4 To 49
+                セル表示(G, C, R, X(R + 1, 44 + (学年 - 1) * 46 + 成績列(C)))
+            Next
+        Next
+    End Sub
+
+    Private Sub 成績1年LOAD()
+        成績LOAD(成績1年G, 1)
+    End Sub
+
+    Private Sub 成績2年LOAD()
+        成績LOAD(成績2年G, 2)
+    End Sub
+
+    Private Sub 成績3年LOAD()
+        成績LOAD(成績3年G, 3)
+    End Sub
+
+    Private Sub 総合学習LOAD()
+        For R As Integer = 0 To 999
+            For C As Integer = 1 To 3
+                セル表示(総合学習G, C, R, X(R + 1, C))
+            Next
+            For C As Integer = 4 To 47
+                セル表示(総合学習G, C, R, X(R + 1, 226 + C))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 総合G: the basic fields in 1 to 43, the three years' grades from 44, 90 and 136, and X 230
+    ''' to 273 in 182 to 225.
+    ''' </summary>
+    Private Sub 総合LOAD()
+        For R As Integer = 0 To 999
+            For C As Integer = 1 To 43
+                セル表示(総合G, C, R, X(R + 1, C))
+            Next
+            For 学年 As Integer = 1 To 3
+                For C As Integer = 4 To 49
+                    セル表示(総合G, C + 40 + (学年 - 1) * 46, R, X(R + 1, 44 + (学年 - 1) * 46 + 成績列(C)))
+                Next
+            Next
+            For C As Integer = 182 To 225
+                セル表示(総合G, C, R, X(R + 1, C + 48))
+            Next
+        Next
+    End Sub
+
     Private Sub 貼付(ByVal sender As Object, ByVal e As System.EventArgs) Handles 貼付B.Click
         貼付実行(0)
     End Sub
+    ''' <summary>
+    ''' The grid an edit command works on: the one the context menu was opened on (E = 1), else
+    ''' the grid of the current screen; on 登録 the one of its two grids that has the focus.
+    ''' </summary>
+    Private Function 編集G(ByVal E As Object) As DataGridView
+        If E = 1 Then Return TryCast(ContextMenuStrip1.SourceControl, DataGridView)
+        If 画面SW = 1 Then
+            If 高校G.ContainsFocus Then Return 高校G
+            Return クラスG
+        End If
+        If 画面SW = 3 Then Return 基本G
+        If 画面SW = 4 Then Return 成績1年G
+        If 画面SW = 5 Then Return 成績2年G
+        If 画面SW = 6 Then Return 成績3年G
+        If 画面SW = 8 Then Return 総合学習G
+        If 画面SW = 9 Then Return 総合G
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Pastes the clipboard's text, tab-separated columns and line-separated rows, from the
+    ''' current cell on. A value that falls on a read-only column is dropped; rows and columns past
+    ''' the grid's end are dropped too. The cells' old values are kept for 元に戻す.
+    ''' </summary>
+    Private Sub 貼付実行(ByVal E As Object)
+        Dim G As DataGridView = 編集G(E)
+        If G Is Nothing OrElse G.CurrentCell Is Nothing Then Exit Sub
+        Dim 文 As String = Clipboard.GetText()
+        If 文 = "" Then Exit Sub
+        Dim 行() As String = 文.Replace(vbCrLf, vbLf).TrimEnd(vbLf).Split(vbLf)
+        G.EndEdit()
+        戻しG = G
+        戻し.Clear()
+        For N As Integer = 0 To 行.Length - 1
+            Dim R As Integer = G.CurrentCell.RowIndex + N
+            If R >= G.Rows.Count Then Exit For
+            Dim 値() As String = 行(N).Split(vbTab)
+            For M As Integer = 0 To 値.Length - 1
+                Dim C As Integer = G.CurrentCell.ColumnIndex + M
+                If C >= G.Columns.Count Then Exit For
+                If G.Columns(C).ReadOnly = False Then
+                    戻し.Add(New Object() {C, R, G.Item(C, R).Value})
+                    G.Item(C, R).Value = 値(M)
+                End If
+            Next
+        Next
+    End Sub
+
 End Class

@@ -1,6 +1,1032 @@
 Partial Class Chousa
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuStrip = New System.Windows.Forms.MenuStrip()
+        Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SaveTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PrintTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PreviewTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
+        Me.前回使用ファイルTSMI = New System.Windows.Forms.ToolStripMenuItem()
+        Me.なしToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.なしToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.学習ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripTextBox()
+        Me.DBPrintPreviewDialog = New System.Windows.Forms.PrintPreviewDialog()
+        Me.DBPrintDocument = New System.Drawing.Printing.PrintDocument()
+        Me.PageSetupDialog2 = New System.Windows.Forms.PageSetupDialog()
+        Me.DBPrintDocument2 = New System.Drawing.Printing.PrintDocument()
+        Me.StatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.ToolStripStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.DBSaveDialog = New System.Windows.Forms.SaveFileDialog()
+        Me.DBOpenDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
+        Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.元戻ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
+        Me.切り取りToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.コピーToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.貼り付けToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
+        Me.削除ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog()
+        Me.PrintDialog2 = New System.Windows.Forms.PrintDialog()
+        Me.ToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.NewB = New System.Windows.Forms.ToolStripButton()
+        Me.OpenB = New System.Windows.Forms.ToolStripButton()
+        Me.SaveB = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PrintB = New System.Windows.Forms.ToolStripButton()
+        Me.PreviewB = New System.Windows.Forms.ToolStripButton()
+        Me.切取B = New System.Windows.Forms.ToolStripButton()
+        Me.コピB = New System.Windows.Forms.ToolStripButton()
+        Me.貼付B = New System.Windows.Forms.ToolStripButton()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.Tab登録 = New System.Windows.Forms.TabPage()
+        Me.登録方法LB = New System.Windows.Forms.Label()
+        Me.登録例LB = New System.Windows.Forms.Label()
+        Me.LＢ注 = New System.Windows.Forms.Label()
+        Me.L11 = New System.Windows.Forms.Label()
+        Me.L10 = New System.Windows.Forms.Label()
+        Me.出願G = New System.Windows.Forms.DataGridView()
+        Me.課程G = New System.Windows.Forms.DataGridView()
+        Me.L16 = New System.Windows.Forms.Label()
+        Me.高校G = New System.Windows.Forms.DataGridView()
+        Me.L15 = New System.Windows.Forms.Label()
+        Me.L7 = New System.Windows.Forms.Label()
+        Me.クラスG = New System.Windows.Forms.DataGridView()
+        Me.L6 = New System.Windows.Forms.Label()
+        Me.L5 = New System.Windows.Forms.Label()
+        Me.L3 = New System.Windows.Forms.Label()
+        Me.L2 = New System.Windows.Forms.Label()
+        Me.中学電話番号 = New System.Windows.Forms.TextBox()
+        Me.中学住所2 = New System.Windows.Forms.TextBox()
+        Me.中学住所1 = New System.Windows.Forms.TextBox()
+        Me.L4 = New System.Windows.Forms.Label()
+        Me.郵便2 = New System.Windows.Forms.TextBox()
+        Me.郵便1 = New System.Windows.Forms.TextBox()
+        Me.校長 = New System.Windows.Forms.TextBox()
+        Me.中学名 = New System.Windows.Forms.TextBox()
+        Me.L1 = New System.Windows.Forms.Label()
+        Me.L0 = New System.Windows.Forms.Label()
+        Me.Tab個人調査書 = New System.Windows.Forms.TabPage()
+        Me.TXB = New System.Windows.Forms.TextBox()
+        Me.様式CHB = New System.Windows.Forms.CheckBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.RBT30 = New System.Windows.Forms.RadioButton()
+        Me.LB103 = New System.Windows.Forms.Label()
+        Me.RBT34 = New System.Windows.Forms.RadioButton()
+        Me.RBT33 = New System.Windows.Forms.RadioButton()
+        Me.RBT32 = New System.Windows.Forms.RadioButton()
+        Me.RBT31 = New System.Windows.Forms.RadioButton()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.RBT20 = New System.Windows.Forms.RadioButton()
+        Me.LB102 = New System.Windows.Forms.Label()
+        Me.RBT24 = New System.Windows.Forms.RadioButton()
+        Me.RBT23 = New System.Windows.Forms.RadioButton()
+        Me.RBT22 = New System.Windows.Forms.RadioButton()
+        Me.RBT21 = New System.Windows.Forms.RadioButton()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.RBT0 = New System.Windows.Forms.RadioButton()
+        Me.LB101 = New System.Windows.Forms.Label()
+        Me.RBT4 = New System.Windows.Forms.RadioButton()
+        Me.RBT3 = New System.Windows.Forms.RadioButton()
+        Me.RBT2 = New System.Windows.Forms.RadioButton()
+        Me.RBT1 = New System.Windows.Forms.RadioButton()
+        Me.左右TB = New System.Windows.Forms.TextBox()
+        Me.上下TB = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.左右Num = New System.Windows.Forms.NumericUpDown()
+        Me.上下Num = New System.Windows.Forms.NumericUpDown()
+        Me.支援CHB = New System.Windows.Forms.CheckBox()
+        Me.SN48 = New System.Windows.Forms.TextBox()
+        Me.SN44 = New System.Windows.Forms.TextBox()
+        Me.SN40 = New System.Windows.Forms.TextBox()
+        Me.SN47 = New System.Windows.Forms.TextBox()
+        Me.SN43 = New System.Windows.Forms.TextBox()
+        Me.SN39 = New System.Windows.Forms.TextBox()
+        Me.SN46 = New System.Windows.Forms.TextBox()
+        Me.SN42 = New System.Windows.Forms.TextBox()
+        Me.SN38 = New System.Windows.Forms.TextBox()
+        Me.SN45 = New System.Windows.Forms.TextBox()
+        Me.SN41 = New System.Windows.Forms.TextBox()
+        Me.SN37 = New System.Windows.Forms.TextBox()
+        Me.転学名TB = New System.Windows.Forms.TextBox()
+        Me.転日 = New System.Windows.Forms.TextBox()
+        Me.転月 = New System.Windows.Forms.TextBox()
+        Me.転学CHB = New System.Windows.Forms.CheckBox()
+        Me.転編入学CHB = New System.Windows.Forms.CheckBox()
+        Me.転LB = New System.Windows.Forms.Label()
+        Me.卒見込CHB = New System.Windows.Forms.CheckBox()
+        Me.卒業CHB = New System.Windows.Forms.CheckBox()
+        Me.K337 = New System.Windows.Forms.TextBox()
+        Me.K336 = New System.Windows.Forms.TextBox()
+        Me.K335 = New System.Windows.Forms.TextBox()
+        Me.K334 = New System.Windows.Forms.TextBox()
+        Me.K333 = New System.Windows.Forms.TextBox()
+        Me.K332 = New System.Windows.Forms.TextBox()
+        Me.K331 = New System.Windows.Forms.TextBox()
+        Me.K330 = New System.Windows.Forms.TextBox()
+        Me.K329 = New System.Windows.Forms.TextBox()
+        Me.K328 = New System.Windows.Forms.TextBox()
+        Me.K327 = New System.Windows.Forms.TextBox()
+        Me.K326 = New System.Windows.Forms.TextBox()
+        Me.K325 = New System.Windows.Forms.TextBox()
+        Me.K324 = New System.Windows.Forms.TextBox()
+        Me.K323 = New System.Windows.Forms.TextBox()
+        Me.K314 = New System.Windows.Forms.TextBox()
+        Me.K322 = New System.Windows.Forms.TextBox()
+        Me.K321 = New System.Windows.Forms.TextBox()
+        Me.K320 = New System.Windows.Forms.TextBox()
+        Me.K319 = New System.Windows.Forms.TextBox()
+        Me.K318 = New System.Windows.Forms.TextBox()
+        Me.K317 = New System.Windows.Forms.TextBox()
+        Me.K316 = New System.Windows.Forms.TextBox()
+        Me.K315 = New System.Windows.Forms.TextBox()
+        Me.K313 = New System.Windows.Forms.TextBox()
+        Me.K312 = New System.Windows.Forms.TextBox()
+        Me.K311 = New System.Windows.Forms.TextBox()
+        Me.K310 = New System.Windows.Forms.TextBox()
+        Me.K309 = New System.Windows.Forms.TextBox()
+        Me.K308 = New System.Windows.Forms.TextBox()
+        Me.K307 = New System.Windows.Forms.TextBox()
+        Me.K306 = New System.Windows.Forms.TextBox()
+        Me.K305 = New System.Windows.Forms.TextBox()
+        Me.K304 = New System.Windows.Forms.TextBox()
+        Me.K303 = New System.Windows.Forms.TextBox()
+        Me.K302 = New System.Windows.Forms.TextBox()
+        Me.K301 = New System.Windows.Forms.TextBox()
+        Me.K237 = New System.Windows.Forms.TextBox()
+        Me.K236 = New System.Windows.Forms.TextBox()
+        Me.K235 = New System.Windows.Forms.TextBox()
+        Me.K234 = New System.Windows.Forms.TextBox()
+        Me.K233 = New System.Windows.Forms.TextBox()
+        Me.K232 = New System.Windows.Forms.TextBox()
+        Me.K231 = New System.Windows.Forms.TextBox()
+        Me.K230 = New System.Windows.Forms.TextBox()
+        Me.K229 = New System.Windows.Forms.TextBox()
+        Me.K228 = New System.Windows.Forms.TextBox()
+        Me.K227 = New System.Windows.Forms.TextBox()
+        Me.K226 = New System.Windows.Forms.TextBox()
+        Me.K225 = New System.Windows.Forms.TextBox()
+        Me.K224 = New System.Windows.Forms.TextBox()
+        Me.K223 = New System.Windows.Forms.TextBox()
+        Me.K222 = New System.Windows.Forms.TextBox()
+        Me.K220 = New System.Windows.Forms.TextBox()
+        Me.K221 = New System.Windows.Forms.TextBox()
+        Me.K219 = New System.Windows.Forms.TextBox()
+        Me.K218 = New System.Windows.Forms.TextBox()
+        Me.K217 = New System.Windows.Forms.TextBox()
+        Me.K216 = New System.Windows.Forms.TextBox()
+        Me.K215 = New System.Windows.Forms.TextBox()
+        Me.K214 = New System.Windows.Forms.TextBox()
+        Me.K213 = New System.Windows.Forms.TextBox()
+        Me.K212 = New System.Windows.Forms.TextBox()
+        Me.K211 = New System.Windows.Forms.TextBox()
+        Me.K210 = New System.Windows.Forms.TextBox()
+        Me.K209 = New System.Windows.Forms.TextBox()
+        Me.K208 = New System.Windows.Forms.TextBox()
+        Me.K207 = New System.Windows.Forms.TextBox()
+        Me.K206 = New System.Windows.Forms.TextBox()
+        Me.K205 = New System.Windows.Forms.TextBox()
+        Me.K204 = New System.Windows.Forms.TextBox()
+        Me.K203 = New System.Windows.Forms.TextBox()
+        Me.K202 = New System.Windows.Forms.TextBox()
+        Me.K201 = New System.Windows.Forms.TextBox()
+        Me.K137 = New System.Windows.Forms.TextBox()
+        Me.K136 = New System.Windows.Forms.TextBox()
+        Me.K135 = New System.Windows.Forms.TextBox()
+        Me.K134 = New System.Windows.Forms.TextBox()
+        Me.K133 = New System.Windows.Forms.TextBox()
+        Me.K132 = New System.Windows.Forms.TextBox()
+        Me.K131 = New System.Windows.Forms.TextBox()
+        Me.K130 = New System.Windows.Forms.TextBox()
+        Me.K128 = New System.Windows.Forms.TextBox()
+        Me.K127 = New System.Windows.Forms.TextBox()
+        Me.K129 = New System.Windows.Forms.TextBox()
+        Me.K126 = New System.Windows.Forms.TextBox()
+        Me.K125 = New System.Windows.Forms.TextBox()
+        Me.K124 = New System.Windows.Forms.TextBox()
+        Me.K123 = New System.Windows.Forms.TextBox()
+        Me.K122 = New System.Windows.Forms.TextBox()
+        Me.K121 = New System.Windows.Forms.TextBox()
+        Me.K120 = New System.Windows.Forms.TextBox()
+        Me.K119 = New System.Windows.Forms.TextBox()
+        Me.K118 = New System.Windows.Forms.TextBox()
+        Me.K117 = New System.Windows.Forms.TextBox()
+        Me.K116 = New System.Windows.Forms.TextBox()
+        Me.K115 = New System.Windows.Forms.TextBox()
+        Me.K114 = New System.Windows.Forms.TextBox()
+        Me.K113 = New System.Windows.Forms.TextBox()
+        Me.K112 = New System.Windows.Forms.TextBox()
+        Me.K111 = New System.Windows.Forms.TextBox()
+        Me.K110 = New System.Windows.Forms.TextBox()
+        Me.K109 = New System.Windows.Forms.TextBox()
+        Me.K108 = New System.Windows.Forms.TextBox()
+        Me.K107 = New System.Windows.Forms.TextBox()
+        Me.K106 = New System.Windows.Forms.TextBox()
+        Me.K105 = New System.Windows.Forms.TextBox()
+        Me.K104 = New System.Windows.Forms.TextBox()
+        Me.K103 = New System.Windows.Forms.TextBox()
+        Me.K102 = New System.Windows.Forms.TextBox()
+        Me.K101 = New System.Windows.Forms.TextBox()
+        Me.行動209 = New System.Windows.Forms.CheckBox()
+        Me.行動309 = New System.Windows.Forms.CheckBox()
+        Me.行動210 = New System.Windows.Forms.CheckBox()
+        Me.行動310 = New System.Windows.Forms.CheckBox()
+        Me.行動206 = New System.Windows.Forms.CheckBox()
+        Me.行動306 = New System.Windows.Forms.CheckBox()
+        Me.行動207 = New System.Windows.Forms.CheckBox()
+        Me.行動307 = New System.Windows.Forms.CheckBox()
+        Me.行動208 = New System.Windows.Forms.CheckBox()
+        Me.行動308 = New System.Windows.Forms.CheckBox()
+        Me.行動201 = New System.Windows.Forms.CheckBox()
+        Me.行動305 = New System.Windows.Forms.CheckBox()
+        Me.行動205 = New System.Windows.Forms.CheckBox()
+        Me.行動304 = New System.Windows.Forms.CheckBox()
+        Me.行動204 = New System.Windows.Forms.CheckBox()
+        Me.行動303 = New System.Windows.Forms.CheckBox()
+        Me.行動203 = New System.Windows.Forms.CheckBox()
+        Me.行動302 = New System.Windows.Forms.CheckBox()
+        Me.行動301 = New System.Windows.Forms.CheckBox()
+        Me.行動202 = New System.Windows.Forms.CheckBox()
+        Me.行動108 = New System.Windows.Forms.CheckBox()
+        Me.行動107 = New System.Windows.Forms.CheckBox()
+        Me.行動106 = New System.Windows.Forms.CheckBox()
+        Me.SN36 = New System.Windows.Forms.TextBox()
+        Me.SN32 = New System.Windows.Forms.TextBox()
+        Me.SN28 = New System.Windows.Forms.TextBox()
+        Me.SN35 = New System.Windows.Forms.TextBox()
+        Me.SN31 = New System.Windows.Forms.TextBox()
+        Me.SN34 = New System.Windows.Forms.TextBox()
+        Me.SN30 = New System.Windows.Forms.TextBox()
+        Me.SN33 = New System.Windows.Forms.TextBox()
+        Me.SN29 = New System.Windows.Forms.TextBox()
+        Me.卒日 = New System.Windows.Forms.TextBox()
+        Me.生日 = New System.Windows.Forms.TextBox()
+        Me.生月 = New System.Windows.Forms.TextBox()
+        Me.生年 = New System.Windows.Forms.TextBox()
+        Me.総合学習TB = New System.Windows.Forms.TextBox()
+        Me.その他3TB = New System.Windows.Forms.TextBox()
+        Me.その他2TB = New System.Windows.Forms.TextBox()
+        Me.学校行事3TB = New System.Windows.Forms.TextBox()
+        Me.生徒会3TB = New System.Windows.Forms.TextBox()
+        Me.学校行事2TB = New System.Windows.Forms.TextBox()
+        Me.生徒会2TB = New System.Windows.Forms.TextBox()
+        Me.学級活動3TB = New System.Windows.Forms.TextBox()
+        Me.学級活動2TB = New System.Windows.Forms.TextBox()
+        Me.欠理由3 = New System.Windows.Forms.TextBox()
+        Me.欠理由2 = New System.Windows.Forms.TextBox()
+        Me.学校名CB = New System.Windows.Forms.ComboBox()
+        Me.卒月 = New System.Windows.Forms.TextBox()
+        Me.行動110 = New System.Windows.Forms.CheckBox()
+        Me.行動109 = New System.Windows.Forms.CheckBox()
+        Me.行動105 = New System.Windows.Forms.CheckBox()
+        Me.行動104 = New System.Windows.Forms.CheckBox()
+        Me.行動103 = New System.Windows.Forms.CheckBox()
+        Me.行動102 = New System.Windows.Forms.CheckBox()
+        Me.受検番号TB = New System.Windows.Forms.TextBox()
+        Me.一覧表番号TB = New System.Windows.Forms.TextBox()
+        Me.卒年 = New System.Windows.Forms.TextBox()
+        Me.略称LB = New System.Windows.Forms.Label()
+        Me.行動101 = New System.Windows.Forms.CheckBox()
+        Me.T106 = New System.Windows.Forms.TextBox()
+        Me.T105 = New System.Windows.Forms.TextBox()
+        Me.T104 = New System.Windows.Forms.TextBox()
+        Me.T103 = New System.Windows.Forms.TextBox()
+        Me.T102 = New System.Windows.Forms.TextBox()
+        Me.T101 = New System.Windows.Forms.TextBox()
+        Me.T107 = New System.Windows.Forms.TextBox()
+        Me.T108 = New System.Windows.Forms.TextBox()
+        Me.T109 = New System.Windows.Forms.TextBox()
+        Me.参考事項TB = New System.Windows.Forms.TextBox()
+        Me.学校行事1TB = New System.Windows.Forms.TextBox()
+        Me.生徒会1TB = New System.Windows.Forms.TextBox()
+        Me.学級活動1TB = New System.Windows.Forms.TextBox()
+        Me.SN17 = New System.Windows.Forms.TextBox()
+        Me.SN13 = New System.Windows.Forms.TextBox()
+        Me.SN22 = New System.Windows.Forms.TextBox()
+        Me.SN20 = New System.Windows.Forms.TextBox()
+        Me.SN19 = New System.Windows.Forms.TextBox()
+        Me.SN14 = New System.Windows.Forms.TextBox()
+        Me.SN27 = New System.Windows.Forms.TextBox()
+        Me.SN26 = New System.Windows.Forms.TextBox()
+        Me.SN25 = New System.Windows.Forms.TextBox()
+        Me.SN24 = New System.Windows.Forms.TextBox()
+        Me.SN23 = New System.Windows.Forms.TextBox()
+        Me.SN21 = New System.Windows.Forms.TextBox()
+        Me.SN12 = New System.Windows.Forms.TextBox()
+        Me.SN11 = New System.Windows.Forms.TextBox()
+        Me.SN10 = New System.Windows.Forms.TextBox()
+        Me.SN9 = New System.Windows.Forms.TextBox()
+        Me.SN8 = New System.Windows.Forms.TextBox()
+        Me.SN7 = New System.Windows.Forms.TextBox()
+        Me.欠数3 = New System.Windows.Forms.TextBox()
+        Me.欠数2 = New System.Windows.Forms.TextBox()
+        Me.欠数1 = New System.Windows.Forms.TextBox()
+        Me.コース = New System.Windows.Forms.TextBox()
+        Me.校長名CB = New System.Windows.Forms.ComboBox()
+        Me.欠理由1 = New System.Windows.Forms.TextBox()
+        Me.その他1TB = New System.Windows.Forms.TextBox()
+        Me.性別CB = New System.Windows.Forms.ComboBox()
+        Me.出願種別CB = New System.Windows.Forms.ComboBox()
+        Me.LL7 = New System.Windows.Forms.Label()
+        Me.受検学科CB = New System.Windows.Forms.ComboBox()
+        Me.課程CB = New System.Windows.Forms.ComboBox()
+        Me.LL6 = New System.Windows.Forms.Label()
+        Me.出願校CB = New System.Windows.Forms.ComboBox()
+        Me.印鑑TB1 = New System.Windows.Forms.TextBox()
+        Me.印鑑PB = New System.Windows.Forms.PictureBox()
+        Me.印鑑Lb1 = New System.Windows.Forms.Label()
+        Me.印鑑Lb2 = New System.Windows.Forms.Label()
+        Me.印鑑TB2 = New System.Windows.Forms.TextBox()
+        Me.印鑑Lb3 = New System.Windows.Forms.Label()
+        Me.印鑑TB3 = New System.Windows.Forms.TextBox()
+        Me.印鑑Lb4 = New System.Windows.Forms.Label()
+        Me.印鑑TB4 = New System.Windows.Forms.TextBox()
+        Me.印鑑削除BT = New System.Windows.Forms.Button()
+        Me.SN6 = New System.Windows.Forms.TextBox()
+        Me.SN5 = New System.Windows.Forms.TextBox()
+        Me.SN18 = New System.Windows.Forms.TextBox()
+        Me.SN3 = New System.Windows.Forms.TextBox()
+        Me.SN15 = New System.Windows.Forms.TextBox()
+        Me.SN2 = New System.Windows.Forms.TextBox()
+        Me.SN16 = New System.Windows.Forms.TextBox()
+        Me.SN4 = New System.Windows.Forms.TextBox()
+        Me.SN1 = New System.Windows.Forms.TextBox()
+        Me.記載日 = New System.Windows.Forms.TextBox()
+        Me.記載月 = New System.Windows.Forms.TextBox()
+        Me.記載年 = New System.Windows.Forms.TextBox()
+        Me.現住所TB = New System.Windows.Forms.TextBox()
+        Me.氏名 = New System.Windows.Forms.TextBox()
+        Me.ふりがな = New System.Windows.Forms.TextBox()
+        Me.T309 = New System.Windows.Forms.TextBox()
+        Me.T308 = New System.Windows.Forms.TextBox()
+        Me.T307 = New System.Windows.Forms.TextBox()
+        Me.T306 = New System.Windows.Forms.TextBox()
+        Me.T305 = New System.Windows.Forms.TextBox()
+        Me.T304 = New System.Windows.Forms.TextBox()
+        Me.T303 = New System.Windows.Forms.TextBox()
+        Me.T302 = New System.Windows.Forms.TextBox()
+        Me.T301 = New System.Windows.Forms.TextBox()
+        Me.T209 = New System.Windows.Forms.TextBox()
+        Me.T208 = New System.Windows.Forms.TextBox()
+        Me.T207 = New System.Windows.Forms.TextBox()
+        Me.T206 = New System.Windows.Forms.TextBox()
+        Me.T205 = New System.Windows.Forms.TextBox()
+        Me.T204 = New System.Windows.Forms.TextBox()
+        Me.T203 = New System.Windows.Forms.TextBox()
+        Me.T202 = New System.Windows.Forms.TextBox()
+        Me.T201 = New System.Windows.Forms.TextBox()
+        Me.LB5 = New System.Windows.Forms.Label()
+        Me.LL1 = New System.Windows.Forms.Label()
+        Me.NUD1 = New System.Windows.Forms.NumericUpDown()
+        Me.LL0 = New System.Windows.Forms.Label()
+        Me.Tab基本データ = New System.Windows.Forms.TabPage()
+        Me.基本G = New System.Windows.Forms.DataGridView()
+        Me.Tab1年成績 = New System.Windows.Forms.TabPage()
+        Me.成績1年G = New System.Windows.Forms.DataGridView()
+        Me.Tab2年成績 = New System.Windows.Forms.TabPage()
+        Me.成績2年G = New System.Windows.Forms.DataGridView()
+        Me.二年1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Tab3年成績 = New System.Windows.Forms.TabPage()
+        Me.成績3年G = New System.Windows.Forms.DataGridView()
+        Me.三年1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Tab選択教科 = New System.Windows.Forms.TabPage()
+        Me.選択教科一覧G = New System.Windows.Forms.DataGridView()
+        Me.選1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Tab総合学習 = New System.Windows.Forms.TabPage()
+        Me.総合学習G = New System.Windows.Forms.DataGridView()
+        Me.総学1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Tab総合 = New System.Windows.Forms.TabPage()
+        Me.総合G = New System.Windows.Forms.DataGridView()
+        Me.総1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NUD2 = New System.Windows.Forms.NumericUpDown()
+        Me.TXB2 = New System.Windows.Forms.TextBox()
+        Me.PrinTDropDown = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.Tool全員 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Tool前期 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Tool後期 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Tool中高 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Tool２次 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackTSB = New System.Windows.Forms.ToolStripButton()
+        Me.氏名2TB = New System.Windows.Forms.TextBox()
+        Me.Tab取込 = New System.Windows.Forms.TabPage()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.TB15 = New System.Windows.Forms.TextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.TB14 = New System.Windows.Forms.TextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.TB13 = New System.Windows.Forms.TextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.TB12 = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.TB11 = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.TB10 = New System.Windows.Forms.TextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.TB9 = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.TB8 = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.TB7 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TB6 = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TB5 = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.TB4 = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.TB3 = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.TB2 = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.TB1 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.TBN15 = New System.Windows.Forms.TextBox()
+        Me.TBN14 = New System.Windows.Forms.TextBox()
+        Me.TBN13 = New System.Windows.Forms.TextBox()
+        Me.TBN12 = New System.Windows.Forms.TextBox()
+        Me.TBN11 = New System.Windows.Forms.TextBox()
+        Me.TBN10 = New System.Windows.Forms.TextBox()
+        Me.TBN9 = New System.Windows.Forms.TextBox()
+        Me.TBN8 = New System.Windows.Forms.TextBox()
+        Me.TBN7 = New System.Windows.Forms.TextBox()
+        Me.TBN6 = New System.Windows.Forms.TextBox()
+        Me.TBN5 = New System.Windows.Forms.TextBox()
+        Me.TBN4 = New System.Windows.Forms.TextBox()
+        Me.TBN3 = New System.Windows.Forms.TextBox()
+        Me.TBN2 = New System.Windows.Forms.TextBox()
+        Me.TBN1 = New System.Windows.Forms.TextBox()
+        Me.取込開始BT = New System.Windows.Forms.Button()
+        Me.BT取消15 = New System.Windows.Forms.Button()
+        Me.BT取消14 = New System.Windows.Forms.Button()
+        Me.BT取消13 = New System.Windows.Forms.Button()
+        Me.BT取消12 = New System.Windows.Forms.Button()
+        Me.BT取消11 = New System.Windows.Forms.Button()
+        Me.BT15 = New System.Windows.Forms.Button()
+        Me.BT14 = New System.Windows.Forms.Button()
+        Me.BT13 = New System.Windows.Forms.Button()
+        Me.BT12 = New System.Windows.Forms.Button()
+        Me.BT11 = New System.Windows.Forms.Button()
+        Me.TB一覧クラス15 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス14 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス13 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス12 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス11 = New System.Windows.Forms.TextBox()
+        Me.TB該当者 = New System.Windows.Forms.TextBox()
+        Me.LB該当者 = New System.Windows.Forms.Label()
+        Me.TB全人数 = New System.Windows.Forms.TextBox()
+        Me.LB全人数 = New System.Windows.Forms.Label()
+        Me.BT取消10 = New System.Windows.Forms.Button()
+        Me.BT取消9 = New System.Windows.Forms.Button()
+        Me.BT取消8 = New System.Windows.Forms.Button()
+        Me.BT取消7 = New System.Windows.Forms.Button()
+        Me.BT取消6 = New System.Windows.Forms.Button()
+        Me.BT取消5 = New System.Windows.Forms.Button()
+        Me.BT取消4 = New System.Windows.Forms.Button()
+        Me.BT取消3 = New System.Windows.Forms.Button()
+        Me.BT取消2 = New System.Windows.Forms.Button()
+        Me.BT取消1 = New System.Windows.Forms.Button()
+        Me.LB注意 = New System.Windows.Forms.Label()
+        Me.BT10 = New System.Windows.Forms.Button()
+        Me.BT9 = New System.Windows.Forms.Button()
+        Me.BT8 = New System.Windows.Forms.Button()
+        Me.BT7 = New System.Windows.Forms.Button()
+        Me.BT6 = New System.Windows.Forms.Button()
+        Me.BT5 = New System.Windows.Forms.Button()
+        Me.BT4 = New System.Windows.Forms.Button()
+        Me.BT3 = New System.Windows.Forms.Button()
+        Me.BT2 = New System.Windows.Forms.Button()
+        Me.BT1 = New System.Windows.Forms.Button()
+        Me.TB一覧クラス10 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス9 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス8 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス7 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス6 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス5 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス4 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス3 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス2 = New System.Windows.Forms.TextBox()
+        Me.TB一覧クラス1 = New System.Windows.Forms.TextBox()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.印鑑上下Num = New System.Windows.Forms.NumericUpDown()
+        Me.印鑑左右Num = New System.Windows.Forms.NumericUpDown()
+        Me.画面TSL = New System.Windows.Forms.ToolStripLabel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.LＢ5 = New System.Windows.Forms.Label()
+        Me.番TB = New System.Windows.Forms.TextBox()
+        Me.組TB = New System.Windows.Forms.TextBox()
+        Me.全員4BT = New System.Windows.Forms.Button()
+        Me.全員3BT = New System.Windows.Forms.Button()
+        Me.組G = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.一年1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.高校No = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.受検高校名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.学科名10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.出願種別No = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.出願種別 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.課程No = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.課程 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.クラスNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.クラス名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.人数 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.担任名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.平成CHB = New System.Windows.Forms.CheckBox()
+        Me.令和CHB = New System.Windows.Forms.CheckBox()
+        Me.MenuStrip.SuspendLayout()
+        Me.StatusStrip.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.ContextMenuStrip1.SuspendLayout()
+        Me.ToolStrip.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.Tab登録.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        CType(Me.高校G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.出願G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.課程G, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.クラスG, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab個人調査書.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        CType(Me.印鑑上下Num, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.印鑑左右Num, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NUD1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.左右Num, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.上下Num, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.印鑑PB, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab基本データ.SuspendLayout()
+        CType(Me.基本G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab1年成績.SuspendLayout()
+        CType(Me.成績1年G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab2年成績.SuspendLayout()
+        CType(Me.成績2年G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab3年成績.SuspendLayout()
+        CType(Me.成績3年G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab選択教科.SuspendLayout()
+        CType(Me.選択教科一覧G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab総合学習.SuspendLayout()
+        CType(Me.総合学習G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab総合.SuspendLayout()
+        CType(Me.総合G, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tab取込.SuspendLayout()
+        CType(Me.NUD2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MenuStrip
+        '
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.学習ToolStripMenuItem, Me.ToolStripTextBox2})
+        Me.MenuStrip.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip.Name = "MenuStrip"
+        Me.MenuStrip.Size = New System.Drawing.Size(936, 26)
+        Me.MenuStrip.TabIndex = 18
+        Me.MenuStrip.Text = "MenuStrip"
+        '
+        'FileMenu
+        '
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTSMI, Me.OpenTSMI, Me.ToolStripSeparator3, Me.SaveTSMI, Me.SaveAsTSMI, Me.ToolStripSeparator4, Me.PrintTSMI, Me.PreviewTSMI, Me.ToolStripSeparator5, Me.前回使用ファイルTSMI, Me.ToolStripSeparator10, Me.ExitTSMI})
+        Me.FileMenu.Name = "FileMenu"
+        Me.FileMenu.Text = "ファイル(&F)"
+        '
+        'NewTSMI
+        '
+        Me.NewTSMI.Name = "NewTSMI"
+        Me.NewTSMI.Text = "新規作成(&N)"
+        '
+        'OpenTSMI
+        '
+        Me.OpenTSMI.Name = "OpenTSMI"
+        Me.OpenTSMI.Text = "開く(&O)"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        '
+        'SaveTSMI
+        '
+        Me.SaveTSMI.Name = "SaveTSMI"
+        Me.SaveTSMI.Text = "上書き保存(&S)"
+        '
+        'SaveAsTSMI
+        '
+        Me.SaveAsTSMI.Name = "SaveAsTSMI"
+        Me.SaveAsTSMI.Text = "名前を付けて保存(&A)"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        '
+        'PrintTSMI
+        '
+        Me.PrintTSMI.Name = "PrintTSMI"
+        Me.PrintTSMI.Text = "印刷(&P)"
+        '
+        'PreviewTSMI
+        '
+        Me.PreviewTSMI.Name = "PreviewTSMI"
+        Me.PreviewTSMI.Text = "印刷プレビュー(&V)"
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        '
+        '前回使用ファイルTSMI
+        '
+        Me.前回使用ファイルTSMI.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.なしToolStripMenuItem, Me.なしToolStripMenuItem1})
+        Me.前回使用ファイルTSMI.Name = "前回使用ファイルTSMI"
+        Me.前回使用ファイルTSMI.Text = "前回使用ファイル"
+        '
+        'なしToolStripMenuItem
+        '
+        Me.なしToolStripMenuItem.Name = "なしToolStripMenuItem"
+        Me.なしToolStripMenuItem.Text = "なし"
+        '
+        'なしToolStripMenuItem1
+        '
+        Me.なしToolStripMenuItem1.Name = "なしToolStripMenuItem1"
+        Me.なしToolStripMenuItem1.Text = "なし"
+        '
+        'ToolStripSeparator10
+        '
+        Me.ToolStripSeparator10.Name = "ToolStripSeparator10"
+        '
+        'ExitTSMI
+        '
+        Me.ExitTSMI.Name = "ExitTSMI"
+        Me.ExitTSMI.Text = "終了(&X)"
+        '
+        '学習ToolStripMenuItem
+        '
+        Me.学習ToolStripMenuItem.Name = "学習ToolStripMenuItem"
+        Me.学習ToolStripMenuItem.Text = "一覧表作成(&L)"
+        '
+        'ToolStripTextBox2
+        '
+        Me.ToolStripTextBox2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
+        Me.ToolStripTextBox2.ReadOnly = True
+        Me.ToolStripTextBox2.Size = New System.Drawing.Size(160, 22)
+        '
+        'StatusStrip
+        '
+        Me.StatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel})
+        Me.StatusStrip.Location = New System.Drawing.Point(0, 651)
+        Me.StatusStrip.Name = "StatusStrip"
+        Me.StatusStrip.Size = New System.Drawing.Size(936, 22)
+        Me.StatusStrip.TabIndex = 21
+        Me.StatusStrip.Text = "StatusStrip"
+        '
+        'ToolStripStatusLabel
+        '
+        Me.ToolStripStatusLabel.Name = "ToolStripStatusLabel"
+        Me.ToolStripStatusLabel.Size = New System.Drawing.Size(0, 17)
+        '
+        'DBPrintPreviewDialog
+        '
+        Me.DBPrintPreviewDialog.Document = Me.DBPrintDocument
+        Me.DBPrintPreviewDialog.Name = "DBPrintPreviewDialog"
+        Me.DBPrintPreviewDialog.Visible = False
+        '
+        'PrintDialog1
+        '
+        Me.PrintDialog1.AllowCurrentPage = True
+        Me.PrintDialog1.AllowSomePages = True
+        Me.PrintDialog1.Document = Me.DBPrintDocument
+        Me.PrintDialog1.UseEXDialog = True
+        '
+        'PageSetupDialog2
+        '
+        Me.PageSetupDialog2.Document = Me.DBPrintDocument2
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.LB101)
+        Me.Panel1.Controls.Add(Me.RBT0)
+        Me.Panel1.Controls.Add(Me.RBT1)
+        Me.Panel1.Controls.Add(Me.RBT2)
+        Me.Panel1.Controls.Add(Me.RBT3)
+        Me.Panel1.Controls.Add(Me.RBT4)
+        Me.Panel1.Location = New System.Drawing.Point(750, 204)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(150, 44)
+        Me.Panel1.TabIndex = 1900
+        '
+        'LB101
+        '
+        Me.LB101.AutoSize = True
+        Me.LB101.Location = New System.Drawing.Point(3, 3)
+        Me.LB101.Name = "LB101"
+        Me.LB101.Size = New System.Drawing.Size(77, 12)
+        Me.LB101.TabIndex = 1901
+        Me.LB101.Text = "文字サイズ"
+        '
+        'RBT0
+        '
+        Me.RBT0.AutoSize = True
+        Me.RBT0.Location = New System.Drawing.Point(3, 20)
+        Me.RBT0.Name = "RBT0"
+        Me.RBT0.Size = New System.Drawing.Size(29, 16)
+        Me.RBT0.TabIndex = 1902
+        Me.RBT0.Text = "8"
+        '
+        'RBT1
+        '
+        Me.RBT1.AutoSize = True
+        Me.RBT1.Location = New System.Drawing.Point(32, 20)
+        Me.RBT1.Name = "RBT1"
+        Me.RBT1.Size = New System.Drawing.Size(29, 16)
+        Me.RBT1.TabIndex = 1903
+        Me.RBT1.Text = "9"
+        '
+        'RBT2
+        '
+        Me.RBT2.AutoSize = True
+        Me.RBT2.Location = New System.Drawing.Point(61, 20)
+        Me.RBT2.Name = "RBT2"
+        Me.RBT2.Size = New System.Drawing.Size(29, 16)
+        Me.RBT2.TabIndex = 1904
+        Me.RBT2.Text = "10"
+        '
+        'RBT3
+        '
+        Me.RBT3.AutoSize = True
+        Me.RBT3.Location = New System.Drawing.Point(90, 20)
+        Me.RBT3.Name = "RBT3"
+        Me.RBT3.Size = New System.Drawing.Size(29, 16)
+        Me.RBT3.TabIndex = 1905
+        Me.RBT3.Text = "11"
+        '
+        'RBT4
+        '
+        Me.RBT4.AutoSize = True
+        Me.RBT4.Location = New System.Drawing.Point(119, 20)
+        Me.RBT4.Name = "RBT4"
+        Me.RBT4.Size = New System.Drawing.Size(29, 16)
+        Me.RBT4.TabIndex = 1906
+        Me.RBT4.Text = "12"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.LB102)
+        Me.Panel2.Controls.Add(Me.RBT20)
+        Me.Panel2.Controls.Add(Me.RBT21)
+        Me.Panel2.Controls.Add(Me.RBT22)
+        Me.Panel2.Controls.Add(Me.RBT23)
+        Me.Panel2.Controls.Add(Me.RBT24)
+        Me.Panel2.Location = New System.Drawing.Point(750, 444)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(150, 44)
+        Me.Panel2.TabIndex = 1910
+        '
+        'LB102
+        '
+        Me.LB102.AutoSize = True
+        Me.LB102.Location = New System.Drawing.Point(3, 3)
+        Me.LB102.Name = "LB102"
+        Me.LB102.Size = New System.Drawing.Size(77, 12)
+        Me.LB102.TabIndex = 1911
+        Me.LB102.Text = "文字サイズ"
+        '
+        'RBT20
+        '
+        Me.RBT20.AutoSize = True
+        Me.RBT20.Location = New System.Drawing.Point(3, 20)
+        Me.RBT20.Name = "RBT20"
+        Me.RBT20.Size = New System.Drawing.Size(29, 16)
+        Me.RBT20.TabIndex = 1912
+        Me.RBT20.Text = "7"
+        '
+        'RBT21
+        '
+        Me.RBT21.AutoSize = True
+        Me.RBT21.Location = New System.Drawing.Point(32, 20)
+        Me.RBT21.Name = "RBT21"
+        Me.RBT21.Size = New System.Drawing.Size(29, 16)
+        Me.RBT21.TabIndex = 1913
+        Me.RBT21.Text = "8"
+        '
+        'RBT22
+        '
+        Me.RBT22.AutoSize = True
+        Me.RBT22.Location = New System.Drawing.Point(61, 20)
+        Me.RBT22.Name = "RBT22"
+        Me.RBT22.Size = New System.Drawing.Size(29, 16)
+        Me.RBT22.TabIndex = 1914
+        Me.RBT22.Text = "9"
+        '
+        'RBT23
+        '
+        Me.RBT23.AutoSize = True
+        Me.RBT23.Location = New System.Drawing.Point(90, 20)
+        Me.RBT23.Name = "RBT23"
+        Me.RBT23.Size = New System.Drawing.Size(29, 16)
+        Me.RBT23.TabIndex = 1915
+        Me.RBT23.Text = "10"
+        '
+        'RBT24
+        '
+        Me.RBT24.AutoSize = True
+        Me.RBT24.Location = New System.Drawing.Point(119, 20)
+        Me.RBT24.Name = "RBT24"
+        Me.RBT24.Size = New System.Drawing.Size(29, 16)
+        Me.RBT24.TabIndex = 1916
+        Me.RBT24.Text = "11"
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.LB103)
+        Me.Panel3.Controls.Add(Me.RBT30)
+        Me.Panel3.Controls.Add(Me.RBT31)
+        Me.Panel3.Controls.Add(Me.RBT32)
+        Me.Panel3.Controls.Add(Me.RBT33)
+        Me.Panel3.Controls.Add(Me.RBT34)
+        Me.Panel3.Location = New System.Drawing.Point(750, 1150)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(150, 44)
+        Me.Panel3.TabIndex = 1920
+        '
+        'LB103
+        '
+        Me.LB103.AutoSize = True
+        Me.LB103.Location = New System.Drawing.Point(3, 3)
+        Me.LB103.Name = "LB103"
+        Me.LB103.Size = New System.Drawing.Size(77, 12)
+        Me.LB103.TabIndex = 1921
+        Me.LB103.Text = "文字サイズ"
+        '
+        'RBT30
+        '
+        Me.RBT30.AutoSize = True
+        Me.RBT30.Location = New System.Drawing.Point(3, 20)
+        Me.RBT30.Name = "RBT30"
+        Me.RBT30.Size = New System.Drawing.Size(29, 16)
+        Me.RBT30.TabIndex = 1922
+        Me.RBT30.Text = "8"
+        '
+        'RBT31
+        '
+        Me.RBT31.AutoSize = True
+        Me.RBT31.Location = New System.Drawing.Point(32, 20)
+        Me.RBT31.Name = "RBT31"
+        Me.RBT31.Size = New System.Drawing.Size(29, 16)
+        Me.RBT31.TabIndex = 1923
+        Me.RBT31.Text = "9"
+        '
+        'RBT32
+        '
+        Me.RBT32.AutoSize = True
+        Me.RBT32.Location = New System.Drawing.Point(61, 20)
+        Me.RBT32.Name = "RBT32"
+        Me.RBT32.Size = New System.Drawing.Size(29, 16)
+        Me.RBT32.TabIndex = 1924
+        Me.RBT32.Text = "10"
+        '
+        'RBT33
+        '
+        Me.RBT33.AutoSize = True
+        Me.RBT33.Location = New System.Drawing.Point(90, 20)
+        Me.RBT33.Name = "RBT33"
+        Me.RBT33.Size = New System.Drawing.Size(29, 16)
+        Me.RBT33.TabIndex = 1925
+        Me.RBT33.Text = "11"
+        '
+        'RBT34
+        '
+        Me.RBT34.AutoSize = True
+        Me.RBT34.Location = New System.Drawing.Point(119, 20)
+        Me.RBT34.Name = "RBT34"
+        Me.RBT34.Size = New System.Drawing.Size(29, 16)
+        Me.RBT34.TabIndex = 1926
+        Me.RBT34.Text = "12"
+        '
+        '支援CHB
+        '
+        Me.支援CHB.AutoSize = True
+        Me.支援CHB.Location = New System.Drawing.Point(838, 122)
+        Me.支援CHB.Name = "支援CHB"
+        Me.支援CHB.Size = New System.Drawing.Size(15, 14)
+        Me.支援CHB.TabIndex = 1930
+        Me.ToolTip.SetToolTip(Me.支援CHB, "特別な教育課程による生徒は○")
+        '
+        'SN48
+        '
+        Me.SN48.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN48.Location = New System.Drawing.Point(812, 1253)
+        Me.SN48.MaxLength = 20
+        Me.SN48.Name = "SN48"
+        Me.SN48.Size = New System.Drawing.Size(10, 19)
+        Me.SN48.TabIndex = 1806
+        Me.SN48.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN48, "1,2,3,「３年前期」")
+        Me.SN48.Visible = False
+        '
+        'SN44
+        '
+        Me.SN44.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN44.Location = New System.Drawing.Point(812, 1229)
+        Me.SN44.MaxLength = 20
+        Me.SN44.Name = "SN44"
+        Me.SN44.Size = New System.Drawing.Size(10, 19)
+        Me.SN44.TabIndex = 1805
+        Me.SN44.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN44, "1,2,3,「３年前期」")
+        Me.SN44.Visible = False
+        '
+        'SN40
+        '
+        Me.SN40.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN40.Location = New System.Drawing.Point(812, 1205)
+        Me.SN40.MaxLength = 20
+        Me.SN40.Name = "SN40"
+        Me.SN40.Size = New System.Drawing.Size(10, 19)
+        Me.SN40.TabIndex = 1804
+        Me.SN40.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN40, "1,2,3,「３年前期」")
+        Me.SN40.Visible = False
+        '
+        'SN47
+        '
+        Me.SN47.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN47.Location = New System.Drawing.Point(801, 1253)
+        Me.SN47.MaxLength = 20
+        Me.SN47.Name = "SN47"
+        Me.SN47.Size = New System.Drawing.Size(10, 19)
+        Me.SN47.TabIndex = 1809
+        Me.SN47.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN47, "1,2,3,「３年前期」")
+        Me.SN47.Visible = False
+        '
+        'SN43
+        '
+        Me.SN43.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN43.Location = New System.Drawing.Point(801, 1229)
+        Me.SN43.MaxLength = 20
+        Me.SN43.Name = "SN43"
+        Me.SN43.Size = New System.Drawing.Size(10, 19)
+        Me.SN43.TabIndex = 1808
+        Me.SN43.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN43, "1,2,3,「３年前期」")
+        Me.SN43.Visible = False
+        '
+        'SN39
+        '
+        Me.SN39.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN39.Location = New System.Drawing.Point(801, 1205)
+        Me.SN39.MaxLength = 20
+        Me.SN39.Name = "SN39"
+        Me.SN39.Size = New System.Drawing.Size(10, 19)
+        Me.SN39.TabIndex = 1807
+        Me.SN39.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolTip.SetToolTip(Me.SN39, "1,2,3,「３年前期」")
+        Me.SN39.Visible = False
+        '
+        'SN46
+        '
+        Me.SN46.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SN46.Location = New System.Drawing.Point(792, 1253)
+        Me.SN46.MaxLength = 20
+        Me.SN46.Name = "SN46"
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         '

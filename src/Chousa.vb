@@ -180,5 +180,8 @@ Partial Public Class Chousa
     ''' </summary>
     Public CHR34 As Object
     Public CHR344 As Object
+    '元に戻す: the grid of the last paste, cut or delete, and its cells' old values {column, row, value}
+    Private 戻しG As DataGridView
+    Private 戻し As New List(Of Object())
 
 End Class

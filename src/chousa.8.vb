@@ -564,4 +564,111 @@ Partial Public Class Chousa
         On Error GoTo 0
     End Sub
 
+    ''' <summary>
+    ''' The inverse of DATALOAD for student KN; -1 saves nothing. A check box or radio group writes
+    ''' its field only when it no longer shows what DATALOAD derived from it, so a field the screen
+    ''' shows unchanged keeps its text and the change check sees no edit.
+    ''' </summary>
+    Private Sub DATASAVE(ByVal E As Object)
+        If E = -1 Then Exit Sub
+        X(KN, 1) = 組TB.Text
+        X(KN, 2) = 番TB.Text
+        X(KN, 3) = 氏名.Text
+        X(KN, 4) = ふりがな.Text
+        X(KN, 5) = 性別CB.Text
+        X(KN, 7) = 生年.Text
+        X(KN, 8) = 生月.Text
+        X(KN, 9) = 生日.Text
+        X(KN, 10) = 課程CB.Text
+        X(KN, 11) = 出願種別CB.Text
+        X(KN, 12) = 出願校CB.Text
+        X(KN, 13) = 受検学科CB.Text
+        X(KN, 14) = コース.Text
+        X(KN, 15) = 受検番号TB.Text
+        X(KN, 16) = 一覧表番号TB.Text
+        X(KN, 18) = 卒年.Text
+        X(KN, 19) = 卒月.Text
+        X(KN, 20) = 卒日.Text
+        If 令和CHB.Checked <> (InStr(X(KN, 17), "令") > 0 And Not InStr(X(KN, 17), "平") > 0) Or 平成CHB.Checked <> (InStr(X(KN, 17), "平") > 0) Then
+            X(KN, 17) = ""
+            If 平成CHB.Checked = True Then X(KN, 17) = "平成"
+            If 令和CHB.Checked = True Then X(KN, 17) = "令和"
+        End If
+        Dim 見込 As Boolean = InStr(X(KN, 21), "見") > 0 Or InStr(X(KN, 21), "込") > 0
+        If 卒業CHB.Checked <> (InStr(X(KN, 21), "卒") > 0 And Not 見込) Or 卒見込CHB.Checked <> 見込 Then
+            X(KN, 21) = ""
+            If 卒業CHB.Checked = True Then X(KN, 21) = "卒業"
+            If 卒見込CHB.Checked = True Then X(KN, 21) = "卒業見込"
+        End If
+        X(KN, 22) = 欠数1.Text
+        X(KN, 23) = 欠数2.Text
+        X(KN, 24) = 欠数3.Text
+        X(KN, 25) = 欠理由1.Text
+        X(KN, 26) = 欠理由2.Text
+        X(KN, 27) = 欠理由3.Text
+        X(KN, 30) = 転月.Text
+        X(KN, 31) = 転日.Text
+        If 転編入学CHB.Checked <> (InStr(X(KN, 32), "入") > 0) Or 転学CHB.Checked <> (X(KN, 32) <> "" And Not InStr(X(KN, 32), "入") > 0) Then
+            X(KN, 32) = ""
+            If 転学CHB.Checked = True Then X(KN, 32) = "転学"
+            If 転編入学CHB.Checked = True Then X(KN, 32) = "転編入学"
+        End If
+        X(KN, 33) = 転学名TB.Text
+        If 支援CHB.Checked <> (InStr(X(KN, 34), "○") > 0 Or InStr(X(KN, 34), "〇") > 0) Then
+            X(KN, 34) = IIf(支援CHB.Checked, "○", "")
+        End If
+        X(KN, 36) = 現住所TB.Text
+        X(KN, 38) = 学校名CB.Text
+        X(KN, 40) = 校長名CB.Text
+        X(KN, 41) = 記載年.Text
+        X(KN, 42) = 記載月.Text
+        X(KN, 43) = 記載日.Text
+        ' T1nn, K1nn and so on, by the index rules of DATALOAD: each year's block is 46 fields wide.
+        For Y As Integer = 1 To 3
+            For N As Integer = 1 To 9
+                X(KN, 43 + (Y - 1) * 46 + N) = Panel5.Controls("T" & Y & "0" & N).Text
+            Next
+            For N As Integer = 1 To 37
+                X(KN, 52 + (Y - 1) * 46 + N) = Panel5.Controls("K" & (Y * 100 + N)).Text
+            Next
+        Next
+        For N As Integer = 1 To 48
+            X(KN, 181 + N) = Panel5.Controls("SN" & N).Text
+        Next
+        X(KN, 230) = 総合学習TB.Text
+        X(KN, 231) = 学級活動1TB.Text
+        X(KN, 232) = 学級活動2TB.Text
+        X(KN, 233) = 学級活動3TB.Text
+        X(KN, 234) = 生徒会1TB.Text
+        X(KN, 235) = 生徒会2TB.Text
+        X(KN, 236) = 生徒会3TB.Text
+        X(KN, 237) = 学校行事1TB.Text
+        X(KN, 238) = 学校行事2TB.Text
+        X(KN, 239) = 学校行事3TB.Text
+        X(KN, 240) = その他1TB.Text
+        X(KN, 241) = その他2TB.Text
+        X(KN, 242) = その他3TB.Text
+        For C As Integer = 243 To 272
+            Dim 行動 As CheckBox = Panel5.Controls("行動" & ((C - 243) Mod 3 + 1) & Format((C - 243) \ 3 + 1, "00"))
+            If 行動.Checked <> (InStr(X(KN, C), "○") > 0 Or InStr(X(KN, C), "〇") > 0) Then
+                X(KN, C) = IIf(行動.Checked, "○", "")
+            End If
+        Next
+        X(KN, 273) = 参考事項TB.Text
+        ' The font size of each free-text area is the text of its checked button. DATALOAD shows an
+        ' empty or unknown size as "8", so only a button other than that one changes the field.
+        Dim 組 As RadioButton()() = {New RadioButton() {RBT0, RBT1, RBT2, RBT3, RBT4},
+                                     New RadioButton() {RBT20, RBT21, RBT22, RBT23, RBT24},
+                                     New RadioButton() {RBT30, RBT31, RBT32, RBT33, RBT34}}
+        For N As Integer = 0 To 2
+            Dim 表示 As String = "8"
+            For Each RB As RadioButton In 組(N)
+                If RB.Text = X(KN, 275 + N) Then 表示 = RB.Text
+            Next
+            For Each RB As RadioButton In 組(N)
+                If RB.Checked = True And RB.Text <> 表示 Then X(KN, 275 + N) = RB.Text
+            Next
+        Next
+    End Sub
+
 End Class
