@@ -5,6 +5,13 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Chousa
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' BT1 to BT15 pick the class file of their import slot, as BT取消1 to 15 clear it.
+    ''' </summary>
+    Private Sub BT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT1.Click, BT2.Click, BT3.Click, BT4.Click, BT5.Click, BT6.Click, BT7.Click, BT8.Click, BT9.Click, BT10.Click, BT11.Click, BT12.Click, BT13.Click, BT14.Click, BT15.Click
+        TORI(Val(Mid(CType(sender, Button).Name, 3)))
+    End Sub
+
     '***************************************************
     '*　機能　：　ファイル選択
     '***************************************************

@@ -32,6 +32,8 @@ Partial Public Class Chousa
             FileName2 = ""
             KN = 0
             DATALOAD()
+            ' The grid of the current screen shows the emptied data too, as after FILEOPEN.
+            画面チェンジ(-1)
             'クラス個人一括データ
             FileName2 = ""
         Else
@@ -109,6 +111,39 @@ Partial Public Class Chousa
             FileName = ofd.FileName
             If 画面SW = 1 Then FileName1 = FileName
             If 画面SW >= 2 Then FileName2 = FileName
+            FILEOPEN()
+        End If
+    End Sub
+    ''' <summary>
+    ''' The two 前回使用ファイル items open the setup file (FileName3) and the class file
+    ''' (FileName4) that they show, each in the format of its own screen.
+    ''' </summary>
+    Private Sub 前回ファイル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles なしToolStripMenuItem.Click, なしToolStripMenuItem1.Click
+        Dim 名前 As String = IIf(sender Is なしToolStripMenuItem, FileName3, FileName4)
+        If 名前 = "" Then Exit Sub
+        保存済みかどうか確認()
+        If 保存済みSW = 1 Then
+            Dim AA As MsgBoxResult = MessageBox.Show("現在表示されているファイルは保存しますか？",
+            "保存確認", MessageBoxButtons.YesNo,
+            MessageBoxIcon.Question)
+            Select Case AA
+                Case MsgBoxResult.Yes
+                    UWASAVE(0)
+                Case MsgBoxResult.No
+                Case Else
+                    Exit Sub
+            End Select
+        End If
+        Dim 画面 As Integer = 画面SW
+        FileName = 名前
+        If sender Is なしToolStripMenuItem Then
+            FileName1 = 名前
+            画面SW = 1
+            FILEOPEN()
+            画面SW = 画面
+        Else
+            FileName2 = 名前
+            If 画面SW < 2 Then 画面SW = 2
             FILEOPEN()
         End If
     End Sub
@@ -391,6 +426,8 @@ Partial Public Class Chousa
         Dim FS As System.IO.StreamWriter = Nothing
         On Error Resume Next
         FS = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+        ' FILEOPEN ends a field on a quote followed by CR.
+        FS.NewLine = vbCrLf
         If 画面SW < 2 Then
             FS.WriteLine("初期登録")
             FS.WriteLine(S中学名)

@@ -71,6 +71,8 @@ Partial Public Class Chousa
     Private Sub 画面チェンジ(ByVal E)
         ' The current data is saved before 画面SW changes and before the new page loads. An
         ' unmatched tab name keeps the old 画面SW.
+        ' Leaving 個人調査書 keeps its boxes in X, so the grid about to load shows them.
+        If 画面SW = 2 Then DATASAVE(E)
         If TabControl1.SelectedTab.Name = "Tab登録" Then
             個人調査書SAVE(E)
             DATASAVE(E)

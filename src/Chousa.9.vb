@@ -463,4 +463,69 @@ Partial Public Class Chousa
         Next
     End Sub
 
+    Private Sub 貼り付けToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 貼り付けToolStripMenuItem.Click
+        貼付実行(1)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the selected cells to the clipboard as tab- and line-separated text.
+    ''' </summary>
+    Private Sub コピー実行(ByVal E As Object)
+        Dim G As DataGridView = 編集G(E)
+        If G Is Nothing OrElse G.GetCellCount(DataGridViewElementStates.Selected) = 0 Then Exit Sub
+        G.EndEdit()
+        G.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+        Clipboard.SetDataObject(G.GetClipboardContent())
+    End Sub
+
+    ''' <summary>
+    ''' Empties the selected cells that may be edited, keeping their old values for 元に戻す.
+    ''' </summary>
+    Private Sub 削除実行(ByVal E As Object)
+        Dim G As DataGridView = 編集G(E)
+        If G Is Nothing Then Exit Sub
+        G.EndEdit()
+        戻しG = G
+        戻し.Clear()
+        For Each セル As DataGridViewCell In G.SelectedCells
+            If セル.ReadOnly = False Then
+                戻し.Add(New Object() {セル.ColumnIndex, セル.RowIndex, セル.Value})
+                セル.Value = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub コピB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles コピB.Click
+        コピー実行(0)
+    End Sub
+
+    Private Sub コピーToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles コピーToolStripMenuItem.Click
+        コピー実行(1)
+    End Sub
+
+    Private Sub 切取B_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 切取B.Click
+        コピー実行(0)
+        削除実行(0)
+    End Sub
+
+    Private Sub 切り取りToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 切り取りToolStripMenuItem.Click
+        コピー実行(1)
+        削除実行(1)
+    End Sub
+
+    Private Sub 削除ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 削除ToolStripMenuItem.Click
+        削除実行(1)
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the cells that the last paste, cut or delete changed.
+    ''' </summary>
+    Private Sub 元戻ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 元戻ToolStripMenuItem.Click
+        If 戻しG Is Nothing Then Exit Sub
+        For Each 値 As Object() In 戻し
+            戻しG.Item(値(0), 値(1)).Value = 値(2)
+        Next
+        戻し.Clear()
+    End Sub
+
 End Class

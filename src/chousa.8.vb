@@ -671,4 +671,162 @@ Partial Public Class Chousa
         Next
     End Sub
 
+    ''' <summary>
+    ''' Moves to the student whose number NUD1 or NUD2 shows: the current one is saved first, and
+    ''' both boxes then show the new number.
+    ''' </summary>
+    Private Sub 生徒移動(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUD1.KeyUp, NUD1.Leave, NUD1.MouseUp, NUD2.KeyUp, NUD2.Leave, NUD2.MouseUp
+        Dim N As Integer = Val(CType(sender, NumericUpDown).Text)
+        If N < 1 Or N > 1000 Or N = KN Then Exit Sub
+        DATASAVE(0)
+        KN = N
+        NUD1.Value = KN
+        NUD2.Value = KN
+        DATALOAD()
+    End Sub
+
+    Private Sub 氏名_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 氏名.TextChanged
+        氏名2TB.Text = 氏名.Text
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves on to the next field in tab order.
+    ''' </summary>
+    Private Sub 次欄KD(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles K101.KeyDown, K102.KeyDown, K103.KeyDown, K104.KeyDown, K105.KeyDown, K106.KeyDown, K107.KeyDown, K108.KeyDown, K109.KeyDown, K110.KeyDown, _
+            K111.KeyDown, K112.KeyDown, K113.KeyDown, K114.KeyDown, K115.KeyDown, K116.KeyDown, K117.KeyDown, K118.KeyDown, K119.KeyDown, K120.KeyDown, _
+            K121.KeyDown, K122.KeyDown, K123.KeyDown, K124.KeyDown, K125.KeyDown, K126.KeyDown, K127.KeyDown, K128.KeyDown, K129.KeyDown, K130.KeyDown, _
+            K131.KeyDown, K132.KeyDown, K133.KeyDown, K134.KeyDown, K135.KeyDown, K136.KeyDown, K137.KeyDown, K201.KeyDown, K202.KeyDown, K203.KeyDown, _
+            K204.KeyDown, K205.KeyDown, K206.KeyDown, K207.KeyDown, K208.KeyDown, K209.KeyDown, K210.KeyDown, K211.KeyDown, K212.KeyDown, K213.KeyDown, _
+            K214.KeyDown, K215.KeyDown, K216.KeyDown, K217.KeyDown, K218.KeyDown, K219.KeyDown, K220.KeyDown, K221.KeyDown, K222.KeyDown, K223.KeyDown, _
+            K224.KeyDown, K225.KeyDown, K226.KeyDown, K227.KeyDown, K228.KeyDown, K229.KeyDown, K230.KeyDown, K231.KeyDown, K232.KeyDown, K233.KeyDown, _
+            K234.KeyDown, K235.KeyDown, K236.KeyDown, K237.KeyDown, K301.KeyDown, K302.KeyDown, K303.KeyDown, K304.KeyDown, K305.KeyDown, K306.KeyDown, _
+            K307.KeyDown, K308.KeyDown, K309.KeyDown, K310.KeyDown, K311.KeyDown, K312.KeyDown, K313.KeyDown, K314.KeyDown, K315.KeyDown, K316.KeyDown, _
+            K317.KeyDown, K318.KeyDown, K319.KeyDown, K320.KeyDown, K321.KeyDown, K322.KeyDown, K323.KeyDown, K324.KeyDown, K325.KeyDown, K326.KeyDown, _
+            K327.KeyDown, K328.KeyDown, K329.KeyDown, K330.KeyDown, K331.KeyDown, K332.KeyDown, K333.KeyDown, K334.KeyDown, K335.KeyDown, K336.KeyDown, _
+            K337.KeyDown, T101.KeyDown, T102.KeyDown, T103.KeyDown, T104.KeyDown, T105.KeyDown, T106.KeyDown, T107.KeyDown, T108.KeyDown, T109.KeyDown, _
+            T201.KeyDown, T202.KeyDown, T203.KeyDown, T204.KeyDown, T205.KeyDown, T206.KeyDown, T207.KeyDown, T208.KeyDown, T209.KeyDown, T301.KeyDown, _
+            T302.KeyDown, T303.KeyDown, T304.KeyDown, T305.KeyDown, T306.KeyDown, T307.KeyDown, T308.KeyDown, T309.KeyDown, SN1.KeyDown, SN2.KeyDown, _
+            SN3.KeyDown, SN4.KeyDown, SN5.KeyDown, SN6.KeyDown, SN7.KeyDown, SN8.KeyDown, SN9.KeyDown, SN10.KeyDown, SN11.KeyDown, SN12.KeyDown, _
+            SN13.KeyDown, SN14.KeyDown, SN15.KeyDown, SN16.KeyDown, SN17.KeyDown, SN18.KeyDown, SN19.KeyDown, SN20.KeyDown, SN21.KeyDown, SN22.KeyDown, _
+            SN23.KeyDown, SN24.KeyDown, SN25.KeyDown, SN26.KeyDown, SN27.KeyDown, SN28.KeyDown, SN29.KeyDown, SN30.KeyDown, SN31.KeyDown, SN32.KeyDown, _
+            SN33.KeyDown, SN34.KeyDown, SN35.KeyDown, SN36.KeyDown, SN37.KeyDown, SN38.KeyDown, SN39.KeyDown, SN40.KeyDown, SN41.KeyDown, SN42.KeyDown, _
+            SN43.KeyDown, SN44.KeyDown, SN45.KeyDown, SN46.KeyDown, SN47.KeyDown, SN48.KeyDown, ふりがな.KeyDown, コース.KeyDown, 一覧表番号TB.KeyDown, 中学住所1.KeyDown, _
+            中学住所2.KeyDown, 中学名.KeyDown, 中学電話番号.KeyDown, 出願校CB.KeyDown, 出願種別CB.KeyDown, 卒年.KeyDown, 卒月.KeyDown, 卒日.KeyDown, 印鑑TB2.KeyDown, 印鑑TB3.KeyDown, _
+            印鑑TB4.KeyDown, 受検学科CB.KeyDown, 受検番号TB.KeyDown, 性別CB.KeyDown, 校長.KeyDown, 校長名CB.KeyDown, 欠数1.KeyDown, 欠数2.KeyDown, 欠数3.KeyDown, 氏名.KeyDown, _
+            生年.KeyDown, 生月.KeyDown, 生日.KeyDown, 記載年.KeyDown, 記載月.KeyDown, 記載日.KeyDown, 課程CB.KeyDown, 転学名TB.KeyDown, 転月.KeyDown, 転日.KeyDown, _
+            郵便1.KeyDown, 郵便2.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Enter
+                SelectNextControl(sender, True, True, True, True)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Fills a combo box's list with the non-empty values, keeping the text it shows.
+    ''' </summary>
+    Private Sub 候補セット(ByVal CB As ComboBox, ByVal ParamArray 候補() As String)
+        Dim 表示 As String = CB.Text
+        CB.Items.Clear()
+        For Each S As String In 候補
+            If S <> "" AndAlso Not CB.Items.Contains(S) Then CB.Items.Add(S)
+        Next
+        CB.Text = 表示
+    End Sub
+
+    Private Sub 性別CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 性別CB.Click
+        候補セット(性別CB, "男", "女")
+    End Sub
+
+    Private Sub 課程CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 課程CB.Click
+        候補セット(課程CB, H課程(1, 1), H課程(2, 1), H課程(3, 1))
+    End Sub
+
+    Private Sub 出願種別CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 出願種別CB.Click
+        候補セット(出願種別CB, H出願(1, 1), H出願(2, 1), H出願(3, 1), H出願(4, 1), H出願(5, 1))
+    End Sub
+
+    Private Sub 出願校CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 出願校CB.Click
+        Dim 高校(99) As String
+        For N As Integer = 1 To 100
+            高校(N - 1) = H高校(N, 1)
+        Next
+        候補セット(出願校CB, 高校)
+    End Sub
+
+    ''' <summary>
+    ''' The 学科 registered for the chosen high school; an entry "学科/コース" holds its course.
+    ''' </summary>
+    Private Sub 受検学科CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 受検学科CB.Click
+        Dim 学科(9) As String
+        For N As Integer = 1 To 100
+            If H高校(N, 1) <> "" And H高校(N, 1) = 出願校CB.Text Then
+                For J2 As Integer = 2 To 11
+                    学科(J2 - 2) = H高校(N, J2)
+                Next
+                Exit For
+            End If
+        Next
+        候補セット(受検学科CB, 学科)
+    End Sub
+
+    Private Sub 受検学科CB_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 受検学科CB.SelectedIndexChanged
+        If 受検学科CB.SelectedIndex < 0 Then Exit Sub
+        Dim 学科() As String = 受検学科CB.SelectedItem.ToString.Split("/"c)
+        If 学科.Length > 1 Then
+            コース.Text = 学科(1)
+            受検学科CB.Text = 学科(0)
+        Else
+            コース.Text = ""
+        End If
+    End Sub
+
+    Private Sub 学校名CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 学校名CB.Click
+        候補セット(学校名CB, S中学名)
+    End Sub
+
+    Private Sub 校長名CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 校長名CB.Click
+        候補セット(校長名CB, S校長)
+    End Sub
+
+    ''' <summary>
+    ''' 全員4BT: the 卒業 date of the screen (年号, 年, 月, 日) goes to every student with a name;
+    ''' 全員3BT does the same with the 記載 date.
+    ''' </summary>
+    Private Sub 全員BT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 全員4BT.Click, 全員3BT.Click
+        DATASAVE(0)
+        Dim 始 As Integer = IIf(sender Is 全員4BT, 17, 41)
+        Dim 終 As Integer = IIf(sender Is 全員4BT, 20, 43)
+        For N As Integer = 1 To 1000
+            If Trim(X(N, 3)) <> "" Then
+                For C As Integer = 始 To 終
+                    X(N, C) = X(KN, C)
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Of each pair 令和/平成, 卒業/卒見込 and 転編入学/転学 only one stays checked.
+    ''' </summary>
+    Private Sub 対CHB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 令和CHB.CheckedChanged, 平成CHB.CheckedChanged, 卒業CHB.CheckedChanged, 卒見込CHB.CheckedChanged, 転編入学CHB.CheckedChanged, 転学CHB.CheckedChanged
+        If CType(sender, CheckBox).Checked = False Then Exit Sub
+        If sender Is 令和CHB Then 平成CHB.Checked = False
+        If sender Is 平成CHB Then 令和CHB.Checked = False
+        If sender Is 卒業CHB Then 卒見込CHB.Checked = False
+        If sender Is 卒見込CHB Then 卒業CHB.Checked = False
+        If sender Is 転編入学CHB Then 転学CHB.Checked = False
+        If sender Is 転学CHB Then 転編入学CHB.Checked = False
+    End Sub
+
+    ''' <summary>
+    ''' The checked font size of each group is kept in RBTSW(1 to 3), which 情報保管 saves.
+    ''' </summary>
+    Private Sub RBT_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBT0.CheckedChanged, RBT1.CheckedChanged, RBT2.CheckedChanged, RBT3.CheckedChanged, RBT4.CheckedChanged, RBT20.CheckedChanged, RBT21.CheckedChanged, RBT22.CheckedChanged, RBT23.CheckedChanged, RBT24.CheckedChanged, RBT30.CheckedChanged, RBT31.CheckedChanged, RBT32.CheckedChanged, RBT33.CheckedChanged, RBT34.CheckedChanged
+        Dim RB As RadioButton = sender
+        If RB.Checked = False Then Exit Sub
+        If RB.Parent Is Panel1 Then RBTSW(1) = RB.Text
+        If RB.Parent Is Panel2 Then RBTSW(2) = RB.Text
+        If RB.Parent Is Panel3 Then RBTSW(3) = RB.Text
+    End Sub
+
 End Class
