@@ -739,9 +739,9 @@ Partial Class Chousa
         Me.Panel1.Controls.Add(Me.RBT2)
         Me.Panel1.Controls.Add(Me.RBT3)
         Me.Panel1.Controls.Add(Me.RBT4)
-        Me.Panel1.Location = New System.Drawing.Point(750, 204)
+        Me.Panel1.Location = New System.Drawing.Point(732, 204)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(150, 44)
+        Me.Panel1.Size = New System.Drawing.Size(172, 44)
         Me.Panel1.TabIndex = 1900
         '
         'LB101
@@ -765,7 +765,7 @@ Partial Class Chousa
         'RBT1
         '
         Me.RBT1.AutoSize = True
-        Me.RBT1.Location = New System.Drawing.Point(32, 20)
+        Me.RBT1.Location = New System.Drawing.Point(37, 20)
         Me.RBT1.Name = "RBT1"
         Me.RBT1.Size = New System.Drawing.Size(29, 16)
         Me.RBT1.TabIndex = 1903
@@ -774,7 +774,7 @@ Partial Class Chousa
         'RBT2
         '
         Me.RBT2.AutoSize = True
-        Me.RBT2.Location = New System.Drawing.Point(61, 20)
+        Me.RBT2.Location = New System.Drawing.Point(71, 20)
         Me.RBT2.Name = "RBT2"
         Me.RBT2.Size = New System.Drawing.Size(29, 16)
         Me.RBT2.TabIndex = 1904
@@ -783,7 +783,7 @@ Partial Class Chousa
         'RBT3
         '
         Me.RBT3.AutoSize = True
-        Me.RBT3.Location = New System.Drawing.Point(90, 20)
+        Me.RBT3.Location = New System.Drawing.Point(105, 20)
         Me.RBT3.Name = "RBT3"
         Me.RBT3.Size = New System.Drawing.Size(29, 16)
         Me.RBT3.TabIndex = 1905
@@ -792,7 +792,7 @@ Partial Class Chousa
         'RBT4
         '
         Me.RBT4.AutoSize = True
-        Me.RBT4.Location = New System.Drawing.Point(119, 20)
+        Me.RBT4.Location = New System.Drawing.Point(139, 20)
         Me.RBT4.Name = "RBT4"
         Me.RBT4.Size = New System.Drawing.Size(29, 16)
         Me.RBT4.TabIndex = 1906
@@ -806,9 +806,9 @@ Partial Class Chousa
         Me.Panel2.Controls.Add(Me.RBT22)
         Me.Panel2.Controls.Add(Me.RBT23)
         Me.Panel2.Controls.Add(Me.RBT24)
-        Me.Panel2.Location = New System.Drawing.Point(750, 444)
+        Me.Panel2.Location = New System.Drawing.Point(732, 444)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(150, 44)
+        Me.Panel2.Size = New System.Drawing.Size(172, 44)
         Me.Panel2.TabIndex = 1910
         '
         'LB102
@@ -832,7 +832,7 @@ Partial Class Chousa
         'RBT21
         '
         Me.RBT21.AutoSize = True
-        Me.RBT21.Location = New System.Drawing.Point(32, 20)
+        Me.RBT21.Location = New System.Drawing.Point(37, 20)
         Me.RBT21.Name = "RBT21"
         Me.RBT21.Size = New System.Drawing.Size(29, 16)
         Me.RBT21.TabIndex = 1913
@@ -841,7 +841,7 @@ Partial Class Chousa
         'RBT22
         '
         Me.RBT22.AutoSize = True
-        Me.RBT22.Location = New System.Drawing.Point(61, 20)
+        Me.RBT22.Location = New System.Drawing.Point(71, 20)
         Me.RBT22.Name = "RBT22"
         Me.RBT22.Size = New System.Drawing.Size(29, 16)
         Me.RBT22.TabIndex = 1914
@@ -850,7 +850,7 @@ Partial Class Chousa
         'RBT23
         '
         Me.RBT23.AutoSize = True
-        Me.RBT23.Location = New System.Drawing.Point(90, 20)
+        Me.RBT23.Location = New System.Drawing.Point(105, 20)
         Me.RBT23.Name = "RBT23"
         Me.RBT23.Size = New System.Drawing.Size(29, 16)
         Me.RBT23.TabIndex = 1915
@@ -859,7 +859,7 @@ Partial Class Chousa
         'RBT24
         '
         Me.RBT24.AutoSize = True
-        Me.RBT24.Location = New System.Drawing.Point(119, 20)
+        Me.RBT24.Location = New System.Drawing.Point(139, 20)
         Me.RBT24.Name = "RBT24"
         Me.RBT24.Size = New System.Drawing.Size(29, 16)
         Me.RBT24.TabIndex = 1916
@@ -873,9 +873,9 @@ Partial Class Chousa
         Me.Panel3.Controls.Add(Me.RBT32)
         Me.Panel3.Controls.Add(Me.RBT33)
         Me.Panel3.Controls.Add(Me.RBT34)
-        Me.Panel3.Location = New System.Drawing.Point(750, 1150)
+        Me.Panel3.Location = New System.Drawing.Point(732, 1150)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(150, 44)
+        Me.Panel3.Size = New System.Drawing.Size(172, 44)
         Me.Panel3.TabIndex = 1920
         '
         'LB103
@@ -899,7 +899,7 @@ Partial Class Chousa
         'RBT31
         '
         Me.RBT31.AutoSize = True
-        Me.RBT31.Location = New System.Drawing.Point(32, 20)
+        Me.RBT31.Location = New System.Drawing.Point(37, 20)
         Me.RBT31.Name = "RBT31"
         Me.RBT31.Size = New System.Drawing.Size(29, 16)
         Me.RBT31.TabIndex = 1923
@@ -908,7 +908,7 @@ Partial Class Chousa
         'RBT32
         '
         Me.RBT32.AutoSize = True
-        Me.RBT32.Location = New System.Drawing.Point(61, 20)
+        Me.RBT32.Location = New System.Drawing.Point(71, 20)
         Me.RBT32.Name = "RBT32"
         Me.RBT32.Size = New System.Drawing.Size(29, 16)
         Me.RBT32.TabIndex = 1924
@@ -917,7 +917,7 @@ Partial Class Chousa
         'RBT33
         '
         Me.RBT33.AutoSize = True
-        Me.RBT33.Location = New System.Drawing.Point(90, 20)
+        Me.RBT33.Location = New System.Drawing.Point(105, 20)
         Me.RBT33.Name = "RBT33"
         Me.RBT33.Size = New System.Drawing.Size(29, 16)
         Me.RBT33.TabIndex = 1925
@@ -926,7 +926,7 @@ Partial Class Chousa
         'RBT34
         '
         Me.RBT34.AutoSize = True
-        Me.RBT34.Location = New System.Drawing.Point(119, 20)
+        Me.RBT34.Location = New System.Drawing.Point(139, 20)
         Me.RBT34.Name = "RBT34"
         Me.RBT34.Size = New System.Drawing.Size(29, 16)
         Me.RBT34.TabIndex = 1926
@@ -935,10 +935,11 @@ Partial Class Chousa
         '支援CHB
         '
         Me.支援CHB.AutoSize = True
-        Me.支援CHB.Location = New System.Drawing.Point(838, 122)
+        Me.支援CHB.Location = New System.Drawing.Point(754, 179)
         Me.支援CHB.Name = "支援CHB"
-        Me.支援CHB.Size = New System.Drawing.Size(15, 14)
+        Me.支援CHB.Size = New System.Drawing.Size(108, 16)
         Me.支援CHB.TabIndex = 1930
+        Me.支援CHB.Text = "特別な教育課程"
         Me.ToolTip.SetToolTip(Me.支援CHB, "特別な教育課程による生徒は○")
         '
         'SN48
