@@ -322,6 +322,13 @@ Partial Public Class Chousa
             Next
         End If
 
+        ' An empty cell gives Nothing; X keeps "" there, as 空文字セット leaves it, for the readers
+        ' that call String members on its fields (printing).
+        For K = 1 To 1000
+            For I = 1 To 273
+                If X(K, I) Is Nothing Then X(K, I) = ""
+            Next
+        Next
         ' KN is forced back to 1 when it falls outside 1 to 1000, the row range X is filled over,
         ' before DATALOAD runs.
         If KN < 1 Or KN > 1000 Then KN = 1

@@ -291,6 +291,15 @@ Public Class ChousaTests
         Assert.Equal("あおき はじめ", c.ふりがな.Text)
         Assert.Equal("C", c.K137.Text)
         Assert.Equal("福祉", c.総合学習TB.Text)
+        ' Empty cells leave "" in X, which printing reads with String members.
+        Assert.Equal("", c.X(2, 12))
+        ' New on a grid screen empties the grid too, so leaving it keeps the new file empty.
+        c.TabControl1.SelectTab(Tab基本)
+        c.XH = CType(c.X.Clone(), String(,))
+        CallOn(c, "NewFile", c, EventArgs.Empty)
+        Assert.Equal("", c.基本G(3, 0).Value)
+        c.TabControl1.SelectTab(Tab個人)
+        Assert.Equal("", c.X(1, 3))
         c.Dispose()
         m.Dispose()
     End Sub
