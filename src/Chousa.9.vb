@@ -427,7 +427,7 @@ Partial Public Class Chousa
     ''' the grid of the current screen; on 登録 the one of its two grids that has the focus.
     ''' </summary>
     Private Function 編集G(ByVal E As Object) As DataGridView
-        If E = 1 Then Return TryCast(ContextMenuStrip1.SourceControl, DataGridView)
+        If E = 1 AndAlso TypeOf ContextMenuStrip1.SourceControl Is DataGridView Then Return ContextMenuStrip1.SourceControl
         If 画面SW = 1 Then
             If 高校G.ContainsFocus Then Return 高校G
             Return クラスG

@@ -332,6 +332,13 @@ Public Class ChousaTests
         c.TabControl1.SelectTab(Tab個人)
         Move(c, 3)
         Assert.Equal("5", c.T101.Text)
+        ' On 登録 the commands work on the grid that has the focus.
+        c.TabControl1.SelectTab(Tab登録)
+        c.高校G.Focus()
+        c.高校G.CurrentCell = c.高校G(1, 4)
+        c.貼り付けToolStripMenuItem.PerformClick()
+        Assert.Equal("A", c.高校G(2, 4).Value)
+        Assert.Null(c.クラスG(2, 4).Value)
         c.Dispose()
         m.Dispose()
     End Sub
