@@ -1,7 +1,7 @@
 Partial Public Class Tuuti
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Lets the form see keys before the focused control handles them.
         Me.KeyPreview = True
         AddHandler Me.KeyDown, AddressOf Form1_KeyDown

@@ -7,7 +7,7 @@ Partial Public Class Tuuti
     ''' Builds the columns of all seven grids from three tables, adds the rows, restores settings
     ''' from the local text file, and sets the criteria and activity texts, in that order.
     ''' </summary>
-    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MDIParent_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 0 while building the separate grids, 1 while rebuilding everything into 総合G.
         Dim akey As Object
         akey = 0
@@ -951,6 +951,107 @@ Partial Public Class Tuuti
         End If
         観点様子表示()
 
+    End Sub
+
+    ''' <summary>
+    ''' Sizes the arrays that Load, the screens and print index, once. CHR344 stands in for a quote
+    ''' inside a field, because MYSAVE ends each field with a quote.
+    ''' </summary>
+    Private Sub GRA3()
+        ReDim 観点(37), 様子(13), RBTSW(20), COUNTSTART(1000)
+        CHR34 = Chr(34)
+        CHR344 = ChrW(&HFF02)
+    End Sub
+
+    Private Sub 空文字セット()
+        If X Is Nothing Then ReDim X(1000, 700), XH(1000, 700)
+        For K = 0 To 1000
+            For I = 0 To 700
+                X(K, I) = "" : XH(K, I) = ""
+            Next
+        Next
+    End Sub
+
+    Private Sub 成績1SET(ByVal IJ0 As Object, ByVal IJ1 As Object, ByVal IJ2 As Object, ByVal IJ3 As Object, ByVal IJ4 As Object, ByVal 総合SW As Object, ByVal KP As Object)
+        成績列SET(成績1G, "１学期", IJ0, IJ1, IJ2, IJ3, IJ4, 総合SW, KP)
+    End Sub
+
+    Private Sub 成績2SET(ByVal IJ0 As Object, ByVal IJ1 As Object, ByVal IJ2 As Object, ByVal IJ3 As Object, ByVal IJ4 As Object, ByVal 総合SW As Object, ByVal KP As Object)
+        成績列SET(成績2G, "２学期", IJ0, IJ1, IJ2, IJ3, IJ4, 総合SW, KP)
+    End Sub
+
+    Private Sub 成績3SET(ByVal IJ0 As Object, ByVal IJ1 As Object, ByVal IJ2 As Object, ByVal IJ3 As Object, ByVal IJ4 As Object, ByVal 総合SW As Object, ByVal KP As Object)
+        成績列SET(成績3G, "３学期", IJ0, IJ1, IJ2, IJ3, IJ4, 総合SW, KP)
+    End Sub
+
+    Private Sub 学年SET(ByVal IJ0 As Object, ByVal IJ1 As Object, ByVal IJ2 As Object, ByVal IJ3 As Object, ByVal IJ4 As Object, ByVal 総合SW As Object, ByVal KP As Object)
+        成績列SET(学年G, "学年", IJ0, IJ1, IJ2, IJ3, IJ4, 総合SW, KP)
+    End Sub
+
+    ''' <summary>
+    ''' Adds one column to the term's own grid at index K (総合SW = 0), or to 総合G at KP with the
+    ''' term in front of its header (総合SW = 1), styled as the Load tables say.
+    ''' </summary>
+    Private Sub 成績列SET(ByVal G As DataGridView, ByVal 学期 As String, ByVal IJ0 As Object, ByVal IJ1 As Object, ByVal IJ2 As Object, ByVal IJ3 As Object, ByVal IJ4 As Object, ByVal 総合SW As Object, ByVal KP As Object)
+        Dim C As Integer = K
+        If 総合SW = 1 Then
+            G = 総合G : C = KP
+            IJ0 = IJ0.Replace("技術家庭　評定", "技・家　評定").Replace("保健体育　評定", "保・体　評定")
+            If IJ0.Contains("評定") Then IJ0 = 学期 & IJ0 Else IJ0 = 学期 & "　" & IJ0
+        End If
+        G.Columns.Add("", IJ0)
+        G.Columns.Item(C).DividerWidth = IJ1
+        G.Columns.Item(C).Width = IJ2
+        If IJ3 = 0 Then G.Columns.Item(C).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        If IJ4 = "WhiteSmoke" Then
+            G.Columns.Item(C).DefaultCellStyle.BackColor = Color.WhiteSmoke
+            G.Columns.Item(C).DefaultCellStyle.ForeColor = Color.Gray
+        ElseIf IJ4 <> "" And IJ4 <> "-1" Then
+            G.Columns.Item(C).DefaultCellStyle.BackColor = Color.FromName(IJ4)
+        End If
+        G.Columns.Item(C).SortMode = DataGridViewColumnSortMode.NotSortable
+        If IJ1.Contains("+") Then G.Columns.Item(C).ReadOnly = True
+        If IJ2.Contains("+") Then G.Columns.Item(C).Frozen = True
+    End Sub
+
+    Private Sub 印鑑表示111()
+        印鑑表示(印鑑校１年PB, IMGNAME1)
+    End Sub
+
+    Private Sub 印鑑表示112()
+        印鑑表示(校章PB, IMGNAME3)
+    End Sub
+
+    Private Sub 印鑑表示212()
+        印鑑表示(印鑑担PB, IMGNAME4)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the image file in the box. The image is read through a copy, so the file stays free; a
+    ''' name that is empty or cannot be read clears the box.
+    ''' </summary>
+    Private Sub 印鑑表示(ByVal PB As PictureBox, ByVal NAME As String)
+        If PB.Image IsNot Nothing Then PB.Image.Dispose()
+        PB.Image = Nothing
+        If NAME = "" OrElse Not File.Exists(NAME) Then Exit Sub
+        Try
+            Using IMG0 As Image = Image.FromFile(NAME)
+                PB.Image = New Bitmap(IMG0)
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Cycles the screen colour through seven themes, 0 to 6, over the three panels and their tabs.
+    ''' </summary>
+    Private Sub 画面TSL_Click(sender As Object, e As EventArgs) Handles 画面TSL.Click
+        mecolor = mecolor + 1
+        If mecolor > 6 Or mecolor < 0 Then mecolor = 0
+        Dim IRO() As Color = {Color.White, Color.SteelBlue, Color.Linen, Color.DarkSeaGreen, Color.MediumAquamarine, Color.CornflowerBlue, Color.MediumSeaGreen}
+        For Each C As Control In New Control() {Panel1, Panel2, Panel3, Tab表紙, Tab学習状況, Tab出欠活動行動, 印鑑Lb10}
+            C.BackColor = IRO(mecolor)
+        Next
     End Sub
 
 End Class

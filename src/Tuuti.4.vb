@@ -207,6 +207,186 @@ Partial Public Class Tuuti
         Me.Text = "通知表 － " & FileName
     End Sub
 
+    ''' <summary>
+    ''' Names the 必評/必観 box that shows X(, T * 100 + O), O = 1 to 46 in the order of the term grids:
+    ''' each subject's 評定, then its 観点 (国語 five, the others four).
+    ''' </summary>
+    Private Function 成績名(ByVal T As Integer, ByVal O As Integer) As String
+        If O = 1 Then Return "必評" & T & "1"
+        If O <= 6 Then Return "必観" & T & Format(O - 1, "00")
+        If (O - 7) Mod 5 = 0 Then Return "必評" & T & ((O - 7) \ 5 + 2)
+        Return "必観" & T & Format(5 + ((O - 7) \ 5) * 4 + (O - 7) Mod 5, "00")
+    End Function
+
+    ''' <summary>
+    ''' The X field that each student box of 表紙, 学習状況 and 出欠活動行動 holds, built on first use.
+    ''' </summary>
+    Dim 個人欄 As Dictionary(Of TextBox, Integer)
+
+    Private Sub 個人欄SET()
+        If 個人欄 IsNot Nothing Then Exit Sub
+        個人欄 = New Dictionary(Of TextBox, Integer) From {{学級1TB, 2}, {番号1TB, 3}, {氏名TB, 4}, {生年TB, 5}, {生月TB, 6}, {生日TB, 7}, {担任1TB, 67}}
+        For T = 1 To 4
+            For O = 1 To 46
+                個人欄.Add(Controls.Find(成績名(T, O), True)(0), T * 100 + O)
+            Next
+        Next
+        For N = 448 To 547
+            Dim F() As Control = Controls.Find("TB" & N, True)
+            If F.Length > 0 Then 個人欄.Add(F(0), N)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows student KN on the 表紙, 学習状況 and 出欠活動行動 screens and in the boxes beside the
+    ''' toolbar.
+    ''' </summary>
+    Private Sub DATALOAD()
+        個人欄SET()
+        For Each P In 個人欄
+            P.Key.Text = X(KN, P.Value)
+        Next
+        学級表1TB.Text = X(KN, 2) : 番号表1TB.Text = X(KN, 3) : 氏名2TB.Text = X(KN, 4)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps what the 表紙, 学習状況 and 出欠活動行動 screens show in X(KN, ...) and the 観点/様子 texts in
+    ''' 観点()/様子(), which print reads. E = -1, or another screen, keeps nothing.
+    ''' </summary>
+    Private Sub DATASAVE(ByVal E)
+        If E = -1 Or 画面SW < 2 Or 画面SW > 4 Then Exit Sub
+        個人欄SET()
+        For Each P In 個人欄
+            X(KN, P.Value) = P.Key.Text
+        Next
+        出欠計算(KN)
+        For I = 1 To 37
+            観点(I) = Controls.Find("観点" & I & "TB", True)(0).Text
+        Next
+        For I = 1 To 13
+            様子(I) = Controls.Find("様子" & I & "TB", True)(0).Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Each month's 出席 (授業日数 - 出停・忌引 - 欠席) and the year's six totals of student K1, from the
+    ''' months that hold any entry. A student with none keeps them empty.
+    ''' </summary>
+    Private Sub 出欠計算(ByVal K1 As Integer)
+        Dim 計(5) As Integer, 有 As Boolean = False
+        For M = 0 To 11
+            Dim B As Integer = 465 + 6 * M
+            If X(K1, B) & X(K1, B + 1) & X(K1, B + 2) & X(K1, B + 4) & X(K1, B + 5) = "" Then
+                X(K1, B + 3) = ""
+                Continue For
+            End If
+            有 = True
+            X(K1, B + 3) = (日数(X(K1, B)) - 日数(X(K1, B + 1)) - 日数(X(K1, B + 2))).ToString
+            For O = 0 To 5
+                計(O) = 計(O) + 日数(X(K1, B + O))
+            Next
+        Next
+        For O = 0 To 5
+            If 有 Then X(K1, 537 + O) = 計(O).ToString Else X(K1, 537 + O) = ""
+        Next
+    End Sub
+
+    Private Function 日数(ByVal S As String) As Integer
+        Return Val(StrConv(S, VbStrConv.Narrow))
+    End Function
+
+    ''' <summary>
+    ''' The X field of column C of the grid of screen SW, or 0 for none. 総合G (11) joins 基本 (0-19),
+    ''' the three terms (20-163), the year (164-209) and 出欠 (210-288).
+    ''' </summary>
+    Private Function 列X(ByVal SW As Integer, ByVal C As Integer) As Integer
+        If SW = 11 Then
+            If C < 20 Then Return 列X(5, C)
+            If C < 164 Then Return 列X(6 + (C - 20) \ 48, (C - 20) Mod 48 + 4)
+            If C < 210 Then Return 列X(9, C - 160)
+            Return 列X(10, C - 206)
+        End If
+        If C = 0 Then Return 0
+        If C <= 3 Then Return C + 1
+        Select Case SW
+            Case 5
+                If C <= 6 Then Return C + 1
+                If C = 7 Then Return 67
+                Return C + 443
+            Case 6, 7, 8
+                If C <= 49 Then Return C + 97 + (SW - 6) * 100
+                If C = 50 Then Return 442 + SW
+                Return 539 + SW
+            Case 9
+                Return C + 397
+            Case 10
+                If C <= 81 Then Return C + 461
+                Return 543
+        End Select
+        Return 0
+    End Function
+
+    Private Function 画面G() As DataGridView
+        Return New DataGridView() {基本G, 成績1G, 成績2G, 成績3G, 学年G, 出欠G, 総合G}(画面SW - 5)
+    End Function
+
+    ''' <summary>
+    ''' Keeps the grid of the current screen (5 to 11) in X, Chr(2) in a cell back to CR LF. On the
+    ''' 出欠 and 総合 screens the 出席 days and totals are worked out again and shown. E = -1 keeps nothing.
+    ''' </summary>
+    Private Sub 個人学籍SAVE(ByVal E)
+        If E = -1 Or 画面SW < 5 Or 画面SW > 11 Then Exit Sub
+        Dim G As DataGridView = 画面G()
+        G.EndEdit()
+        For K1 = 1 To 1000
+            For C = 1 To G.Columns.Count - 1
+                Dim N As Integer = 列X(画面SW, C)
+                If N > 0 Then X(K1, N) = ("" & G.Item(C, K1 - 1).Value).Replace(Chr(2), vbCrLf)
+            Next
+            If 画面SW >= 10 Then
+                出欠計算(K1)
+                For C = 1 To G.Columns.Count - 1
+                    Dim N As Integer = 列X(画面SW, C)
+                    If N >= 465 And N <= 542 And (N - 465) Mod 6 = 3 Or N >= 537 And N <= 542 Then G.Item(C, K1 - 1).Value = X(K1, N)
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows X in the grid of the current screen (5 to 11), a line break in a field as Chr(2).
+    ''' </summary>
+    Private Sub 個人学籍LOAD()
+        If 画面SW < 5 Or 画面SW > 11 Then Exit Sub
+        Dim G As DataGridView = 画面G()
+        For K1 = 1 To 1000
+            For C = 1 To G.Columns.Count - 1
+                Dim N As Integer = 列X(画面SW, C)
+                If N > 0 Then G.Item(C, K1 - 1).Value = X(K1, N).Replace(vbCrLf, Chr(2))
+            Next
+        Next
+    End Sub
+
+    Private Sub TabControl1_Click(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged, TabControl1.Click
+        画面チェンジ(0)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the screen being left, sets 画面SW from the tab (its place among the 11 tabs), shows the
+    ''' new screen and the toolbar buttons it uses. E = -1 keeps nothing (a file was just read).
+    ''' </summary>
+    Private Sub 画面チェンジ(ByVal E)
+        DATASAVE(E)
+        個人学籍SAVE(E)
+        画面SW = Array.IndexOf(New String() {"Tab登録", "Tab表紙", "Tab学習状況", "Tab出欠活動行動", "Tab基本データ", "Tab1学期成績", "Tab2学期成績", "Tab3学期成績", "Tab学年", "Tab出欠", "Tab総合"}, TabControl1.SelectedTab.Name) + 1
+        If 画面SW <= 4 Then DATALOAD() Else 個人学籍LOAD()
+        切取B.Visible = 画面SW >= 5 : コピB.Visible = 画面SW >= 5 : 貼付B.Visible = 画面SW >= 5
+        切貼印刷B.Visible = 画面SW >= 6 And 画面SW <= 9 : 切貼印刷Preview.Visible = 切貼印刷B.Visible : 切貼寸法B.Visible = 切貼印刷B.Visible
+        PrintB.Visible = 画面SW <> 10 : PrintTSMI.Visible = PrintB.Visible : PreviewB.Visible = PrintB.Visible : PreviewTSMI.Visible = PrintB.Visible
+        NUD2.Visible = 画面SW <= 4 : 学級表1TB.Visible = NUD2.Visible : 番号表1TB.Visible = NUD2.Visible : 氏名2TB.Visible = NUD2.Visible
+        Me.Text = "通知表 － " & FileName2
+    End Sub
+
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveTSMI.Click, SaveB.Click
         UWASAVE(1)
     End Sub
@@ -375,6 +555,36 @@ Private Sub MYSAVE()
     保存済みSW = 0
 End Sub
 
+    ''' <summary>
+    ''' Writes the settings file that Load reads, line for line (56 lines). The file names of the last
+    ''' session stay until another file is opened or saved.
+    ''' </summary>
+    Private Sub 情報保管()
+        On Error Resume Next
+        If Me.WindowState = FormWindowState.Maximized Then MAXMIN = 1 Else MAXMIN = 0
+        Dim CHB() As CheckBox = {表紙外枠CHB, 通知表CHB, 修了証CHB, 印刷外枠CHB, 印刷１学期CHB, 印刷２学期CHB, 印刷３学期CHB, 生徒会前CHB, 生徒会後CHB, 教科CHB, 選択CHB, 出欠備考CHB, 部活動CHB, その他CHB, 印刷氏名CHB}
+        For I = 1 To 15
+            If CHB(I - 1).Checked Then RBTSW(I) = "1" Else RBTSW(I) = "0"
+        Next
+        Dim sw As System.IO.StreamWriter = Nothing
+        sw = New System.IO.StreamWriter(WINFOR & ":\S4930\fileTyuTuutiGunma.txt", False, System.Text.Encoding.Default)
+        If FileName1 <> "" Then sw.WriteLine(FileName1) Else sw.WriteLine(FileName3)
+        If FileName2 <> "" Then sw.WriteLine(FileName2) Else sw.WriteLine(FileName4)
+        For Each L In New String() {印鑑校長TB.Text, 印鑑校長サイズTB.Text, 印鑑校長左右TB.Text, 印鑑校長上下TB.Text, IMGNAME2, IMGBIG2, "", "",
+                                    校章TB.Text, 校章サイズTB.Text, 校章左右TB.Text, 校章上下TB.Text, 印鑑担TB.Text, 印鑑担サイズTB.Text, 印鑑担左右TB.Text, 印鑑担上下TB.Text,
+                                    IMGNAME5, IMGBIG5, "", "", IMGNAME6, IMGBIG6, "", ""}
+            sw.WriteLine(L)
+        Next
+        For I = 1 To 20
+            sw.WriteLine(RBTSW(I))
+        Next
+        For Each L In New String() {上下TB.Text, 左右TB.Text, 上下TB2.Text, 左右TB2.Text, 上下TB3.Text, 左右TB3.Text, MAXMIN, mecolor, 横切寸法, 縦切寸法}
+            sw.WriteLine(L)
+        Next
+        sw.Close()
+        sw.Dispose()
+    End Sub
+
     Private Sub 保存済みかどうか確認()
         If 画面SW >= 2 And 画面SW <= 4 Then Call DATASAVE(0)
         If 画面SW >= 5 And 画面SW <= 11 Then Call 個人学籍SAVE(0)
@@ -393,7 +603,7 @@ End Sub
         Me.Close()
     End Sub
 
-    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call 情報保管()
         Call 保存済みかどうか確認()
         Dim dr, dr2 As DialogResult
