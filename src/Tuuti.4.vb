@@ -260,12 +260,26 @@ Partial Public Class Tuuti
             X(KN, P.Value) = P.Key.Text
         Next
         出欠計算(KN)
+        観点様子SAVE()
+    End Sub
+
+    Private Sub 観点様子SAVE()
         For I = 1 To 37
             観点(I) = Controls.Find("観点" & I & "TB", True)(0).Text
         Next
         For I = 1 To 13
             様子(I) = Controls.Find("様子" & I & "TB", True)(0).Text
         Next
+    End Sub
+
+    ''' <summary>
+    ''' An edited 観点 or 様子 text goes into 観点()/様子() and the grid headers at once, and marks the
+    ''' file unsaved.
+    ''' </summary>
+    Private Sub 観点TB_Leave(sender As Object, e As EventArgs) Handles 観点1TB.Leave, 観点2TB.Leave, 観点3TB.Leave, 観点4TB.Leave, 観点5TB.Leave, 観点6TB.Leave, 観点7TB.Leave, 観点8TB.Leave, 観点9TB.Leave, 観点10TB.Leave, 観点11TB.Leave, 観点12TB.Leave, 観点13TB.Leave, 観点14TB.Leave, 観点15TB.Leave, 観点16TB.Leave, 観点17TB.Leave, 観点18TB.Leave, 観点19TB.Leave, 観点20TB.Leave, 観点21TB.Leave, 観点22TB.Leave, 観点23TB.Leave, 観点24TB.Leave, 観点25TB.Leave, 観点26TB.Leave, 観点27TB.Leave, 観点28TB.Leave, 観点29TB.Leave, 観点30TB.Leave, 観点31TB.Leave, 観点32TB.Leave, 観点33TB.Leave, 観点34TB.Leave, 観点35TB.Leave, 観点36TB.Leave, 観点37TB.Leave, 様子1TB.Leave, 様子2TB.Leave, 様子3TB.Leave, 様子4TB.Leave, 様子5TB.Leave, 様子6TB.Leave, 様子7TB.Leave, 様子8TB.Leave, 様子9TB.Leave, 様子10TB.Leave, 様子11TB.Leave, 様子12TB.Leave, 様子13TB.Leave
+        If sender.Modified Then 保存済みSW = 1 : sender.Modified = False
+        観点様子SAVE()
+        観点様子表示()
     End Sub
 
     ''' <summary>
@@ -387,6 +401,95 @@ Partial Public Class Tuuti
         Me.Text = "通知表 － " & FileName2
     End Sub
 
+    ''' <summary>
+    ''' A typed attendance figure recomputes the student's 出席 days and the year's totals on screen.
+    ''' </summary>
+    Private Sub 出欠TB_KeyUp(sender As Object, e As EventArgs) Handles TB465.KeyUp, TB466.KeyUp, TB467.KeyUp, TB469.KeyUp, TB470.KeyUp, TB471.KeyUp, TB472.KeyUp, TB473.KeyUp, TB475.KeyUp, TB476.KeyUp, TB477.KeyUp, TB478.KeyUp, TB479.KeyUp, TB481.KeyUp, TB482.KeyUp, TB483.KeyUp, TB484.KeyUp, TB485.KeyUp, TB487.KeyUp, TB488.KeyUp, TB489.KeyUp, TB490.KeyUp, TB491.KeyUp, TB493.KeyUp, TB494.KeyUp, TB495.KeyUp, TB496.KeyUp, TB497.KeyUp, TB499.KeyUp, TB500.KeyUp, TB501.KeyUp, TB502.KeyUp, TB503.KeyUp, TB505.KeyUp, TB506.KeyUp, TB507.KeyUp, TB508.KeyUp, TB509.KeyUp, TB511.KeyUp, TB512.KeyUp, TB513.KeyUp, TB514.KeyUp, TB515.KeyUp, TB517.KeyUp, TB518.KeyUp, TB519.KeyUp, TB520.KeyUp, TB521.KeyUp, TB523.KeyUp, TB524.KeyUp, TB525.KeyUp, TB526.KeyUp, TB527.KeyUp, TB529.KeyUp, TB530.KeyUp, TB531.KeyUp, TB532.KeyUp, TB533.KeyUp, TB535.KeyUp, TB536.KeyUp
+        X(KN, Val(sender.Name.Substring(2))) = sender.Text
+        出欠計算(KN)
+        For N = 468 To 542
+            If (N - 465) Mod 6 = 3 Or N >= 537 Then Controls.Find("TB" & N, True)(0).Text = X(KN, N)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The boxes beside the toolbar follow the student's 組, 番号 and 氏名 as they are typed; the cover's
+    ''' school name follows 学校名1TB.
+    ''' </summary>
+    Private Sub 氏名TB_KeyUp(sender As Object, e As EventArgs) Handles 氏名TB.KeyUp, 番号1TB.TextChanged, 学級1TB.TextChanged, 学校名1TB.TextChanged
+        氏名2TB.Text = 氏名TB.Text : 番号表1TB.Text = 番号1TB.Text : 学級表1TB.Text = 学級1TB.Text
+        If 学校名1TB.Text <> "" Then 通知表＿中学名.Text = 学校名1TB.Text
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the student on screen and shows student K1 (1 to 1000) on the student screens.
+    ''' </summary>
+    Private Sub 移動(ByVal K1 As Integer)
+        If K1 < 1 Or K1 > 1000 Then Exit Sub
+        DATASAVE(0)
+        KN = K1 : NUD1.Text = K1.ToString : NUD2.Text = K1.ToString
+        DATALOAD()
+    End Sub
+
+    Private Sub NUD1_KeyUp(sender As Object, e As EventArgs) Handles NUD1.KeyUp, NUD1.Leave, NUD1.MouseUp, NUD2.KeyUp, NUD2.Leave, NUD2.MouseUp
+        If Val(sender.Text) <> KN Then 移動(Val(sender.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Jumps to the first student of the class chosen in クラスCB (student 1 when none is chosen).
+    ''' </summary>
+    Private Sub 先頭者BT_Click(sender As Object, e As EventArgs) Handles 先頭者BT.Click, クラスCB.TextChanged
+        If クラスCB.Text = "" Then 移動(1) : Exit Sub
+        For K1 = 1 To 1000
+            If X(K1, 2) <> "" And 日数(X(K1, 2)) = Val(クラスCB.Text) Then 移動(K1) : Exit Sub
+        Next
+    End Sub
+
+    Private Sub 担任全員BT_Click(sender As Object, e As EventArgs) Handles 担任全員BT.Click
+        If MsgBox("全員に 担任名(" + 担任1TB.Text.TrimEnd + ") を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then Exit Sub
+        全員入力(67)
+    End Sub
+
+    Private Sub 授業日数全員BT_Click(sender As Object, e As EventArgs) Handles 授業日数全員BT.Click
+        If MsgBox("全員に 授業日数 を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then Exit Sub
+        For M = 0 To 11
+            全員入力(465 + 6 * M)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Copies field N of the student on screen to every student with a name, and works out their
+    ''' attendance again.
+    ''' </summary>
+    Private Sub 全員入力(ByVal N As Integer)
+        DATASAVE(0)
+        For I = 1 To 1000
+            If X(I, 4) <> "" Then
+                X(I, N) = X(KN, N).TrimEnd
+                出欠計算(I)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Opens the file that the recent-file item shows, after the same save question as OpenFile.
+    ''' </summary>
+    Private Sub なしToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles なしToolStripMenuItem.Click, なしToolStripMenuItem1.Click
+        If sender.Text = "なし" Then Exit Sub
+        保存済みかどうか確認()
+        If 保存済みSW = 1 Then
+            Select Case MessageBox.Show("現在表示されているファイルは保存しますか？", "保存確認", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Case DialogResult.Yes
+                    UWASAVE(0)
+                Case DialogResult.Cancel
+                    Exit Sub
+            End Select
+        End If
+        FileName = sender.Text
+        FileName2 = FileName
+        Call FILEOPEN()
+    End Sub
+
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveTSMI.Click, SaveB.Click
         UWASAVE(1)
     End Sub
@@ -462,6 +565,7 @@ Private Sub MYSAVE()
     'ファイルを開く
     On Error Resume Next
     streamWriter = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+    streamWriter.NewLine = vbCrLf
 
 200:
     ' Scans rows downward from 1000 to find the highest row with a field holding anything other
