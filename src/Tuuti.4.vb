@@ -72,6 +72,7 @@ Partial Public Class Tuuti
             FileName2 = ""
             KN = 0
             DATALOAD()
+            Call 画面チェンジ(-1)
             FileName2 = ""
         End If
 

@@ -117,7 +117,11 @@ Public Class TuutiTests
         Assert.Contains("""井上　花子""" & vbCrLf, File.ReadAllText(f))
         Assert.Equal("通知表 － " & f, t.Text)
 
+        t.TabControl1.SelectedTab = t.Tab基本データ
+        Assert.Equal("井上　花子", t.基本G.Item(3, 1).Value)
         t.NewB.PerformClick()
+        Assert.Equal("", t.基本G.Item(3, 1).Value)
+        t.TabControl1.SelectedTab = t.Tab表紙
         Assert.Equal("", t.氏名TB.Text)
         Assert.Equal("", XOf(t)(2, 4))
         t.観点1TB.Text = "" : t.年度TB.Text = ""
