@@ -356,13 +356,14 @@ Partial Public Class Tuuti
         For K1 = 1 To 1000
             For C = 1 To G.Columns.Count - 1
                 Dim N As Integer = 列X(画面SW, C)
-                If N > 0 Then X(K1, N) = ("" & G.Item(C, K1 - 1).Value).Replace(Chr(2), vbCrLf)
+                Dim V As String = "" & G.Item(C, K1 - 1).Value
+                If N > 0 Then X(K1, N) = V.Replace(Chr(2), vbCrLf)
             Next
             If 画面SW >= 10 Then
                 出欠計算(K1)
                 For C = 1 To G.Columns.Count - 1
                     Dim N As Integer = 列X(画面SW, C)
-                    If N >= 465 And N <= 542 And (N - 465) Mod 6 = 3 Or N >= 537 And N <= 542 Then G.Item(C, K1 - 1).Value = X(K1, N)
+                    If (N >= 465 And N <= 542 And (N - 465) Mod 6 = 3 Or N >= 537 And N <= 542) AndAlso "" & G.Item(C, K1 - 1).Value <> X(K1, N) Then G.Item(C, K1 - 1).Value = X(K1, N)
                 Next
             End If
         Next
@@ -377,7 +378,7 @@ Partial Public Class Tuuti
         For K1 = 1 To 1000
             For C = 1 To G.Columns.Count - 1
                 Dim N As Integer = 列X(画面SW, C)
-                If N > 0 Then G.Item(C, K1 - 1).Value = X(K1, N).Replace(vbCrLf, Chr(2))
+                If N > 0 AndAlso "" & G.Item(C, K1 - 1).Value <> X(K1, N).Replace(vbCrLf, Chr(2)) Then G.Item(C, K1 - 1).Value = X(K1, N).Replace(vbCrLf, Chr(2))
             Next
         Next
     End Sub

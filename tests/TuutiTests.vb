@@ -120,7 +120,7 @@ Public Class TuutiTests
         t.TabControl1.SelectedTab = t.Tab基本データ
         Assert.Equal("井上　花子", t.基本G.Item(3, 1).Value)
         t.NewB.PerformClick()
-        Assert.Equal("", t.基本G.Item(3, 1).Value)
+        Assert.Equal("", "" & t.基本G.Item(3, 1).Value)
         t.TabControl1.SelectedTab = t.Tab表紙
         Assert.Equal("", t.氏名TB.Text)
         Assert.Equal("", XOf(t)(2, 4))
@@ -172,7 +172,7 @@ Public Class TuutiTests
         t.必評12.Text = "3"
         t.TabControl1.SelectedTab = t.Tab2学期成績
         Assert.Equal(7, FieldOf(t, "画面SW").GetValue(t))
-        Assert.Equal("", t.成績2G.Item(10, 0).Value)
+        Assert.Equal("", "" & t.成績2G.Item(10, 0).Value)
         t.TabControl1.SelectedTab = t.Tab1学期成績
         Assert.Equal("3", t.成績1G.Item(10, 0).Value)
         Assert.Equal("青木　一郎", t.成績1G.Item(3, 0).Value)
@@ -191,7 +191,7 @@ Public Class TuutiTests
         Assert.Equal("一行目" & vbCrLf & "二行目", XOf(t)(1, 448))
         t.TabControl1.SelectedTab = t.Tab出欠
         Assert.Equal({"18", "18", "38", "2", "36"}, {7, 13, 76, 78, 79}.Select(Function(c) CStr(t.出欠G.Item(c, 0).Value)).ToArray())
-        Assert.Equal("", t.出欠G.Item(76, 1).Value)
+        Assert.Equal("", "" & t.出欠G.Item(76, 1).Value)
         t.TabControl1.SelectedTab = t.Tab出欠活動行動
         Assert.Equal({"20", "18", "36"}, {t.TB465.Text, t.TB468.Text, t.TB540.Text})
         t.TB467.Text = "5"
