@@ -72,6 +72,7 @@ Partial Public Class Tuuti
             FileName2 = ""
             KN = 0
             DATALOAD()
+            Call 画面チェンジ(-1)
             FileName2 = ""
         End If
 
@@ -207,6 +208,290 @@ Partial Public Class Tuuti
         Me.Text = "通知表 － " & FileName
     End Sub
 
+    ''' <summary>
+    ''' Names the 必評/必観 box that shows X(, T * 100 + O), O = 1 to 46 in the order of the term grids:
+    ''' each subject's 評定, then its 観点 (国語 five, the others four).
+    ''' </summary>
+    Private Function 成績名(ByVal T As Integer, ByVal O As Integer) As String
+        If O = 1 Then Return "必評" & T & "1"
+        If O <= 6 Then Return "必観" & T & Format(O - 1, "00")
+        If (O - 7) Mod 5 = 0 Then Return "必評" & T & ((O - 7) \ 5 + 2)
+        Return "必観" & T & Format(5 + ((O - 7) \ 5) * 4 + (O - 7) Mod 5, "00")
+    End Function
+
+    ''' <summary>
+    ''' The X field that each student box of 表紙, 学習状況 and 出欠活動行動 holds, built on first use.
+    ''' </summary>
+    Dim 個人欄 As Dictionary(Of TextBox, Integer)
+
+    Private Sub 個人欄SET()
+        If 個人欄 IsNot Nothing Then Exit Sub
+        個人欄 = New Dictionary(Of TextBox, Integer) From {{学級1TB, 2}, {番号1TB, 3}, {氏名TB, 4}, {生年TB, 5}, {生月TB, 6}, {生日TB, 7}, {担任1TB, 67}}
+        For T = 1 To 4
+            For O = 1 To 46
+                個人欄.Add(Controls.Find(成績名(T, O), True)(0), T * 100 + O)
+            Next
+        Next
+        For N = 448 To 547
+            Dim F() As Control = Controls.Find("TB" & N, True)
+            If F.Length > 0 Then 個人欄.Add(F(0), N)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows student KN on the 表紙, 学習状況 and 出欠活動行動 screens and in the boxes beside the
+    ''' toolbar.
+    ''' </summary>
+    Private Sub DATALOAD()
+        個人欄SET()
+        For Each P In 個人欄
+            P.Key.Text = X(KN, P.Value)
+        Next
+        学級表1TB.Text = X(KN, 2) : 番号表1TB.Text = X(KN, 3) : 氏名2TB.Text = X(KN, 4)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps what the 表紙, 学習状況 and 出欠活動行動 screens show in X(KN, ...) and the 観点/様子 texts in
+    ''' 観点()/様子(), which print reads. E = -1, or another screen, keeps nothing.
+    ''' </summary>
+    Private Sub DATASAVE(ByVal E)
+        If E = -1 Or 画面SW < 2 Or 画面SW > 4 Then Exit Sub
+        個人欄SET()
+        For Each P In 個人欄
+            X(KN, P.Value) = P.Key.Text
+        Next
+        出欠計算(KN)
+        観点様子SAVE()
+    End Sub
+
+    Private Sub 観点様子SAVE()
+        For I = 1 To 37
+            観点(I) = Controls.Find("観点" & I & "TB", True)(0).Text
+        Next
+        For I = 1 To 13
+            様子(I) = Controls.Find("様子" & I & "TB", True)(0).Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' An edited 観点 or 様子 text goes into 観点()/様子() and the grid headers at once, and marks the
+    ''' file unsaved.
+    ''' </summary>
+    Private Sub 観点TB_Leave(sender As Object, e As EventArgs) Handles 観点1TB.Leave, 観点2TB.Leave, 観点3TB.Leave, 観点4TB.Leave, 観点5TB.Leave, 観点6TB.Leave, 観点7TB.Leave, 観点8TB.Leave, 観点9TB.Leave, 観点10TB.Leave, 観点11TB.Leave, 観点12TB.Leave, 観点13TB.Leave, 観点14TB.Leave, 観点15TB.Leave, 観点16TB.Leave, 観点17TB.Leave, 観点18TB.Leave, 観点19TB.Leave, 観点20TB.Leave, 観点21TB.Leave, 観点22TB.Leave, 観点23TB.Leave, 観点24TB.Leave, 観点25TB.Leave, 観点26TB.Leave, 観点27TB.Leave, 観点28TB.Leave, 観点29TB.Leave, 観点30TB.Leave, 観点31TB.Leave, 観点32TB.Leave, 観点33TB.Leave, 観点34TB.Leave, 観点35TB.Leave, 観点36TB.Leave, 観点37TB.Leave, 様子1TB.Leave, 様子2TB.Leave, 様子3TB.Leave, 様子4TB.Leave, 様子5TB.Leave, 様子6TB.Leave, 様子7TB.Leave, 様子8TB.Leave, 様子9TB.Leave, 様子10TB.Leave, 様子11TB.Leave, 様子12TB.Leave, 様子13TB.Leave
+        If sender.Modified Then 保存済みSW = 1 : sender.Modified = False
+        観点様子SAVE()
+        観点様子表示()
+    End Sub
+
+    ''' <summary>
+    ''' Each month's 出席 (授業日数 - 出停・忌引 - 欠席) and the year's six totals of student K1, from the
+    ''' months that hold any entry. A student with none keeps them empty.
+    ''' </summary>
+    Private Sub 出欠計算(ByVal K1 As Integer)
+        Dim 計(5) As Integer, 有 As Boolean = False
+        For M = 0 To 11
+            Dim B As Integer = 465 + 6 * M
+            If X(K1, B) & X(K1, B + 1) & X(K1, B + 2) & X(K1, B + 4) & X(K1, B + 5) = "" Then
+                X(K1, B + 3) = ""
+                Continue For
+            End If
+            有 = True
+            X(K1, B + 3) = (日数(X(K1, B)) - 日数(X(K1, B + 1)) - 日数(X(K1, B + 2))).ToString
+            For O = 0 To 5
+                計(O) = 計(O) + 日数(X(K1, B + O))
+            Next
+        Next
+        For O = 0 To 5
+            If 有 Then X(K1, 537 + O) = 計(O).ToString Else X(K1, 537 + O) = ""
+        Next
+    End Sub
+
+    Private Function 日数(ByVal S As String) As Integer
+        Return Val(StrConv(S, VbStrConv.Narrow))
+    End Function
+
+    ''' <summary>
+    ''' The X field of column C of the grid of screen SW, or 0 for none. 総合G (11) joins 基本 (0-19),
+    ''' the three terms (20-163), the year (164-209) and 出欠 (210-288).
+    ''' </summary>
+    Private Function 列X(ByVal SW As Integer, ByVal C As Integer) As Integer
+        If SW = 11 Then
+            If C < 20 Then Return 列X(5, C)
+            If C < 164 Then Return 列X(6 + (C - 20) \ 48, (C - 20) Mod 48 + 4)
+            If C < 210 Then Return 列X(9, C - 160)
+            Return 列X(10, C - 206)
+        End If
+        If C = 0 Then Return 0
+        If C <= 3 Then Return C + 1
+        Select Case SW
+            Case 5
+                If C <= 6 Then Return C + 1
+                If C = 7 Then Return 67
+                Return C + 443
+            Case 6, 7, 8
+                If C <= 49 Then Return C + 97 + (SW - 6) * 100
+                If C = 50 Then Return 442 + SW
+                Return 539 + SW
+            Case 9
+                Return C + 397
+            Case 10
+                If C <= 81 Then Return C + 461
+                Return 543
+        End Select
+        Return 0
+    End Function
+
+    Private Function 画面G() As DataGridView
+        Return New DataGridView() {基本G, 成績1G, 成績2G, 成績3G, 学年G, 出欠G, 総合G}(画面SW - 5)
+    End Function
+
+    ''' <summary>
+    ''' Keeps the grid of the current screen (5 to 11) in X, Chr(2) in a cell back to CR LF. On the
+    ''' 出欠 and 総合 screens the 出席 days and totals are worked out again and shown. E = -1 keeps nothing.
+    ''' </summary>
+    Private Sub 個人学籍SAVE(ByVal E)
+        If E = -1 Or 画面SW < 5 Or 画面SW > 11 Then Exit Sub
+        Dim G As DataGridView = 画面G()
+        G.EndEdit()
+        For K1 = 1 To 1000
+            For C = 1 To G.Columns.Count - 1
+                Dim N As Integer = 列X(画面SW, C)
+                Dim V As String = "" & G.Item(C, K1 - 1).Value
+                If N > 0 Then X(K1, N) = V.Replace(Chr(2), vbCrLf)
+            Next
+            If 画面SW >= 10 Then
+                出欠計算(K1)
+                For C = 1 To G.Columns.Count - 1
+                    Dim N As Integer = 列X(画面SW, C)
+                    If (N >= 465 And N <= 542 And (N - 465) Mod 6 = 3 Or N >= 537 And N <= 542) AndAlso "" & G.Item(C, K1 - 1).Value <> X(K1, N) Then G.Item(C, K1 - 1).Value = X(K1, N)
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows X in the grid of the current screen (5 to 11), a line break in a field as Chr(2).
+    ''' </summary>
+    Private Sub 個人学籍LOAD()
+        If 画面SW < 5 Or 画面SW > 11 Then Exit Sub
+        Dim G As DataGridView = 画面G()
+        For K1 = 1 To 1000
+            For C = 1 To G.Columns.Count - 1
+                Dim N As Integer = 列X(画面SW, C)
+                If N > 0 AndAlso "" & G.Item(C, K1 - 1).Value <> X(K1, N).Replace(vbCrLf, Chr(2)) Then G.Item(C, K1 - 1).Value = X(K1, N).Replace(vbCrLf, Chr(2))
+            Next
+        Next
+    End Sub
+
+    Private Sub TabControl1_Click(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged, TabControl1.Click
+        画面チェンジ(0)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the screen being left, sets 画面SW from the tab (its place among the 11 tabs), shows the
+    ''' new screen and the toolbar buttons it uses. E = -1 keeps nothing (a file was just read).
+    ''' </summary>
+    Private Sub 画面チェンジ(ByVal E)
+        DATASAVE(E)
+        個人学籍SAVE(E)
+        画面SW = Array.IndexOf(New String() {"Tab登録", "Tab表紙", "Tab学習状況", "Tab出欠活動行動", "Tab基本データ", "Tab1学期成績", "Tab2学期成績", "Tab3学期成績", "Tab学年", "Tab出欠", "Tab総合"}, TabControl1.SelectedTab.Name) + 1
+        If 画面SW <= 4 Then DATALOAD() Else 個人学籍LOAD()
+        切取B.Visible = 画面SW >= 5 : コピB.Visible = 画面SW >= 5 : 貼付B.Visible = 画面SW >= 5
+        切貼印刷B.Visible = 画面SW >= 6 And 画面SW <= 9 : 切貼印刷Preview.Visible = 切貼印刷B.Visible : 切貼寸法B.Visible = 切貼印刷B.Visible
+        PrintB.Visible = 画面SW <> 10 : PrintTSMI.Visible = PrintB.Visible : PreviewB.Visible = PrintB.Visible : PreviewTSMI.Visible = PrintB.Visible
+        NUD2.Visible = 画面SW <= 4 : 学級表1TB.Visible = NUD2.Visible : 番号表1TB.Visible = NUD2.Visible : 氏名2TB.Visible = NUD2.Visible
+        Me.Text = "通知表 － " & FileName2
+    End Sub
+
+    ''' <summary>
+    ''' A typed attendance figure recomputes the student's 出席 days and the year's totals on screen.
+    ''' </summary>
+    Private Sub 出欠TB_KeyUp(sender As Object, e As EventArgs) Handles TB465.KeyUp, TB466.KeyUp, TB467.KeyUp, TB469.KeyUp, TB470.KeyUp, TB471.KeyUp, TB472.KeyUp, TB473.KeyUp, TB475.KeyUp, TB476.KeyUp, TB477.KeyUp, TB478.KeyUp, TB479.KeyUp, TB481.KeyUp, TB482.KeyUp, TB483.KeyUp, TB484.KeyUp, TB485.KeyUp, TB487.KeyUp, TB488.KeyUp, TB489.KeyUp, TB490.KeyUp, TB491.KeyUp, TB493.KeyUp, TB494.KeyUp, TB495.KeyUp, TB496.KeyUp, TB497.KeyUp, TB499.KeyUp, TB500.KeyUp, TB501.KeyUp, TB502.KeyUp, TB503.KeyUp, TB505.KeyUp, TB506.KeyUp, TB507.KeyUp, TB508.KeyUp, TB509.KeyUp, TB511.KeyUp, TB512.KeyUp, TB513.KeyUp, TB514.KeyUp, TB515.KeyUp, TB517.KeyUp, TB518.KeyUp, TB519.KeyUp, TB520.KeyUp, TB521.KeyUp, TB523.KeyUp, TB524.KeyUp, TB525.KeyUp, TB526.KeyUp, TB527.KeyUp, TB529.KeyUp, TB530.KeyUp, TB531.KeyUp, TB532.KeyUp, TB533.KeyUp, TB535.KeyUp, TB536.KeyUp
+        X(KN, Val(sender.Name.Substring(2))) = sender.Text
+        出欠計算(KN)
+        For N = 468 To 542
+            If (N - 465) Mod 6 = 3 Or N >= 537 Then Controls.Find("TB" & N, True)(0).Text = X(KN, N)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The boxes beside the toolbar follow the student's 組, 番号 and 氏名 as they are typed; the cover's
+    ''' school name follows 学校名1TB.
+    ''' </summary>
+    Private Sub 氏名TB_KeyUp(sender As Object, e As EventArgs) Handles 氏名TB.KeyUp, 番号1TB.TextChanged, 学級1TB.TextChanged, 学校名1TB.TextChanged
+        氏名2TB.Text = 氏名TB.Text : 番号表1TB.Text = 番号1TB.Text : 学級表1TB.Text = 学級1TB.Text
+        If 学校名1TB.Text <> "" Then 通知表＿中学名.Text = 学校名1TB.Text
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the student on screen and shows student K1 (1 to 1000) on the student screens.
+    ''' </summary>
+    Private Sub 移動(ByVal K1 As Integer)
+        If K1 < 1 Or K1 > 1000 Then Exit Sub
+        DATASAVE(0)
+        KN = K1 : NUD1.Text = K1.ToString : NUD2.Text = K1.ToString
+        DATALOAD()
+    End Sub
+
+    Private Sub NUD1_KeyUp(sender As Object, e As EventArgs) Handles NUD1.KeyUp, NUD1.Leave, NUD1.MouseUp, NUD2.KeyUp, NUD2.Leave, NUD2.MouseUp
+        If Val(sender.Text) <> KN Then 移動(Val(sender.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Jumps to the first student of the class chosen in クラスCB (student 1 when none is chosen).
+    ''' </summary>
+    Private Sub 先頭者BT_Click(sender As Object, e As EventArgs) Handles 先頭者BT.Click, クラスCB.TextChanged
+        If クラスCB.Text = "" Then 移動(1) : Exit Sub
+        For K1 = 1 To 1000
+            If X(K1, 2) <> "" And 日数(X(K1, 2)) = Val(クラスCB.Text) Then 移動(K1) : Exit Sub
+        Next
+    End Sub
+
+    Private Sub 担任全員BT_Click(sender As Object, e As EventArgs) Handles 担任全員BT.Click
+        If MsgBox("全員に 担任名(" + 担任1TB.Text.TrimEnd + ") を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then Exit Sub
+        全員入力(67)
+    End Sub
+
+    Private Sub 授業日数全員BT_Click(sender As Object, e As EventArgs) Handles 授業日数全員BT.Click
+        If MsgBox("全員に 授業日数 を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then Exit Sub
+        For M = 0 To 11
+            全員入力(465 + 6 * M)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Copies field N of the student on screen to every student with a name, and works out their
+    ''' attendance again.
+    ''' </summary>
+    Private Sub 全員入力(ByVal N As Integer)
+        DATASAVE(0)
+        For I = 1 To 1000
+            If X(I, 4) <> "" Then
+                X(I, N) = X(KN, N).TrimEnd
+                出欠計算(I)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Opens the file that the recent-file item shows, after the same save question as OpenFile.
+    ''' </summary>
+    Private Sub なしToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles なしToolStripMenuItem.Click, なしToolStripMenuItem1.Click
+        If sender.Text = "なし" Then Exit Sub
+        保存済みかどうか確認()
+        If 保存済みSW = 1 Then
+            Select Case MessageBox.Show("現在表示されているファイルは保存しますか？", "保存確認", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Case DialogResult.Yes
+                    UWASAVE(0)
+                Case DialogResult.Cancel
+                    Exit Sub
+            End Select
+        End If
+        FileName = sender.Text
+        FileName2 = FileName
+        Call FILEOPEN()
+    End Sub
+
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveTSMI.Click, SaveB.Click
         UWASAVE(1)
     End Sub
@@ -282,6 +567,7 @@ Private Sub MYSAVE()
     'ファイルを開く
     On Error Resume Next
     streamWriter = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+    streamWriter.NewLine = vbCrLf
 
 200:
     ' Scans rows downward from 1000 to find the highest row with a field holding anything other
@@ -375,6 +661,36 @@ Private Sub MYSAVE()
     保存済みSW = 0
 End Sub
 
+    ''' <summary>
+    ''' Writes the settings file that Load reads, line for line (56 lines). The file names of the last
+    ''' session stay until another file is opened or saved.
+    ''' </summary>
+    Private Sub 情報保管()
+        On Error Resume Next
+        If Me.WindowState = FormWindowState.Maximized Then MAXMIN = 1 Else MAXMIN = 0
+        Dim CHB() As CheckBox = {表紙外枠CHB, 通知表CHB, 修了証CHB, 印刷外枠CHB, 印刷１学期CHB, 印刷２学期CHB, 印刷３学期CHB, 生徒会前CHB, 生徒会後CHB, 教科CHB, 選択CHB, 出欠備考CHB, 部活動CHB, その他CHB, 印刷氏名CHB}
+        For I = 1 To 15
+            If CHB(I - 1).Checked Then RBTSW(I) = "1" Else RBTSW(I) = "0"
+        Next
+        Dim sw As System.IO.StreamWriter = Nothing
+        sw = New System.IO.StreamWriter(WINFOR & ":\S4930\fileTyuTuutiGunma.txt", False, System.Text.Encoding.Default)
+        If FileName1 <> "" Then sw.WriteLine(FileName1) Else sw.WriteLine(FileName3)
+        If FileName2 <> "" Then sw.WriteLine(FileName2) Else sw.WriteLine(FileName4)
+        For Each L In New String() {印鑑校長TB.Text, 印鑑校長サイズTB.Text, 印鑑校長左右TB.Text, 印鑑校長上下TB.Text, IMGNAME2, IMGBIG2, "", "",
+                                    校章TB.Text, 校章サイズTB.Text, 校章左右TB.Text, 校章上下TB.Text, 印鑑担TB.Text, 印鑑担サイズTB.Text, 印鑑担左右TB.Text, 印鑑担上下TB.Text,
+                                    IMGNAME5, IMGBIG5, "", "", IMGNAME6, IMGBIG6, "", ""}
+            sw.WriteLine(L)
+        Next
+        For I = 1 To 20
+            sw.WriteLine(RBTSW(I))
+        Next
+        For Each L In New String() {上下TB.Text, 左右TB.Text, 上下TB2.Text, 左右TB2.Text, 上下TB3.Text, 左右TB3.Text, MAXMIN, mecolor, 横切寸法, 縦切寸法}
+            sw.WriteLine(L)
+        Next
+        sw.Close()
+        sw.Dispose()
+    End Sub
+
     Private Sub 保存済みかどうか確認()
         If 画面SW >= 2 And 画面SW <= 4 Then Call DATASAVE(0)
         If 画面SW >= 5 And 画面SW <= 11 Then Call 個人学籍SAVE(0)
@@ -393,7 +709,7 @@ End Sub
         Me.Close()
     End Sub
 
-    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call 情報保管()
         Call 保存済みかどうか確認()
         Dim dr, dr2 As DialogResult
