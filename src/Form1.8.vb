@@ -385,7 +385,7 @@ ERRE1:
         ' Any failure is ignored, and the settings file is simply not updated.
         On Error Resume Next
         ' This is rewritten on every key release in the date boxes.
-        sw = New System.IO.StreamWriter(Chousa.WINFOR & ":\S4930\DORMEVO.txt", False, System.Text.Encoding.Default)
+        sw = New System.IO.StreamWriter(Chousa.WINFOR & ":\S4930\GUNMA.txt", False, System.Text.Encoding.Default)
         'ファイルに書き込む
         For I = 1 To 15
             sw.WriteLine(FILEN(I))

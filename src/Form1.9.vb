@@ -22,6 +22,7 @@ Partial Public Class Form1
             Try
                 ' False overwrites the whole file, in the system's default ANSI code page.
                 MYF = New System.IO.StreamWriter(FILEN(K), False, System.Text.Encoding.Default)
+                MYF.NewLine = vbCrLf
                 MYF.WriteLine("個人データ")
                 MYF.WriteLine(NINZUH(K))
                 ' J is the running number across all files, and wkNo counts the students in
