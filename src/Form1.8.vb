@@ -54,15 +54,8 @@ Partial Public Class Form1
             If CheckBox第二次.Checked = True Then FN1 &= "第２次募集-"
         End If
 
-        Dim FIRM1 As String
-        Dim MOZI1 As String
-        Dim MOZI2 As String
-        Dim ERRORMSG As Exception
-        Dim LSTRING As String
 10:     SFDialog1_csv.FileName = CB高校名.Text & "高校" & FN1 &
             Chousa.S中学名 & "中学校"
-        COUNTNIN = 0
-        KN = 0
         SFDialog1_csv.Filter = "ＣＳＶ ファイル (*.csv)|*.csv"
         ' Cancelling leaves before any file is created.
         If SFDialog1_csv.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
@@ -70,6 +63,17 @@ Partial Public Class Form1
         Else
             Exit Sub
         End If
+        ' The file is written apart from the dialog, to FileName.
+        If 出願CSV保存() Then MessageBox.Show("保存しました")
+    End Sub
+    Private Function 出願CSV保存() As Boolean
+        Dim FIRM1 As String
+        Dim MOZI1 As String
+        Dim MOZI2 As String
+        Dim ERRORMSG As Exception
+        Dim LSTRING As String
+        COUNTNIN = 0
+        KN = 0
         Dim sw As System.IO.StreamWriter = Nothing
         Try
             ' Overwrites any existing file. Encoding.Default is the system ANSI code page.
@@ -140,7 +144,7 @@ Partial Public Class Form1
 
 200:        If KN < Val(TB該当者.Text) Then GoTo 100
 
-            MessageBox.Show("保存しました")
+            Return True
 300:
         Catch ex As Exception
             ERRORMSG = ex
@@ -154,7 +158,7 @@ Partial Public Class Form1
             End If
         End Try
 
-    End Sub
+    End Function
 
     Private Sub CB高校名_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB高校名.TextChanged
         Dim ST0 As String

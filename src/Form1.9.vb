@@ -13,6 +13,13 @@ Partial Public Class Form1
             Case MsgBoxResult.No
                 Exit Sub
         End Select
+        一連番号保存()
+        MessageBox.Show("調査書に一連番号をを保存しました")
+    End Sub
+    ''' <summary>
+    ''' Rewrites every slot file with the running numbers, without asking.
+    ''' </summary>
+    Private Sub 一連番号保存()
         Dim wkNo As Integer
         Dim MYF As System.IO.StreamWriter
 100:        MYF = Nothing
@@ -56,6 +63,5 @@ Partial Public Class Form1
 Jump1:
 3000:
         Next K
-        MessageBox.Show("調査書に一連番号をを保存しました")
     End Sub
 End Class

@@ -415,7 +415,7 @@ Partial Class Form1
         Me.LＢ年度.Name = "LＢ年度"
         Me.LＢ年度.Size = New System.Drawing.Size(200, 12)
         Me.LＢ年度.TabIndex = 49
-        Me.LＢ年度.Text = "証明日　令和　年　月　日"
+        Me.LＢ年度.Text = "証明日（令和　年・月・日）"
         Me.TB年.MaxLength = 2
         Me.TB年.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TB年.Location = New System.Drawing.Point(590, 68)
@@ -498,7 +498,6 @@ Partial Class Form1
         Me.一連Button.Size = New System.Drawing.Size(200, 24)
         Me.一連Button.TabIndex = 62
         Me.一連Button.Text = "一連番号を調査書に保存"
-        Me.印鑑削除BT.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.印鑑削除BT.UseVisualStyleBackColor = True
         Me.印鑑削除BT.Location = New System.Drawing.Point(12, 480)
         Me.印鑑削除BT.Name = "印鑑削除BT"
