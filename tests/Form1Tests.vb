@@ -202,6 +202,12 @@ Public Class Form1Tests
         Assert.NotEqual(plain, withAddress)
         f.COUNTNIN = 0 : f.KN = 0
         Assert.Equal(withAddress, Pixels(Render(f.領収証PrintDocument)(0)))
+        ' A From-To range of the print dialog (PRIN2): page 2 alone is the second applicant.
+        f.COUNTNIN = 0 : f.KN = 0 : f.COUNTP = 0
+        f.POIP = 2 : f.STAP = 2 : f.ENDP = 2
+        pages = Render(f.領収証PrintDocument)
+        Assert.Single(pages)
+        Assert.NotEqual(withAddress, Pixels(pages(0)))
         Done(f)
     End Sub
 
@@ -251,7 +257,6 @@ Public Class Form1Tests
         LoadSlots(f, files)
         CallOn(f, "一連番号保存")
         Assert.Contains("""4""" & vbCrLf & """""" & vbCrLf, File.ReadAllText(files(1)))
-        f.XX(4, 16) = ""
         CallOn(f, "TORIKOMI")
         Assert.Equal("5", f.TB全人数.Text)
         Assert.Equal({"1", "2", "3", "4", "5"}, Enumerable.Range(1, 5).Select(Function(k) f.XX(k, 16)).ToArray())
