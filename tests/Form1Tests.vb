@@ -34,17 +34,31 @@ Public Class Form1Tests
         Return path
     End Function
 
-    ''' <summary>A fresh working folder, Chousa holding its school list, and the sheet shown.</summary>
-    Private Shared Function OpenSheet(Optional fresh As Boolean = True) As Form1
-        If fresh Then NewMenu()
+    ''' <summary>
+    ''' A fresh working folder and Chousa opened from the menu, with a setup file (school 桜, high
+    ''' schools 前橋 and 高崎) opened as its Load opens the last one.
+    ''' </summary>
+    Private Shared Function OpenChousa() As Chousa
+        Dim m = NewMenu()
+        MyProject.Forms.Chousa = Nothing
+        m.Show()
+        m.調査書BT.PerformClick()
         Dim c = MyProject.Forms.Chousa
-        c.S中学名 = "桜"
-        If c.H高校 Is Nothing Then ReDim c.H高校(100, 11)
-        c.H高校(1, 1) = "前橋" : c.H高校(2, 1) = "高崎"
-        If c.様式CHB Is Nothing Then c.様式CHB = New CheckBox()
-        Dim f = MyProject.Forms.Form1
-        f.Show()
-        Return f
+        Dim schools = Enumerable.Repeat("", 1100).ToArray()
+        schools(0) = "前橋" : schools(11) = "高崎"
+        c.FileName1 = IO.Path.GetFullPath("学校.syo")
+        File.WriteAllLines(c.FileName1, {"初期登録", "桜", "山田 一郎"}.Concat(Enumerable.Repeat("", 65)).Concat(schools))
+        c.画面SW = 1 : c.FileName = c.FileName1
+        CallOn(c, "FILEOPEN")
+        c.画面SW = 2
+        Return c
+    End Function
+
+    ''' <summary>Chousa's 学習 menu item: Chousa hides and the sheet shows.</summary>
+    Private Shared Function OpenSheet(Optional c As Chousa = Nothing) As Form1
+        If c Is Nothing Then c = OpenChousa()
+        CallOn(c, "学習ToolStripMenuItem_Click", c, EventArgs.Empty)
+        Return MyProject.Forms.Form1
     End Function
 
     ''' <summary>What tori does once its dialog gave a file: the slot, GUNMA.txt, then TORIKOMI.</summary>
@@ -88,12 +102,15 @@ Public Class Form1Tests
     Private Shared Sub Done(f As Form1)
         f.Dispose()
         MyProject.Forms.Chousa.Dispose()
+        MyProject.Forms.Menuu.Dispose()
     End Sub
 
     <Fact>
-    Public Sub Back_closes_the_sheet_and_shows_Chousa()
-        Dim f = OpenSheet()
-        Dim c = MyProject.Forms.Chousa
+    Public Sub The_sheet_opens_from_Chousa_with_its_high_schools_and_goes_back()
+        Dim c = OpenChousa()
+        Dim f = OpenSheet(c)
+        Assert.False(c.Visible)
+        Assert.True(f.Visible)
         Assert.Equal({"前橋", "高崎"}, f.CB高校名.Items.Cast(Of String)().ToArray())
         f.BackToolStripButton.PerformClick()
         Assert.False(f.Visible)
@@ -137,14 +154,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Date_and_seal_are_kept_in_GUNMA_txt()
-        NewMenu()
+        Dim c = OpenChousa()
         Dim seal = IO.Path.GetFullPath("inkan.png")
         Using b As New Bitmap(20, 20)
             b.Save(seal, Imaging.ImageFormat.Png)
         End Using
-        Directory.CreateDirectory(":\S4930")
         File.WriteAllLines(Settings, Enumerable.Repeat("", 15).Concat({"7", "3", "10", seal, "12", "1.5", "-0.5"}))
-        Dim f = OpenSheet(False)
+        Dim f = OpenSheet(c)
         Assert.Equal({"7", "3", "10"}, {f.TB年.Text, f.TB月.Text, f.TB日.Text})
         Assert.Equal(seal, f.印鑑TB1.Text)
         Assert.NotNull(f.印鑑PB.Image)
@@ -157,9 +173,8 @@ Public Class Form1Tests
         f.印鑑削除BT.PerformClick()
         Assert.Null(f.印鑑PB.Image)
         Assert.Equal("", File.ReadAllLines(Settings)(18))
-        Done(f)
-        f = MyProject.Forms.Form1
-        f.Show()
+        f.BackToolStripButton.PerformClick()
+        f = OpenSheet(c)
         Assert.Equal("8", f.TB年.Text)
         Assert.Equal("15", f.印鑑TB2.Text)
         Done(f)
@@ -251,15 +266,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Running_numbers_are_written_into_the_class_files_and_read_back()
-        Dim f = OpenSheet()
+    Public Sub Running_numbers_are_written_into_the_class_files_and_Chousas_open_file()
+        Dim c = OpenChousa()
         Dim files = TwoClasses()
+        c.FileName2 = files(1) : c.FileName = files(1)
+        CallOn(c, "FILEOPEN")
+        Dim f = OpenSheet(c)
         LoadSlots(f, files)
         CallOn(f, "一連番号保存")
         Assert.Contains("""4""" & vbCrLf & """""" & vbCrLf, File.ReadAllText(files(1)))
         CallOn(f, "TORIKOMI")
         Assert.Equal("5", f.TB全人数.Text)
         Assert.Equal({"1", "2", "3", "4", "5"}, Enumerable.Range(1, 5).Select(Function(k) f.XX(k, 16)).ToArray())
+        Assert.Equal({"4", "5"}, {c.X(1, 16), c.X(2, 16)})
+        Assert.Equal("5", c.基本G.Item(16, 1).Value)
+        Assert.Equal("4", c.一覧表番号TB.Text)
         Done(f)
     End Sub
 End Class
