@@ -21,6 +21,12 @@ Public Class TuutiTests
         Dim m = NewMenu()
         Dim s(55) As String
         s(1) = "前回.tuu" : s(24) = "3" : s(26) = "1" : s(46) = "5"
+        s(2) = Path.GetFullPath("校長.png") : s(10) = Path.GetFullPath("校章.png") : s(14) = Path.GetFullPath("担任.png")
+        For Each f In {s(2), s(10), s(14)}
+            Using b As New Bitmap(8, 8)
+                b.Save(f)
+            End Using
+        Next
         File.WriteAllLines(SettingsFile, s)
         m.Show()
         m.通知表BT.PerformClick()
@@ -38,6 +44,9 @@ Public Class TuutiTests
         Assert.True(t.表紙外枠CHB.Checked)
         Assert.False(t.通知表CHB.Checked)
         Assert.Equal(5D, t.上下Num.Value)
+        Assert.Equal(s(2), t.印鑑校長TB.Text)
+        Assert.True({t.印鑑校１年PB, t.校章PB, t.印鑑担PB}.All(Function(p) p.Image IsNot Nothing))
+        File.Delete(s(14))
         Assert.Equal(2, FieldOf(t, "画面SW").GetValue(t))
         Done(t)
     End Sub
@@ -51,6 +60,10 @@ Public Class TuutiTests
         Assert.Same(t.学校名1TB, t.ActiveControl)
         CallOn(t, "Form1_KeyDown", t, New KeyEventArgs(Keys.Enter Or Keys.Shift))
         Assert.Same(t.年度TB, t.ActiveControl)
+        t.TabControl1.SelectedTab = t.Tab出欠活動行動
+        t.TB467.Select()
+        CallOn(t, "Form1_KeyDown", t, New KeyEventArgs(Keys.Enter))
+        Assert.Same(t.TB469, t.ActiveControl)
         Done(t)
     End Sub
 
