@@ -32,6 +32,8 @@ Partial Public Class Chousa
             FileName2 = ""
             KN = 0
             DATALOAD()
+            ' The grid of the current screen shows the emptied data too, as after FILEOPEN.
+            画面チェンジ(-1)
             'クラス個人一括データ
             FileName2 = ""
         Else
@@ -109,6 +111,39 @@ Partial Public Class Chousa
             FileName = ofd.FileName
             If 画面SW = 1 Then FileName1 = FileName
             If 画面SW >= 2 Then FileName2 = FileName
+            FILEOPEN()
+        End If
+    End Sub
+    ''' <summary>
+    ''' The two 前回使用ファイル items open the setup file (FileName3) and the class file
+    ''' (FileName4) that they show, each in the format of its own screen.
+    ''' </summary>
+    Private Sub 前回ファイル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles なしToolStripMenuItem.Click, なしToolStripMenuItem1.Click
+        Dim 名前 As String = IIf(sender Is なしToolStripMenuItem, FileName3, FileName4)
+        If 名前 = "" Then Exit Sub
+        保存済みかどうか確認()
+        If 保存済みSW = 1 Then
+            Dim AA As MsgBoxResult = MessageBox.Show("現在表示されているファイルは保存しますか？",
+            "保存確認", MessageBoxButtons.YesNo,
+            MessageBoxIcon.Question)
+            Select Case AA
+                Case MsgBoxResult.Yes
+                    UWASAVE(0)
+                Case MsgBoxResult.No
+                Case Else
+                    Exit Sub
+            End Select
+        End If
+        Dim 画面 As Integer = 画面SW
+        FileName = 名前
+        If sender Is なしToolStripMenuItem Then
+            FileName1 = 名前
+            画面SW = 1
+            FILEOPEN()
+            画面SW = 画面
+        Else
+            FileName2 = 名前
+            If 画面SW < 2 Then 画面SW = 2
             FILEOPEN()
         End If
     End Sub
@@ -391,6 +426,8 @@ Partial Public Class Chousa
         Dim FS As System.IO.StreamWriter = Nothing
         On Error Resume Next
         FS = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+        ' FILEOPEN ends a field on a quote followed by CR.
+        FS.NewLine = vbCrLf
         If 画面SW < 2 Then
             FS.WriteLine("初期登録")
             FS.WriteLine(S中学名)
@@ -569,7 +606,7 @@ Partial Public Class Chousa
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTSMI.Click, BackTSB.Click
         Me.Close()
     End Sub
-    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MAINFORM_FORMCLOSING(ByVal SENDER As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         情報保管()
         保存済みかどうか確認()
         If 保存済みSW = 0 Then
@@ -636,6 +673,41 @@ Partial Public Class Chousa
         End If
 4:
         Me.Hide() : Menuu.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Writes filegun1.txt in the order MDIParent_Load reads it back.
+    ''' </summary>
+    Private Sub 情報保管()
+        On Error Resume Next
+        If Me.WindowState = FormWindowState.Maximized Then
+            MAXMIN = 1
+        Else
+            MAXMIN = 0
+        End If
+        If 様式CHB.Checked = True Then
+            RBTSW(5) = "1"
+        Else
+            RBTSW(5) = "0"
+        End If
+        Dim sw As System.IO.StreamWriter = Nothing
+        sw = New System.IO.StreamWriter(WINFOR & ":\S4930\filegun1.txt", False, System.Text.Encoding.Default)
+        sw.WriteLine(FileName1)
+        sw.WriteLine(FileName2)
+        sw.WriteLine(IMGNAME)
+        sw.WriteLine(IMGBIG)
+        sw.WriteLine(IMGSAYUU)
+        sw.WriteLine(IMGUESITA)
+        sw.WriteLine(上下TB.Text)
+        sw.WriteLine(左右TB.Text)
+        For I = 1 To 5
+            sw.WriteLine(RBTSW(I))
+        Next
+        sw.WriteLine(MAXMIN)
+        sw.WriteLine(mecolor)
+        sw.Close()
+        sw.Dispose()
+        On Error GoTo 0
     End Sub
 
 End Class
