@@ -1770,4 +1770,218 @@ Partial Class Tuuti
         End If
     End Sub
 
+    ''' <summary>
+    ''' One line of text, glyph by glyph. X and Y are in 0.1 mm (Y upward from the I2800 baseline, at the
+    ''' text's centre line). The size fits MLEN, capped by SIZE0. TYUOU 0, 0.5 and 1 make X the left edge,
+    ''' the centre or the right edge. PITCH widens or narrows the advance. STL picks the face: 0 明朝,
+    ''' 1 明朝 bold, 2 ゴシック, 3 ゴシック (marks), 4 明朝 bold (names), 5 ゴシック bold (titles).
+    ''' </summary>
+    Private Sub PKAN(ByVal TYUOU, ByVal I1, ByVal X1, ByVal Y1, ByVal SIZE0, ByVal PITCH, ByVal MLEN, ByVal e, ByVal STL)
+        Dim DES As String
+        Dim fnt As System.Drawing.Font
+        Dim FS As Single
+        Dim FS1 As Single
+        Dim GS As Single
+        Dim GGS As Single
+
+        If I1 Is Nothing OrElse I1 = "" Then Exit Sub
+
+        GGS = I1.Length : GS = 0
+        For CI As Integer = 0 To GGS - 1
+            ' Asc gives a negative code for double-byte characters; half-width ones take half a cell.
+            If Asc(I1.Substring(CI, 1)) > 0 Then
+                GS = GS + 0.5
+            Else
+                GS = GS + 1
+            End If
+        Next
+
+        ' The cell fits GS cells of PITCH each into 95% of MLEN; the glyph is drawn at 70% of it.
+        FS = MLEN / 2.54 * 0.95 / (GS * PITCH)
+        If FS > SIZE0 / 2.54 Then
+            FS = SIZE0 / 2.54 * 0.7
+        Else
+            FS = FS * 0.7
+        End If
+        FS1 = FS / 0.7 * PITCH
+        fnt = New Font(If(STL = 2 Or STL = 3 Or STL = 5, "ＭＳ ゴシック", "ＭＳ 明朝"), FS, If(STL = 1 Or STL = 4 Or STL = 5, FontStyle.Bold, FontStyle.Regular))
+        X1 = X1 / 2.54 - (FS1 * GS * TYUOU)
+        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - FS / 2
+        For CI As Integer = 0 To GGS - 1
+            DES = I1.Substring(CI, 1)
+            e.Graphics.DrawString(DES, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
+            If Asc(DES) > 0 Then
+                X1 = X1 + FS1 / 2
+            Else
+                X1 = X1 + FS1
+            End If
+        Next
+        fnt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Fixed text spread evenly over MLEN from X (the left edge), centred on Y. STL as in PKAN.
+    ''' </summary>
+    Private Sub 固定文字印刷(ByVal X1, ByVal Y1, ByVal SIZE0, ByVal MLEN, ByVal I1, ByVal STL, ByVal E)
+        Dim DES2 As String = ""
+        Dim KS As Single
+        Dim HO As Single
+        Dim GGS As Single
+        Dim DTH As Single
+        Dim HURI As Single
+        Dim fnt As Font
+
+        GGS = I1.Length : HO = 0
+        For CI As Integer = 0 To GGS - 1
+            If Asc(I1.Substring(CI, 1)) > 0 Then
+                HO = HO + 0.5
+            Else
+                HO = HO + 1
+            End If
+        Next
+        ' Caps the size at 80% of SIZE0, truncated to a whole number.
+        SIZE0 = Int(SIZE0 * 0.8)
+
+        KS = MLEN / 2.54 * 0.95
+        DTH = KS / HO
+        If DTH > SIZE0 / 2.54 Then
+            DTH = SIZE0 / 2.54
+        Else
+            DTH = DTH * 0.9
+        End If
+        ' Spreads the glyphs so the last one ends at KS. A single character is not spread.
+        If (HO - 1) > 0 Then
+            HURI = (KS - DTH) / (HO - 1)
+        Else
+            HURI = DTH
+        End If
+
+        fnt = New Font(If(STL = 2 Or STL = 3 Or STL = 5, "ＭＳ ゴシック", "ＭＳ 明朝"), DTH, If(STL = 1 Or STL = 4 Or STL = 5, FontStyle.Bold, FontStyle.Regular))
+        X1 = X1 / 2.54
+        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - DTH / 2 - 1
+        For CI As Integer = 0 To GGS - 1
+            DES2 = I1.Substring(CI, 1)
+            E.Graphics.DrawString(DES2, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
+            If Asc(DES2) > 0 Then
+                X1 = X1 + HURI / 2
+            Else
+                X1 = X1 + HURI
+            End If
+        Next
+        fnt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A line from (J1, J2) to (J3, J4); -1 for J3 or J4 repeats the start, for a vertical or
+    ''' horizontal rule. |J0| / 2 is the pen width; a negative J0 dots it.
+    ''' </summary>
+    Private Sub 罫線印刷(ByVal J0, ByVal J1, ByVal J2, ByVal J3, ByVal J4, ByVal E)
+        Dim d As New System.Drawing.Pen(System.Drawing.Color.Black, 1)
+        d.Width = Math.Abs(J0) / 2
+        If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        If J3 = -1 Then J3 = J1
+        If J4 = -1 Then J4 = J2
+        E.Graphics.DrawLine(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, J3 / 2.54 + MAGX, (I2800 - J4 * BAIRITU) / 2.54 - L300 + MAGY)
+        d.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The rectangle from the top-left (J1, J2) to the bottom-right (J3, J4), or, when J6 is positive,
+    ''' the arc of the ellipse in that box from angle J5 over J6 degrees.
+    ''' </summary>
+    Private Sub 四角円印刷(ByVal J0, ByVal J1, ByVal J2, ByVal J3, ByVal J4, ByVal J5, ByVal J6, ByVal E)
+        Dim d As New System.Drawing.Pen(System.Drawing.Color.Black, 1)
+        E.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        d.Width = Math.Abs(J0) / 2
+        If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        If J6 > 0 Then
+            E.Graphics.DrawArc(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, (J3 - J1) / 2.54, (J2 - J4) * BAIRITU / 2.54, J5, J6)
+        Else
+            E.Graphics.DrawRectangle(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, (J3 - J1) / 2.54, (J2 - J4) * BAIRITU / 2.54)
+        End If
+        d.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The frames of the cover and the inside pages: as 四角円印刷, with rounded corners (3 mm).
+    ''' </summary>
+    Private Sub 四角円印刷2(ByVal J0, ByVal J1, ByVal J2, ByVal J3, ByVal J4, ByVal J5, ByVal J6, ByVal E)
+        If J6 > 0 Then
+            四角円印刷(J0, J1, J2, J3, J4, J5, J6, E)
+            Exit Sub
+        End If
+        Dim d As New System.Drawing.Pen(System.Drawing.Color.Black, Math.Abs(J0) / 2)
+        Dim R As Single = 30 / 2.54 * 2
+        Dim X1 As Single = J1 / 2.54 + MAGX
+        Dim Y1 As Single = (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY
+        Dim X2 As Single = J3 / 2.54 + MAGX
+        Dim Y2 As Single = (I2800 - J4 * BAIRITU) / 2.54 - L300 + MAGY
+        Dim P As New Drawing2D.GraphicsPath
+        If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        E.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        P.AddArc(X1, Y1, R, R, 180, 90)
+        P.AddArc(X2 - R, Y1, R, R, 270, 90)
+        P.AddArc(X2 - R, Y2 - R, R, R, 0, 90)
+        P.AddArc(X1, Y2 - R, R, R, 90, 90)
+        P.CloseFigure()
+        E.Graphics.DrawPath(d, P)
+        P.Dispose()
+        d.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Evenly spaced rules. N &gt; 0: N parts across, vertical lines at X1 + k (X2 - X1) / N from Y1 to Y2.
+    ''' N &lt; 0: |N| parts down, horizontal lines at Y1 - k (Y1 - Y2) / |N| from X1 to X2. The line at
+    ''' k = 0 is drawn only when FIRST is 1, the one at k = |N| only when LAST is 1.
+    ''' </summary>
+    Private Sub 等間隔線(ByVal J0, ByVal X1, ByVal Y1, ByVal X2, ByVal Y2, ByVal N, ByVal FIRST, ByVal LAST, ByVal E)
+        Dim NN As Integer = Math.Abs(N)
+        For KK As Integer = If(FIRST = 1, 0, 1) To If(LAST = 1, NN, NN - 1)
+            If N > 0 Then
+                罫線印刷(J0, X1 + KK * (X2 - X1) / NN, Y1, (-1), Y2, E)
+            Else
+                罫線印刷(J0, X1, Y1 - KK * (Y1 - Y2) / NN, X2, (-1), E)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Vertical text centred on X: the first character at YTOP, the last at YBOTTOM and the others evenly
+    ''' between (one character sits midway). The size is SIZE0, shrunk to the spacing.
+    ''' </summary>
+    Private Sub 縦文字印刷(ByVal X1, ByVal YTOP, ByVal YBOTTOM, ByVal SIZE0, ByVal I1, ByVal E)
+        If I1 Is Nothing OrElse I1 = "" Then Exit Sub
+        Dim GGS As Integer = I1.Length
+        Dim HURI As Single = 0
+        Dim FS As Single = SIZE0 / 2.54
+        If GGS > 1 Then
+            HURI = (YTOP - YBOTTOM) / (GGS - 1)
+            If Math.Abs(HURI) / 2.54 < FS Then FS = Math.Abs(HURI) / 2.54
+        Else
+            YTOP = (YTOP + YBOTTOM) / 2
+        End If
+        Dim fnt As New Font("ＭＳ 明朝", CSng(FS * 0.7), FontStyle.Regular)
+        Dim SF As New StringFormat
+        SF.Alignment = StringAlignment.Center
+        SF.LineAlignment = StringAlignment.Center
+        For CI As Integer = 0 To GGS - 1
+            E.Graphics.DrawString(I1.Substring(CI, 1), fnt, Brushes.Black, X1 / 2.54 + MAGX, (I2800 - (YTOP - HURI * CI) * BAIRITU) / 2.54 - L300 + MAGY, SF)
+        Next
+        SF.Dispose()
+        fnt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' MG1 = the text of column COL of the summary grid of this screen (成績1G, 成績2G, 成績3G, 学年G for
+    ''' 画面SW 6-9) in the row of student COUNTNIN; "" for an empty cell.
+    ''' </summary>
+    Private Sub 成績G(ByVal COL)
+        Dim G As DataGridView = 成績1G
+        If 画面SW = 7 Then G = 成績2G
+        If 画面SW = 8 Then G = 成績3G
+        If 画面SW = 9 Then G = 学年G
+        MG1 = ""
+        If G.Rows(COUNTNIN - 1).Cells(COL).Value IsNot Nothing Then MG1 = G.Rows(COUNTNIN - 1).Cells(COL).Value.ToString
+    End Sub
+
 End Class
