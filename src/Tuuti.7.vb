@@ -28,6 +28,53 @@ Partial Public Class Tuuti
         End If
     End Sub
 
+    ''' <summary>
+    ''' Reads the 37 観点 texts from a file that 観点項目保存BT wrote, one a line.
+    ''' </summary>
+    Private Sub 観点項目取込BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 観点項目取込BT.Click
+        Dim openDialog1 As New OpenFileDialog()
+        openDialog1.Title = "観点　項目保存用ファイルを開く"
+        openDialog1.Filter = "ファイル (*.観点)|*.観点"
+        If openDialog1.ShowDialog(Me) = DialogResult.OK Then 観点項目取込(openDialog1.FileName)
+    End Sub
+
+    Private Sub 観点項目取込(ByVal FileName As String)
+        Dim sr As New IO.StreamReader(FileName, System.Text.Encoding.Default)
+        For I = 1 To 37
+            観点(I) = sr.ReadLine
+            If 観点(I) Is Nothing Then 観点(I) = ""
+        Next I
+        sr.Close()
+        sr.Dispose()
+        観点様子表示()
+    End Sub
+
+    Private Sub 観点項目保存BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 観点項目保存BT.Click, 活動項目保存BT.Click
+        Dim saveDialog1 As New SaveFileDialog()
+        If sender Is 観点項目保存BT Then
+            saveDialog1.Title = "観点　項目保存用ファイルの名前を付けて保存"
+            saveDialog1.Filter = "ファイル (*.観点)|*.観点"
+        Else
+            saveDialog1.Title = "学習活動・観点　項目保存用ファイルの名前を付けて保存"
+            saveDialog1.Filter = "ファイル (*.活動)|*.活動"
+        End If
+        If saveDialog1.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        If sender Is 観点項目保存BT Then 項目保存(saveDialog1.FileName, "観点", 37) Else 項目保存(saveDialog1.FileName, "様子", 13)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the texts of the boxes 名1TB .. 名NTB (観点 37, 様子 13), one a line, as the readers take them.
+    ''' </summary>
+    Private Sub 項目保存(ByVal FileName As String, ByVal 名 As String, ByVal N As Integer)
+        Dim sw As New IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+        sw.NewLine = vbCrLf
+        For I = 1 To N
+            sw.WriteLine(Controls.Find(名 & I & "TB", True)(0).Text)
+        Next I
+        sw.Close()
+        sw.Dispose()
+    End Sub
+
     Private Sub 校是11TB_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 学校名1TB.Leave, 学年1TB.Leave, 学年2TB.Leave, 校長1TB.Leave, 修了年TB.Leave, 修了月TB.Leave, 修了日TB.Leave, 学校名2TB.Leave, 校長2TB.Leave, 校是11TB.Leave, 校是12TB.Leave, 校是21TB.Leave, 校是22TB.Leave, 校是31TB.Leave, 校是32TB.Leave, 年度TB.Leave
         ' Any edited field sets 保存済みSW = 1. Clearing Modified stops a later Leave with no edits
         ' from flagging again.
@@ -443,6 +490,200 @@ TATE:
                 GoTo TATE
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' Picks the image of the 校長 seal, the 校章 or the 担任 seal, shows it and keeps its name in the
+    ''' settings file. A size below 3 becomes 10, as in Form1.
+    ''' </summary>
+    Private Sub 印鑑校長TB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印鑑校長TB.Click, 印鑑Lb1.Click, 印鑑校１年PB.Click, 校章BT.Click, 校章TB.Click, 校章PB.Click, 印鑑Lb11.Click, 印鑑担TB.Click, 印鑑Lb15.Click, 印鑑担PB.Click
+        Dim SFDialog1 As New OpenFileDialog
+        SFDialog1.Filter = "印鑑画像のファイル (*.*)|*.*"
+        If SFDialog1.ShowDialog(Me) <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        If sender Is 校章BT Or sender Is 校章TB Or sender Is 校章PB Or sender Is 印鑑Lb11 Then
+            IMGNAME3 = SFDialog1.FileName
+            校章TB.Text = IMGNAME3
+            印鑑表示112()
+            If Val(IMGBIG3) < 3 Then IMGBIG3 = 10 : 校章サイズTB.Text = IMGBIG3
+        ElseIf sender Is 印鑑担TB Or sender Is 印鑑担PB Or sender Is 印鑑Lb15 Then
+            IMGNAME4 = SFDialog1.FileName
+            印鑑担TB.Text = IMGNAME4
+            印鑑表示212()
+            If Val(IMGBIG4) < 3 Then IMGBIG4 = 10 : 印鑑担サイズTB.Text = IMGBIG4
+        Else
+            IMGNAME1 = SFDialog1.FileName
+            印鑑校長TB.Text = IMGNAME1
+            印鑑表示111()
+            If Val(IMGBIG1) < 3 Then IMGBIG1 = 10 : 印鑑校長サイズTB.Text = IMGBIG1
+        End If
+        情報保管()
+    End Sub
+
+    ''' <summary>
+    ''' Size and offsets typed into the seal boxes, and the print offsets: print reads IMGBIGn and the
+    ''' boxes; the box's Num follows it, and the settings file keeps them.
+    ''' </summary>
+    Private Sub 印鑑校長サイズTB_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 印鑑校長サイズTB.KeyUp, 印鑑校長左右TB.KeyUp, 印鑑校長上下TB.KeyUp, 校章サイズTB.KeyUp, 校章左右TB.KeyUp, 校章上下TB.KeyUp, 印鑑担サイズTB.KeyUp, 印鑑担左右TB.KeyUp, 印鑑担上下TB.KeyUp, 上下TB.KeyUp, 左右TB.KeyUp, 上下TB2.KeyUp, 左右TB2.KeyUp, 上下TB3.KeyUp, 左右TB3.KeyUp
+        IMGBIG1 = 印鑑校長サイズTB.Text : IMGSAYUU1 = 印鑑校長左右TB.Text : IMGUESITA1 = 印鑑校長上下TB.Text
+        IMGBIG3 = 校章サイズTB.Text : IMGSAYUU3 = 校章左右TB.Text : IMGUESITA3 = 校章上下TB.Text
+        IMGBIG4 = 印鑑担サイズTB.Text : IMGSAYUU4 = 印鑑担左右TB.Text : IMGUESITA4 = 印鑑担上下TB.Text
+        Dim NUM() As Control = Controls.Find(sender.Name.Replace("TB", "Num"), True)
+        ' A value outside the Num's range leaves the Num as it was.
+        On Error Resume Next
+        If NUM.Length > 0 Then CType(NUM(0), NumericUpDown).Value = Val(sender.Text)
+        On Error GoTo 0
+        情報保管()
+    End Sub
+
+    ''' <summary>
+    ''' The Num beside each offset box sets the box (上下Num2 sets 上下TB2, 校章左右Num sets 校章左右TB ...),
+    ''' which print reads.
+    ''' </summary>
+    Private Sub 上下Num_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 上下Num.ValueChanged, 左右Num.ValueChanged, 上下Num2.ValueChanged, 左右Num2.ValueChanged, 上下Num3.ValueChanged, 左右Num3.ValueChanged, 校章左右Num.ValueChanged, 校章上下Num.ValueChanged, 印鑑校長左右Num.ValueChanged, 印鑑校長上下Num.ValueChanged, 印鑑担左右Num.ValueChanged, 印鑑担上下Num.ValueChanged
+        Dim TB As Control = Controls.Find(sender.Name.Replace("Num", "TB"), True)(0)
+        If Val(TB.Text) <> sender.Value Then TB.Text = sender.Value.ToString("0.0")
+    End Sub
+
+    Private Sub 印削校長BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印削校長BT.Click
+        印鑑校長TB.Text = ""
+        IMGNAME1 = ""
+        印鑑校１年PB.Image = Nothing
+        情報保管()
+    End Sub
+
+    Private Sub 印削担BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印削担BT.Click
+        印鑑担TB.Text = ""
+        IMGNAME4 = ""
+        印鑑担PB.Image = Nothing
+        情報保管()
+    End Sub
+
+    ''' <summary>
+    ''' The grid of the screen shown (基本G on 5 .. 総合G on 11) takes the edit commands.
+    ''' </summary>
+    Private Function 編集G() As DataGridView
+        Select Case 画面SW
+            Case 5 : Return 基本G
+            Case 6 : Return 成績1G
+            Case 7 : Return 成績2G
+            Case 8 : Return 成績3G
+            Case 9 : Return 学年G
+            Case 10 : Return 出欠G
+            Case 11 : Return 総合G
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The block of the selected cells (or the current cell) of G: rows R1-R2, columns C1-C2.
+    ''' With SAVE = 1 its texts go to MODO first (MODOY, MODOX its top-left, MODOV rows, MODOH columns).
+    ''' </summary>
+    Private Sub 選択範囲(ByVal G As DataGridView, ByRef R1 As Integer, ByRef C1 As Integer, ByRef R2 As Integer, ByRef C2 As Integer, ByVal SAVE As Integer)
+        R1 = G.CurrentCell.RowIndex : C1 = G.CurrentCell.ColumnIndex : R2 = R1 : C2 = C1
+        For Each CE As DataGridViewCell In G.SelectedCells
+            R1 = Math.Min(R1, CE.RowIndex) : R2 = Math.Max(R2, CE.RowIndex)
+            C1 = Math.Min(C1, CE.ColumnIndex) : C2 = Math.Max(C2, CE.ColumnIndex)
+        Next
+        If SAVE <> 1 Then Exit Sub
+        MODOG = G : MODOY = R1 : MODOX = C1 : MODOV = R2 - R1 + 1 : MODOH = C2 - C1 + 1
+        ReDim MODO(MODOV - 1, MODOH - 1)
+        For RR = 0 To MODOV - 1
+            For CC = 0 To MODOH - 1
+                MODO(RR, CC) = "" & G.Item(C1 + CC, R1 + RR).Value
+            Next
+        Next
+    End Sub
+
+    Dim MODOG As DataGridView
+
+    Private Sub コピB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コピB.Click, コピーToolStripMenuItem.Click, 切取B.Click, 切り取りToolStripMenuItem.Click
+        Dim G As DataGridView = 編集G()
+        Dim R1, C1, R2, C2 As Integer
+        Dim TXT As String = ""
+        If G Is Nothing OrElse G.CurrentCell Is Nothing Then Exit Sub
+        G.EndEdit()
+        選択範囲(G, R1, C1, R2, C2, 0)
+        ' Rows end with CR LF and cells are parted by tabs, as spreadsheets take them.
+        For RR = R1 To R2
+            For CC = C1 To C2
+                TXT = TXT & G.Item(CC, RR).Value & If(CC < C2, vbTab, "")
+            Next
+            TXT = TXT & vbCrLf
+        Next
+        Clipboard.SetText(TXT)
+        If sender Is 切取B Or sender Is 切り取りToolStripMenuItem Then 削除ToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Empties the selected cells that can be edited; read-only columns keep their text.
+    ''' </summary>
+    Private Sub 削除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ToolStripMenuItem.Click
+        Dim G As DataGridView = 編集G()
+        Dim R1, C1, R2, C2 As Integer
+        If G Is Nothing OrElse G.CurrentCell Is Nothing Then Exit Sub
+        G.EndEdit()
+        選択範囲(G, R1, C1, R2, C2, 1)
+        For Each CE As DataGridViewCell In G.SelectedCells
+            If Not CE.ReadOnly Then CE.Value = ""
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Pastes the clipboard's rows and tab-parted cells from the current cell down and right, within
+    ''' the grid; read-only cells are left alone.
+    ''' </summary>
+    Private Sub 貼付B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 貼付B.Click, 貼り付けToolStripMenuItem.Click
+        Dim G As DataGridView = 編集G()
+        If G Is Nothing OrElse G.CurrentCell Is Nothing OrElse Not Clipboard.ContainsText Then Exit Sub
+        G.EndEdit()
+        Dim GYO() As String = Clipboard.GetText.Replace(vbCrLf, vbLf).TrimEnd(vbLf).Split(vbLf)
+        Dim R1 As Integer = G.CurrentCell.RowIndex
+        Dim C1 As Integer = G.CurrentCell.ColumnIndex
+        Dim R2 As Integer = Math.Min(R1 + GYO.Length - 1, G.RowCount - 1)
+        Dim C2 As Integer = C1
+        For Each L In GYO
+            C2 = Math.Max(C2, Math.Min(C1 + L.Split(vbTab).Length - 1, G.ColumnCount - 1))
+        Next
+        G.ClearSelection()
+        G.Item(C1, R1).Selected = True
+        G.Item(C2, R2).Selected = True
+        選択範囲(G, R1, C1, R2, C2, 1)
+        For RR = R1 To R2
+            Dim CELL() As String = GYO(RR - R1).Split(vbTab)
+            For CC = C1 To Math.Min(C2, C1 + CELL.Length - 1)
+                If Not G.Item(CC, RR).ReadOnly Then G.Item(CC, RR).Value = CELL(CC - C1)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the cells that the last cut, paste or delete changed.
+    ''' </summary>
+    Private Sub 元戻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 元戻ToolStripMenuItem.Click
+        If MODOG Is Nothing Then Exit Sub
+        For RR = 0 To MODOV - 1
+            For CC = 0 To MODOH - 1
+                MODOG.Item(MODOX + CC, MODOY + RR).Value = MODO(RR, CC)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Leaving a grid commits its pending cell edit.
+    ''' </summary>
+    Private Sub 基本GC(ByVal sender As Object, ByVal e As EventArgs) Handles 基本G.MouseLeave, 成績1G.MouseLeave, 成績2G.MouseLeave, 成績3G.MouseLeave, 学年G.MouseLeave, 出欠G.MouseLeave
+        CType(sender, DataGridView).EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' The school name boxes unlock for editing.
+    ''' </summary>
+    Private Sub 学校TSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 学校TSB.Click
+        保存済みSW = 1
+        学校名1TB.ReadOnly = False
+        学校名2TB.ReadOnly = False
+        学校名1TB.BackColor = Color.White
+        学校名2TB.BackColor = Color.White
+        学校名1TB.Focus()
     End Sub
     ''' <summary>
     ''' The two grade boxes mirror each other and set both button captions.
