@@ -1806,7 +1806,8 @@ Partial Class Tuuti
         FS1 = FS / 0.7 * PITCH
         fnt = New Font(If(STL = 2 Or STL = 3 Or STL = 5, "ＭＳ ゴシック", "ＭＳ 明朝"), FS, If(STL = 1 Or STL = 4 Or STL = 5, FontStyle.Bold, FontStyle.Regular))
         X1 = X1 / 2.54 - (FS1 * GS * TYUOU)
-        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - FS / 2
+        ' Y is the centre line of the text.
+        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - fnt.GetHeight(e.Graphics) / 2
         For CI As Integer = 0 To GGS - 1
             DES = I1.Substring(CI, 1)
             e.Graphics.DrawString(DES, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
@@ -1858,7 +1859,7 @@ Partial Class Tuuti
 
         fnt = New Font(If(STL = 2 Or STL = 3 Or STL = 5, "ＭＳ ゴシック", "ＭＳ 明朝"), DTH, If(STL = 1 Or STL = 4 Or STL = 5, FontStyle.Bold, FontStyle.Regular))
         X1 = X1 / 2.54
-        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - DTH / 2 - 1
+        Y1 = (I2800 - Y1 * BAIRITU) / 2.54 - L300 - fnt.GetHeight(E.Graphics) / 2
         For CI As Integer = 0 To GGS - 1
             DES2 = I1.Substring(CI, 1)
             E.Graphics.DrawString(DES2, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
@@ -1881,7 +1882,11 @@ Partial Class Tuuti
         If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
         If J3 = -1 Then J3 = J1
         If J4 = -1 Then J4 = J2
-        E.Graphics.DrawLine(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, J3 / 2.54 + MAGX, (I2800 - J4 * BAIRITU) / 2.54 - L300 + MAGY)
+        Dim 作成2X1 As Single = J1 / 2.54 + MAGX
+        Dim 作成2Y1 As Single = (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY
+        Dim 作成2X2 As Single = J3 / 2.54 + MAGX
+        Dim 作成2Y2 As Single = (I2800 - J4 * BAIRITU) / 2.54 - L300 + MAGY
+        E.Graphics.DrawLine(d, 作成2X1, 作成2Y1, 作成2X2, 作成2Y2)
         d.Dispose()
     End Sub
 
@@ -1894,10 +1899,14 @@ Partial Class Tuuti
         E.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         d.Width = Math.Abs(J0) / 2
         If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        Dim 作成2X As Single = J1 / 2.54 + MAGX
+        Dim 作成2Y As Single = (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY
+        Dim 作成2W As Single = (J3 - J1) / 2.54
+        Dim 作成2H As Single = (J2 - J4) * BAIRITU / 2.54
         If J6 > 0 Then
-            E.Graphics.DrawArc(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, (J3 - J1) / 2.54, (J2 - J4) * BAIRITU / 2.54, J5, J6)
+            E.Graphics.DrawArc(d, 作成2X, 作成2Y, 作成2W, 作成2H, CSng(J5), CSng(J6))
         Else
-            E.Graphics.DrawRectangle(d, J1 / 2.54 + MAGX, (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY, (J3 - J1) / 2.54, (J2 - J4) * BAIRITU / 2.54)
+            E.Graphics.DrawRectangle(d, 作成2X, 作成2Y, 作成2W, 作成2H)
         End If
         d.Dispose()
     End Sub
@@ -1910,7 +1919,7 @@ Partial Class Tuuti
             四角円印刷(J0, J1, J2, J3, J4, J5, J6, E)
             Exit Sub
         End If
-        Dim d As New System.Drawing.Pen(System.Drawing.Color.Black, Math.Abs(J0) / 2)
+        Dim d As New System.Drawing.Pen(System.Drawing.Color.Black, CSng(Math.Abs(J0) / 2))
         Dim R As Single = 30 / 2.54 * 2
         Dim X1 As Single = J1 / 2.54 + MAGX
         Dim Y1 As Single = (I2800 - J2 * BAIRITU) / 2.54 - L300 + MAGY
