@@ -737,6 +737,95 @@ ORE1:
     End Sub
 
     ''' <summary>
+    ''' Cut, copy, paste, delete and undo. In a box being typed in (a cell being edited too) they act
+    ''' on its text; else on the selected cells of the grid: the context menu's grid, or for the
+    ''' toolbar the grid of the screen on view. Cells go to the clipboard as lines of tab-separated
+    ''' values. Before a cut, paste or delete the cells it changes are kept in MODO (column, row),
+    ''' with MODOX/MODOY the first column and row and MODOH/MODOV the columns and rows, for 元戻.
+    ''' </summary>
+    Private Sub 編集_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 切取B.Click, コピB.Click, 貼付B.Click, 元戻ToolStripMenuItem.Click, 切り取りToolStripMenuItem.Click, コピーToolStripMenuItem.Click, 貼り付けToolStripMenuItem.Click, 削除ToolStripMenuItem.Click
+        Dim G As DataGridView = Nothing
+        Dim TB As TextBoxBase
+        Dim C0, C1, R0, R1 As Integer
+        Dim STR As String = ""
+        Dim GYO() As String
+        If sender Is 切取B Or sender Is コピB Or sender Is 貼付B Then
+            If TypeOf ActiveControl Is TextBoxBase Then
+                TB = ActiveControl
+                If sender Is 切取B Then TB.Cut()
+                If sender Is コピB Then TB.Copy()
+                If sender Is 貼付B Then TB.Paste()
+                Exit Sub
+            End If
+            For Each C As Control In TabControl1.SelectedTab.Controls
+                If TypeOf C Is DataGridView Then G = C
+            Next
+        Else
+            G = ContextMenuStrip1.SourceControl
+        End If
+        If G Is Nothing Then Exit Sub
+        If G.IsCurrentCellInEditMode Then G.EndEdit()
+
+        If sender Is 元戻ToolStripMenuItem Then
+            If G.Name <> MODO(0, 0) Then Exit Sub
+            For C0 = MODOX To MODOX + MODOH - 1
+                For R0 = MODOY To MODOY + MODOV - 1
+                    G.Item(C0, R0).Value = MODO(C0 + 1, R0 + 1)
+                Next
+            Next
+            Exit Sub
+        End If
+
+        If sender Is 貼付B Or sender Is 貼り付けToolStripMenuItem Then
+            If G.CurrentCell Is Nothing Or Not Clipboard.ContainsText Then Exit Sub
+            GYO = Clipboard.GetText.TrimEnd(vbCr, vbLf).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+            C0 = G.CurrentCell.ColumnIndex : R0 = G.CurrentCell.RowIndex
+            For Each C As DataGridViewCell In G.SelectedCells
+                C0 = Math.Min(C0, C.ColumnIndex) : R0 = Math.Min(R0, C.RowIndex)
+            Next
+            C1 = C0 : R1 = Math.Min(R0 + GYO.Length, G.RowCount) - 1
+            For Each STR In GYO
+                C1 = Math.Max(C1, Math.Min(C0 + STR.Split(vbTab).Length, G.ColumnCount) - 1)
+            Next
+        Else
+            If G.SelectedCells.Count = 0 Then Exit Sub
+            C0 = G.ColumnCount : R0 = G.RowCount : C1 = -1 : R1 = -1
+            For Each C As DataGridViewCell In G.SelectedCells
+                C0 = Math.Min(C0, C.ColumnIndex) : R0 = Math.Min(R0, C.RowIndex)
+                C1 = Math.Max(C1, C.ColumnIndex) : R1 = Math.Max(R1, C.RowIndex)
+            Next
+        End If
+
+        If sender Is コピB Or sender Is コピーToolStripMenuItem Or sender Is 切取B Or sender Is 切り取りToolStripMenuItem Then
+            For R = R0 To R1
+                For C = C0 To C1
+                    If G.Item(C, R).Selected Then STR &= G.Item(C, R).Value & ""
+                    If C < C1 Then STR &= vbTab
+                Next
+                STR &= vbCrLf
+            Next
+            Clipboard.SetText(STR)
+            If sender Is コピB Or sender Is コピーToolStripMenuItem Then Exit Sub
+        End If
+
+        MODO(0, 0) = G.Name : MODOX = C0 : MODOY = R0 : MODOH = C1 - C0 + 1 : MODOV = R1 - R0 + 1
+        For C = C0 To C1
+            For R = R0 To R1
+                MODO(C + 1, R + 1) = G.Item(C, R).Value & ""
+                If sender Is 貼付B Or sender Is 貼り付けToolStripMenuItem Then
+                    STR = ""
+                    If R - R0 < GYO.Length AndAlso C - C0 < GYO(R - R0).Split(vbTab).Length Then
+                        STR = GYO(R - R0).Split(vbTab)(C - C0)
+                        If Not G.Item(C, R).ReadOnly Then G.Item(C, R).Value = STR
+                    End If
+                ElseIf G.Item(C, R).Selected And Not G.Item(C, R).ReadOnly Then
+                    G.Item(C, R).Value = ""
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
     ''' The three frame boxes are kept equal. Setting Checked to its current value raises no
     ''' CheckedChanged, so the chain through c101, c102 and c103 stops once all three agree.
     ''' </summary>
@@ -789,5 +878,77 @@ ORE1:
         If 印刷生徒名2CHB.Checked = False Then
             印刷生徒名CHB.Checked = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Picks the image of one of the six seals; the name, the label or the picture of a seal opens the
+    ''' file dialog. A size below 3 becomes 10, as on the application sheet.
+    ''' </summary>
+    Private Sub 印鑑TB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印鑑校１年TB.Click, 印鑑Lb1.Click, 印鑑校１年PB.Click, 印鑑担１年TB.Click, 印鑑Lb5.Click, 印鑑担１年PB.Click, 印鑑校２年TB.Click, 印鑑Lb11.Click, 印鑑校２年PB.Click, 印鑑担２年TB.Click, 印鑑Lb15.Click, 印鑑担２年PB.Click, 印鑑校３年TB.Click, 印鑑Lb21.Click, 印鑑校３年PB.Click, 印鑑担３年TB.Click, 印鑑Lb25.Click, 印鑑担３年PB.Click
+        Dim SFDialog1_csv As New OpenFileDialog
+        SFDialog1_csv.Filter = "印鑑画像のファイル (*.*)|*.*"
+        If SFDialog1_csv.ShowDialog(Me) <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        If sender Is 印鑑校１年TB Or sender Is 印鑑Lb1 Or sender Is 印鑑校１年PB Then
+            IMGNAME1 = SFDialog1_csv.FileName : 印鑑校１年TB.Text = IMGNAME1 : 印鑑表示111()
+            If Val(IMGBIG1) < 3 Then IMGBIG1 = 10 : 印鑑校サイズ１年TB.Text = IMGBIG1
+        ElseIf sender Is 印鑑担１年TB Or sender Is 印鑑Lb5 Or sender Is 印鑑担１年PB Then
+            IMGNAME2 = SFDialog1_csv.FileName : 印鑑担１年TB.Text = IMGNAME2 : 印鑑表示211()
+            If Val(IMGBIG2) < 3 Then IMGBIG2 = 10 : 印鑑担サイズ１年TB.Text = IMGBIG2
+        ElseIf sender Is 印鑑校２年TB Or sender Is 印鑑Lb11 Or sender Is 印鑑校２年PB Then
+            IMGNAME3 = SFDialog1_csv.FileName : 印鑑校２年TB.Text = IMGNAME3 : 印鑑表示112()
+            If Val(IMGBIG3) < 3 Then IMGBIG3 = 10 : 印鑑校サイズ２年TB.Text = IMGBIG3
+        ElseIf sender Is 印鑑担２年TB Or sender Is 印鑑Lb15 Or sender Is 印鑑担２年PB Then
+            IMGNAME4 = SFDialog1_csv.FileName : 印鑑担２年TB.Text = IMGNAME4 : 印鑑表示212()
+            If Val(IMGBIG4) < 3 Then IMGBIG4 = 10 : 印鑑担サイズ２年TB.Text = IMGBIG4
+        ElseIf sender Is 印鑑校３年TB Or sender Is 印鑑Lb21 Or sender Is 印鑑校３年PB Then
+            IMGNAME5 = SFDialog1_csv.FileName : 印鑑校３年TB.Text = IMGNAME5 : 印鑑表示113()
+            If Val(IMGBIG5) < 3 Then IMGBIG5 = 10 : 印鑑校サイズ３年TB.Text = IMGBIG5
+        Else
+            IMGNAME6 = SFDialog1_csv.FileName : 印鑑担３年TB.Text = IMGNAME6 : 印鑑表示213()
+            If Val(IMGBIG6) < 3 Then IMGBIG6 = 10 : 印鑑担サイズ３年TB.Text = IMGBIG6
+        End If
+        情報保管()
+    End Sub
+
+    Private Sub 印削BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印削校１年BT.Click, 印削担１年BT.Click, 印削校２年BT.Click, 印削担２年BT.Click, 印削校３年BT.Click, 印削担３年BT.Click
+        If sender Is 印削校１年BT Then IMGNAME1 = "" : 印鑑校１年TB.Text = "" : 印鑑校１年PB.Image = Nothing
+        If sender Is 印削担１年BT Then IMGNAME2 = "" : 印鑑担１年TB.Text = "" : 印鑑担１年PB.Image = Nothing
+        If sender Is 印削校２年BT Then IMGNAME3 = "" : 印鑑校２年TB.Text = "" : 印鑑校２年PB.Image = Nothing
+        If sender Is 印削担２年BT Then IMGNAME4 = "" : 印鑑担２年TB.Text = "" : 印鑑担２年PB.Image = Nothing
+        If sender Is 印削校３年BT Then IMGNAME5 = "" : 印鑑校３年TB.Text = "" : 印鑑校３年PB.Image = Nothing
+        If sender Is 印削担３年BT Then IMGNAME6 = "" : 印鑑担３年TB.Text = "" : 印鑑担３年PB.Image = Nothing
+        情報保管()
+    End Sub
+
+    ''' <summary>
+    ''' A typed size or offset is kept at once; the spinner beside an offset box follows the text.
+    ''' </summary>
+    Private Sub 位置TB_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 上下TB.KeyUp, 左右TB.KeyUp, 上下TB2.KeyUp, 左右TB2.KeyUp, 上下TB3.KeyUp, 左右TB3.KeyUp, 印鑑校サイズ１年TB.KeyUp, 印鑑校左右１年TB.KeyUp, 印鑑校上下１年TB.KeyUp, 印鑑担サイズ１年TB.KeyUp, 印鑑担左右１年TB.KeyUp, 印鑑担上下１年TB.KeyUp, 印鑑校サイズ２年TB.KeyUp, 印鑑校左右２年TB.KeyUp, 印鑑校上下２年TB.KeyUp, 印鑑担サイズ２年TB.KeyUp, 印鑑担左右２年TB.KeyUp, 印鑑担上下２年TB.KeyUp, 印鑑校サイズ３年TB.KeyUp, 印鑑校左右３年TB.KeyUp, 印鑑校上下３年TB.KeyUp, 印鑑担サイズ３年TB.KeyUp, 印鑑担左右３年TB.KeyUp, 印鑑担上下３年TB.KeyUp
+        Dim N() As Control = Me.Controls.Find(sender.Name.Replace("TB", "Num"), True)
+        On Error Resume Next
+        If N.Length > 0 Then CType(N(0), NumericUpDown).Value = Val(sender.Text)
+        On Error GoTo 0
+        IMGBIG1 = 印鑑校サイズ１年TB.Text : IMGSAYUU1 = 印鑑校左右１年TB.Text : IMGUESITA1 = 印鑑校上下１年TB.Text
+        IMGBIG2 = 印鑑担サイズ１年TB.Text : IMGSAYUU2 = 印鑑担左右１年TB.Text : IMGUESITA2 = 印鑑担上下１年TB.Text
+        IMGBIG3 = 印鑑校サイズ２年TB.Text : IMGSAYUU3 = 印鑑校左右２年TB.Text : IMGUESITA3 = 印鑑校上下２年TB.Text
+        IMGBIG4 = 印鑑担サイズ２年TB.Text : IMGSAYUU4 = 印鑑担左右２年TB.Text : IMGUESITA4 = 印鑑担上下２年TB.Text
+        IMGBIG5 = 印鑑校サイズ３年TB.Text : IMGSAYUU5 = 印鑑校左右３年TB.Text : IMGUESITA5 = 印鑑校上下３年TB.Text
+        IMGBIG6 = 印鑑担サイズ３年TB.Text : IMGSAYUU6 = 印鑑担左右３年TB.Text : IMGUESITA6 = 印鑑担上下３年TB.Text
+        情報保管()
+    End Sub
+
+    ''' <summary>
+    ''' A spinner writes its value into the box beside it (上下Num into 上下TB ...), which print reads.
+    ''' </summary>
+    Private Sub 位置Num_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 上下Num.ValueChanged, 左右Num.ValueChanged, 上下Num2.ValueChanged, 左右Num2.ValueChanged, 上下Num3.ValueChanged, 左右Num3.ValueChanged, 印鑑校左右１年Num.ValueChanged, 印鑑校上下１年Num.ValueChanged, 印鑑担左右１年Num.ValueChanged, 印鑑担上下１年Num.ValueChanged, 印鑑校左右２年Num.ValueChanged, 印鑑校上下２年Num.ValueChanged, 印鑑担左右２年Num.ValueChanged, 印鑑担上下２年Num.ValueChanged, 印鑑校左右３年Num.ValueChanged, 印鑑校上下３年Num.ValueChanged, 印鑑担左右３年Num.ValueChanged, 印鑑担上下３年Num.ValueChanged
+        Dim T() As Control = Me.Controls.Find(sender.Name.Replace("Num", "TB"), True)
+        If T.Length > 0 AndAlso Val(T(0).Text) <> sender.Value Then T(0).Text = Format(sender.Value, "0.0")
+    End Sub
+
+    ''' <summary>
+    ''' The choice of 表 only (0) or 表 and 裏 together (1) is 印刷選択SW, which print reads.
+    ''' </summary>
+    Private Sub 印刷選択BT_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 印刷選択BT.SelectedIndexChanged
+        印刷選択SW = 印刷選択BT.SelectedIndex
     End Sub
 End Class

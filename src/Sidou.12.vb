@@ -1,6 +1,36 @@
 Partial Public Class Sidou
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' BBTT1 to BBTT15 pick the class file of slot n for 取込実行; a file that is not a class file is
+    ''' refused and the dialog opens again, as for the 通知表 slots.
+    ''' </summary>
+    Private Sub BBTT_C(sender As Object, e As EventArgs) Handles BBTT1.Click, BBTT2.Click, BBTT3.Click, BBTT4.Click, BBTT5.Click, BBTT6.Click, BBTT7.Click, BBTT8.Click, BBTT9.Click, BBTT10.Click, BBTT11.Click, BBTT12.Click, BBTT13.Click, BBTT14.Click, BBTT15.Click
+        Dim ofd As New OpenFileDialog()
+        Dim RDE As String
+        Dim N As Integer = Val(sender.Name.Substring(4))
+        ofd.Filter = "クラスデータ ファイル (*.tyu)|*.tyu"
+        Do
+            If ofd.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Using sr As New IO.StreamReader(ofd.FileName, System.Text.Encoding.Default)
+                RDE = sr.ReadLine
+            End Using
+            If RDE = "個人データ" Then Exit Do
+            MsgBox("このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
+        Loop
+        学級ﾌｧｲﾙ取込Panel.Controls("TTBB一覧クラス" & N).Text = "  " + ofd.FileName
+        FILEN(N) = ofd.FileName
+    End Sub
+
+    ''' <summary>
+    ''' BBTT取消1 to BBTT取消13 clear their slot as BBTT取消14 and 15 do.
+    ''' </summary>
+    Private Sub BT取消_C(sender As Object, e As EventArgs) Handles BBTT取消1.Click, BBTT取消2.Click, BBTT取消3.Click, BBTT取消4.Click, BBTT取消5.Click, BBTT取消6.Click, BBTT取消7.Click, BBTT取消8.Click, BBTT取消9.Click, BBTT取消10.Click, BBTT取消11.Click, BBTT取消12.Click, BBTT取消13.Click
+        Dim N As Integer = Val(sender.Name.Substring(6))
+        学級ﾌｧｲﾙ取込Panel.Controls("TTBB一覧クラス" & N).Text = ""
+        FILEN(N) = ""
+    End Sub
+
     Private Sub BT取消14_C(sender As Object, e As EventArgs) Handles BBTT取消14.Click
         TTBB一覧クラス14.Text = ""
         ' An empty name excludes class 14 from the import.
@@ -219,29 +249,30 @@ Partial Public Class Sidou
                         総合G.Item(I + 177, GYO - 1).Value = X(K, I + 300)
                     Next I
 
-                    For I = 1 To 9
-                        If X(K, 400 + I) <> "" Then
-                            総合G.Item(I + 223, GYO - 1).Value = X(K, 400 + I).Replace(vbCrLf, ChrW(2))
+                    ' Fields 398 to 409 (道徳, then 総合的な学習) go to columns 224 to 235.
+                    For I = 1 To 12
+                        If X(K, 397 + I) <> "" Then
+                            総合G.Item(I + 223, GYO - 1).Value = X(K, 397 + I).Replace(vbCrLf, ChrW(2))
                         Else
-                            総合G.Item(I + 223, GYO - 1).Value = X(K, 400 + I)
+                            総合G.Item(I + 223, GYO - 1).Value = X(K, 397 + I)
                         End If
                     Next I
 
-                    ' Fields 95 to 97 go to columns 233 to 235, after the 400 block.
+                    ' Fields 95 to 97 go to columns 236 to 238, after the 400 block.
                     For I = 1 To 3
                         If X(K, 94 + I) <> "" Then
-                            総合G.Item(I + 232, GYO - 1).Value = X(K, 94 + I).Replace(vbCrLf, ChrW(2))
+                            総合G.Item(I + 235, GYO - 1).Value = X(K, 94 + I).Replace(vbCrLf, ChrW(2))
                         Else
-                            総合G.Item(I + 232, GYO - 1).Value = X(K, 94 + I)
+                            総合G.Item(I + 235, GYO - 1).Value = X(K, 94 + I)
                         End If
                     Next I
 
 
                     For I = 1 To 40
                         If X(K, 409 + I) <> "" Then
-                            総合G.Item(I + 235, GYO - 1).Value = X(K, 409 + I).Replace(vbCrLf, ChrW(2))
+                            総合G.Item(I + 238, GYO - 1).Value = X(K, 409 + I).Replace(vbCrLf, ChrW(2))
                         Else
-                            総合G.Item(I + 235, GYO - 1).Value = X(K, 409 + I)
+                            総合G.Item(I + 238, GYO - 1).Value = X(K, 409 + I)
                         End If
                     Next I
 
@@ -250,9 +281,9 @@ Partial Public Class Sidou
                     I = 1
 
                     If X(K, 454 + I) <> "" Then
-                        総合G.Item(I + 275, GYO - 1).Value = X(K, 454 + I).Replace(vbCrLf, ChrW(2))
+                        総合G.Item(I + 278, GYO - 1).Value = X(K, 454 + I).Replace(vbCrLf, ChrW(2))
                     Else
-                        総合G.Item(I + 275, GYO - 1).Value = X(K, 454 + I)
+                        総合G.Item(I + 278, GYO - 1).Value = X(K, 454 + I)
                     End If
 
 
@@ -260,18 +291,18 @@ Partial Public Class Sidou
                     I = 1
 
                     If X(K, 460 + I) <> "" Then
-                        総合G.Item(I + 276, GYO - 1).Value = X(K, 460 + I).Replace(vbCrLf, ChrW(2))
+                        総合G.Item(I + 279, GYO - 1).Value = X(K, 460 + I).Replace(vbCrLf, ChrW(2))
                     Else
-                        総合G.Item(I + 276, GYO - 1).Value = X(K, 460 + I)
+                        総合G.Item(I + 279, GYO - 1).Value = X(K, 460 + I)
                     End If
 
 
 
                     For I = 1 To 18
                         If X(K, 466 + I) <> "" Then
-                            総合G.Item(I + 277, GYO - 1).Value = X(K, 466 + I).Replace(vbCrLf, ChrW(2))
+                            総合G.Item(I + 280, GYO - 1).Value = X(K, 466 + I).Replace(vbCrLf, ChrW(2))
                         Else
-                            総合G.Item(I + 277, GYO - 1).Value = X(K, 466 + I)
+                            総合G.Item(I + 280, GYO - 1).Value = X(K, 466 + I)
                         End If
                     Next I
 

@@ -8,13 +8,9 @@ Partial Public Class Sidou
     '■新学級ファイル作成BT
     Private Sub 新学級ﾌｧｲﾙ作成BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新学級ﾌｧｲﾙ作成BT.Click
         On Error Resume Next
-        Dim 学級編成年, MM As Integer
+        Dim 学級編成年 As Integer
         Dim 学級年 As String = "新"
-        Dim DESTOP As String
-        Dim NN As Integer
-        Dim myStream As System.IO.StreamWriter
         Dim SFD As System.Windows.Forms.SaveFileDialog
-        Dim SSS, GYY As Integer
 
         学級編成年 = 3
         If 年編成RDB1.Checked = True Then 学級編成年 = 3
@@ -24,6 +20,34 @@ Partial Public Class Sidou
         ' 学級編成年 is also the grid column that holds the class number.
         If MsgBox(学級年 + ((学級編成年 - 1) \ 2).ToString + "年を学級編成した後で、" & vbCr & "各学級専用に分散させて各学級ﾌｧｲﾙを作成保存します。", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then Exit Sub
         For KK = 1 To 99
+            ' A class number with no rows gets no dialog and no file.
+            If Not 新学級X作成(学級編成年) Then GoTo NextSkip
+
+            SFD = New SaveFileDialog
+            SFD.Title = "クラス個人データ用ファイルの名前を付けて保存"
+            SFD.FileName = "新" + ((学級編成年 - 1) \ 2).ToString + "年" + KK.ToString + "組"
+            SFD.Filter = "クラスデータ ファイル (*.tyu)|*.tyu"
+            If SFD.ShowDialog(Me) = DialogResult.OK Then
+                FileName = SFD.FileName
+                FileName2 = FileName
+            Else
+                ' Cancel stops the whole run, so no later classes get a file either.
+                Exit Sub
+            End If
+            新学級ﾌｧｲﾙ書込()
+NextSkip:
+        Next
+        On Error GoTo 0
+    End Sub
+
+    ''' <summary>
+    ''' Copies the 総合G rows of class KK (column 学級編成年) into X, one student a row from 1 on.
+    ''' False when no row holds the class.
+    ''' </summary>
+    Private Function 新学級X作成(ByVal 学級編成年 As Integer) As Boolean
+        On Error Resume Next
+        Dim NN As Integer
+        Dim SSS, GYY As Integer
             ' Clears every slot so that values from the previous class cannot leak into this
             ' class's file.
             For J = 0 To 550
@@ -44,8 +68,7 @@ Partial Public Class Sidou
                 If KK = Val(総合G.Item(学級編成年, K - 1).Value) And SSS = -1 Then SSS = K
                 If KK = Val(総合G.Item(学級編成年, K - 1).Value) Then GYY = K
             Next
-            ' A class number with no rows gets no dialog and no file.
-            If SSS = -1 Then GoTo NextSkip
+            If SSS = -1 Then Return False
 
             '■単票ファイル指定
             For K = 1 To GYY - SSS + 1
@@ -109,65 +132,66 @@ Partial Public Class Sidou
                         X(K, 300 + I) = 総合G.Item(I + 177, NN - 1).Value
                     End If
                 Next
-                For I = 1 To 9
+                For I = 1 To 12
                     If 総合G.Item(I + 223, NN - 1).Value <> "" Then
-                        X(K, 400 + I) = 総合G.Item(I + 223, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                        X(K, 397 + I) = 総合G.Item(I + 223, NN - 1).Value.Replace(Chr(2), vbCrLf)
                     Else
-                        X(K, 400 + I) = 総合G.Item(I + 223, NN - 1).Value
+                        X(K, 397 + I) = 総合G.Item(I + 223, NN - 1).Value
                     End If
                 Next
                 '■単票ファイル指定
                 For I = 1 To 3
-                    If 総合G.Item(I + 232, NN - 1).Value <> "" Then
-                        X(K, 94 + I) = 総合G.Item(I + 232, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                    If 総合G.Item(I + 235, NN - 1).Value <> "" Then
+                        X(K, 94 + I) = 総合G.Item(I + 235, NN - 1).Value.Replace(Chr(2), vbCrLf)
                     Else
-                        X(K, 94 + I) = 総合G.Item(I + 232, NN - 1).Value
+                        X(K, 94 + I) = 総合G.Item(I + 235, NN - 1).Value
                     End If
                 Next
                 For I = 1 To 40
-                    If 総合G.Item(I + 235, NN - 1).Value <> "" Then
-                        X(K, 409 + I) = 総合G.Item(I + 235, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                    If 総合G.Item(I + 238, NN - 1).Value <> "" Then
+                        X(K, 409 + I) = 総合G.Item(I + 238, NN - 1).Value.Replace(Chr(2), vbCrLf)
                     Else
-                        X(K, 409 + I) = 総合G.Item(I + 235, NN - 1).Value
+                        X(K, 409 + I) = 総合G.Item(I + 238, NN - 1).Value
                     End If
                 Next
                 I = 1
-                If 総合G.Item(I + 275, NN - 1).Value <> "" Then
-                    X(K, 454 + I) = 総合G.Item(I + 275, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                If 総合G.Item(I + 278, NN - 1).Value <> "" Then
+                    X(K, 454 + I) = 総合G.Item(I + 278, NN - 1).Value.Replace(Chr(2), vbCrLf)
                 Else
-                    X(K, 454 + I) = 総合G.Item(I + 275, NN - 1).Value
+                    X(K, 454 + I) = 総合G.Item(I + 278, NN - 1).Value
                 End If
                 I = 1 '部活顧問①
-                If 総合G.Item(I + 276, NN - 1).Value <> "" Then
-                    X(K, 460 + I) = 総合G.Item(I + 276, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                If 総合G.Item(I + 279, NN - 1).Value <> "" Then
+                    X(K, 460 + I) = 総合G.Item(I + 279, NN - 1).Value.Replace(Chr(2), vbCrLf)
                 Else
-                    X(K, 460 + I) = 総合G.Item(I + 276, NN - 1).Value
+                    X(K, 460 + I) = 総合G.Item(I + 279, NN - 1).Value
                 End If
                 For I = 1 To 18
-                    If 総合G.Item(I + 277, NN - 1).Value <> "" Then
-                        X(K, 466 + I) = 総合G.Item(I + 277, NN - 1).Value.Replace(Chr(2), vbCrLf)
+                    If 総合G.Item(I + 280, NN - 1).Value <> "" Then
+                        X(K, 466 + I) = 総合G.Item(I + 280, NN - 1).Value.Replace(Chr(2), vbCrLf)
                     Else
-                        X(K, 466 + I) = 総合G.Item(I + 277, NN - 1).Value
+                        X(K, 466 + I) = 総合G.Item(I + 280, NN - 1).Value
                     End If
                 Next
             Next
 
-            SFD = New SaveFileDialog
-            SFD.Title = "クラス個人データ用ファイルの名前を付けて保存"
-            SFD.FileName = "新" + ((学級編成年 - 1) \ 2).ToString + "年" + KK.ToString + "組"
-            SFD.Filter = "クラスデータ ファイル (*.tyu)|*.tyu"
-            If SFD.ShowDialog(Me) = DialogResult.OK Then
-                FileName = SFD.FileName
-                FileName2 = FileName
-            Else
-                ' Cancel stops the whole run, so no later classes get a file either.
-                Exit Sub
-            End If
+            Return True
+    End Function
 
+    ''' <summary>
+    ''' Writes the students in X to FileName as a class file.
+    ''' </summary>
+    Private Sub 新学級ﾌｧｲﾙ書込()
+        On Error Resume Next
+        Dim MM As Integer
+        Dim DESTOP As String
+        Dim myStream As System.IO.StreamWriter
 100:
             myStream = Nothing
             ' False overwrites an existing file. Encoding.Default is the system ANSI code page.
             myStream = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+            ' The readers end a field on a quote followed by CR.
+            myStream.NewLine = vbCrLf
 
 200:
             ' Scans records from the highest down to find the last one holding any visible
@@ -223,8 +247,49 @@ Partial Public Class Sidou
             '開放
             myStream.Close()
             myStream.Dispose()
-NextSkip:
-        Next
         On Error GoTo 0
+    End Sub
+
+    Private Sub 学級編成BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 学級編成BT.Click
+        編成Panel.Visible = True
+        編成Panel.BringToFront()
+    End Sub
+
+    Private Sub 編成中止BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 編成中止BT.Click
+        編成Panel.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Sorts the students of 総合G (rows with a name) by the new class of the chosen year, those
+    ''' without one last, then 男 before 女 or the reverse as chosen; the order within stays. The
+    ''' rows of one class then stand together, as 新学級ﾌｧｲﾙ作成 needs.
+    ''' </summary>
+    Private Sub 編成実行BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 編成実行BT.Click
+        Dim 学級編成年, 男, 女, NN As Integer
+        Dim GYO As New List(Of Object())
+        Dim R() As Object
+        学級編成年 = 3
+        If 年編成RDB2.Checked = True Then 学級編成年 = 5
+        If 年編成RDB3.Checked = True Then 学級編成年 = 7
+        If 男女順RDB.Checked = True Then 男 = 1 : 女 = 2
+        If 女男順RDB.Checked = True Then 男 = 2 : 女 = 1
+        For K = 0 To 総合G.RowCount - 1
+            If 総合G.Item(1, K).Value & "" <> "" Then
+                ReDim R(総合G.ColumnCount - 1)
+                For J = 1 To 総合G.ColumnCount - 1
+                    R(J) = 総合G.Item(J, K).Value
+                Next J
+                GYO.Add(R)
+                NN = K
+            End If
+        Next K
+        Dim 並 = GYO.OrderBy(Function(S) If(S(学級編成年) & "" = "", 1, 0)).ThenBy(Function(S) Val(S(学級編成年) & "")) _
+            .ThenBy(Function(S) If(S(9) & "" = "男", 男, If(S(9) & "" = "女", 女, 0))).ToList()
+        For K = 0 To NN
+            For J = 1 To 総合G.ColumnCount - 1
+                If K < 並.Count Then 総合G.Item(J, K).Value = 並(K)(J) Else 総合G.Item(J, K).Value = ""
+            Next J
+        Next K
+        編成Panel.Visible = False
     End Sub
 End Class

@@ -1930,8 +1930,9 @@ Partial Public Class Sidou
         ' page, 画面SW goes back to 3, and only then does KNN move on, or the job ends on pupil
         ' ENDP. Preview, with SW2 at 1, always ends after one page.
         If KNN <= ENDP And SW2 = 0 Then
-            ' On pupil ENDP with selection 0 the job ends here, before any page switch.
-            If KNN = ENDP And 印刷選択BT.SelectedIndex = 0 Then
+            ' On pupil ENDP the job ends here, before any page switch, unless a 表 page waits for
+            ' its 裏 page.
+            If KNN = ENDP And (印刷選択SW = 0 Or (画面SW <> 3 And H画面SW = 0)) Then
                 e.HasMorePages = False '制御プロパティ印刷しおわったかどうCHB
                 Exit Sub
             ElseIf 印刷選択SW = 1 And 画面SW = 3 Then
@@ -1960,6 +1961,161 @@ Partial Public Class Sidou
             e.HasMorePages = False '制御プロパティ印刷しおわったかどうCHB
             H画面SW = 0
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Draws I1 one character at a time in ＭＳ 明朝, fitted into MLEN layout units and capped by SIZE0.
+    ''' TYUOU 0 left-aligns at X1, 0.5 centres and 1 right-aligns. BAI scales the glyphs, not the
+    ''' advance. Layout y counts up from the bottom: the page position is I2800 minus Y1.
+    ''' </summary>
+    Private Sub PKAN(ByVal TYUOU, ByVal I1, ByVal X1, ByVal Y1, ByVal SIZE0, ByVal BAI, ByVal MLEN, ByVal e)
+        Dim DES As String
+        Dim fnt As System.Drawing.Font
+        Dim FS As Single
+        Dim FS1 As Single
+        Dim GS As Single
+        Dim GGS As Single
+        Dim S1 As Integer
+
+        If I1 = "" Then Exit Sub
+
+        GGS = I1.Length : GS = 0
+        For S1 = 0 To GGS - 1
+            If Asc(I1.Substring(S1, 1)) > 0 Then
+                GS = GS + 0.5
+            Else
+                GS = GS + 1
+            End If
+        Next
+
+        FS = MLEN / H254 * 0.95 / GS
+        If FS > SIZE0 / H254 Then
+            FS = SIZE0 / H254 * 0.7
+        Else
+            FS = FS * 0.7
+        End If
+        FS1 = FS / 0.7
+        FS = FS * BAI
+        fnt = New Font("ＭＳ 明朝", FS, FontStyle.Regular)
+        X1 = X1 / H254 - (FS1 * GS * TYUOU)
+        Y1 = (I2800 - Y1 * BAIRITU) / B254 - FS / 2 - L300
+        For S1 = 0 To GGS - 1
+            DES = I1.Substring(S1, 1)
+            e.Graphics.DrawString(DES, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
+            If Asc(DES) > 0 Then
+                X1 = X1 + FS1 / 2
+            Else
+                X1 = X1 + FS1
+            End If
+        Next
+        fnt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Form labels, spread evenly so the last glyph ends at MLEN. STL 0 is regular, 1 bold, 2 gothic
+    ''' and 3, the title of the sheet, bold.
+    ''' </summary>
+    Private Sub 固定文字印刷2(ByVal X1, ByVal Y1, ByVal SIZE0, ByVal MLEN, ByVal I1, ByVal STL, ByVal E)
+        Dim S1 As Integer
+        Dim DES2 As String = ""
+        Dim KS As Single
+        Dim HO As Single
+        Dim GS As Single
+        Dim GGS As Single
+        Dim DTH As Single
+        Dim HURI As Single
+        Dim fnt As Font
+
+        GGS = I1.Length : GS = 0
+        For S1 = 0 To GGS - 1
+            If Asc(I1.Substring(S1, 1)) > 0 Then
+                GS = GS + 0.5
+            Else
+                GS = GS + 1
+            End If
+        Next
+        HO = GS
+        SIZE0 = Int(SIZE0 * 0.8)
+
+        KS = MLEN / H254 * 0.95
+        DTH = KS / HO
+        If DTH > SIZE0 / H254 Then
+            DTH = SIZE0 / H254
+        Else
+            DTH = DTH * 0.9
+        End If
+        If (HO - 1) <> 0 Then
+            HURI = (KS - DTH) / (HO - 1)
+        Else
+            HURI = DTH
+        End If
+
+        If STL = 1 Or STL = 3 Then
+            fnt = New Font("ＭＳ 明朝", DTH, FontStyle.Bold)
+        ElseIf STL = 2 Then
+            fnt = New Font("ＭＳ ゴシック", DTH, FontStyle.Regular)
+        Else
+            fnt = New Font("ＭＳ 明朝", DTH, FontStyle.Regular)
+        End If
+        X1 = X1 / H254
+        Y1 = (I2800 - Y1 * BAIRITU) / B254 - DTH / 2 - 1 - L300
+        For S1 = 0 To GGS - 1
+            DES2 = I1.Substring(S1, 1)
+            E.Graphics.DrawString(DES2, fnt, Brushes.Black, X1 + MAGX, Y1 + MAGY)
+            If Asc(DES2) > 0 Then
+                X1 = X1 + HURI / 2
+            Else
+                X1 = X1 + HURI
+            End If
+        Next
+        fnt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A rectangle from (J1, J2) to (J3, J4), or an arc from angle J5 over J6 degrees when J6 is
+    ''' positive. The pen is |J0| / 2 wide and dotted when J0 is negative.
+    ''' </summary>
+    Private Sub 四角円印刷(ByVal J0, ByVal J1, ByVal J2, ByVal J3, ByVal J4, Optional ByVal J5 = 0, Optional ByVal J6 = 0, Optional ByVal E = Nothing)
+        Dim 作成2X As Single
+        Dim 作成2Y As Single
+        Dim 作成2W As Single
+        Dim 作成2H As Single
+        Dim d As System.Drawing.Pen
+        d = New System.Drawing.Pen(System.Drawing.Color.Black, 1)
+        E.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        d.Width = Math.Abs(J0) / 2
+        d.DashStyle = Drawing2D.DashStyle.Solid
+        If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        作成2W = (J3 - J1) / H254
+        作成2H = (J2 - J4) * BAIRITU / B254
+        作成2X = J1 / H254
+        作成2Y = (I2800 - J2 * BAIRITU) / B254 - L300
+        If J6 > 0 Then
+            E.Graphics.DrawArc(d, 作成2X + MAGX, 作成2Y + MAGY, 作成2W, 作成2H, J5, J6)
+        ElseIf J0 > -1000 Then
+            E.Graphics.DrawRectangle(d, 作成2X + MAGX, 作成2Y + MAGY, 作成2W, 作成2H)
+        End If
+        d.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A rule from (J1, J2) to (J3, J4). J3 = -1 repeats J1 and J4 = -1 repeats J2, so an omitted
+    ''' J4 gives a horizontal rule. J0 below -99 is a thin dash-dot-dot rule.
+    ''' </summary>
+    Private Sub 罫線印刷(ByVal J0, ByVal J1, ByVal J2, ByVal J3, Optional ByVal J4 = -1, Optional ByVal E = Nothing)
+        Dim d As System.Drawing.Pen
+        d = New System.Drawing.Pen(System.Drawing.Color.Black, 1)
+        d.Width = Math.Abs(J0) / 2
+        d.DashStyle = Drawing2D.DashStyle.Solid
+        If J0 < 0 Then d.DashStyle = Drawing2D.DashStyle.Dot
+        If J0 < -99 Then
+            d.DashStyle = Drawing2D.DashStyle.DashDotDot
+            d.Width = 0.5
+        End If
+        If J3 = -1 Then J3 = J1
+        If J4 = -1 Then J4 = J2
+        E.Graphics.DrawLine(d, J1 / H254 + MAGX, (I2800 - J2 * BAIRITU) / B254 - L300 + MAGY, J3 / H254 + MAGX, (I2800 - J4 * BAIRITU) / B254 - L300 + MAGY)
+        d.Dispose()
     End Sub
 
 End Class
