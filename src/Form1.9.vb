@@ -13,6 +13,13 @@ Partial Public Class Form1
             Case MsgBoxResult.No
                 Exit Sub
         End Select
+        一連番号保存()
+        MessageBox.Show("調査書に一連番号をを保存しました")
+    End Sub
+    ''' <summary>
+    ''' Rewrites every slot file with the running numbers, without asking.
+    ''' </summary>
+    Private Sub 一連番号保存()
         Dim wkNo As Integer
         Dim MYF As System.IO.StreamWriter
 100:        MYF = Nothing
@@ -22,6 +29,7 @@ Partial Public Class Form1
             Try
                 ' False overwrites the whole file, in the system's default ANSI code page.
                 MYF = New System.IO.StreamWriter(FILEN(K), False, System.Text.Encoding.Default)
+                MYF.NewLine = vbCrLf
                 MYF.WriteLine("個人データ")
                 MYF.WriteLine(NINZUH(K))
                 ' J is the running number across all files, and wkNo counts the students in
@@ -55,6 +63,5 @@ Partial Public Class Form1
 Jump1:
 3000:
         Next K
-        MessageBox.Show("調査書に一連番号をを保存しました")
     End Sub
 End Class

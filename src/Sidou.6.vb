@@ -2103,6 +2103,10 @@ Partial Public Class Sidou
     ''' J4 gives a horizontal rule. J0 below -99 is a thin dash-dot-dot rule.
     ''' </summary>
     Private Sub 罫線印刷(ByVal J0, ByVal J1, ByVal J2, ByVal J3, Optional ByVal J4 = -1, Optional ByVal E = Nothing)
+        Dim 作成2X1 As Single
+        Dim 作成2X2 As Single
+        Dim 作成2Y1 As Single
+        Dim 作成2Y2 As Single
         Dim d As System.Drawing.Pen
         d = New System.Drawing.Pen(System.Drawing.Color.Black, 1)
         d.Width = Math.Abs(J0) / 2
@@ -2114,7 +2118,11 @@ Partial Public Class Sidou
         End If
         If J3 = -1 Then J3 = J1
         If J4 = -1 Then J4 = J2
-        E.Graphics.DrawLine(d, J1 / H254 + MAGX, (I2800 - J2 * BAIRITU) / B254 - L300 + MAGY, J3 / H254 + MAGX, (I2800 - J4 * BAIRITU) / B254 - L300 + MAGY)
+        作成2X1 = J1 / H254
+        作成2Y1 = (I2800 - J2 * BAIRITU) / B254 - L300
+        作成2X2 = J3 / H254
+        作成2Y2 = (I2800 - J4 * BAIRITU) / B254 - L300
+        E.Graphics.DrawLine(d, 作成2X1 + MAGX, 作成2Y1 + MAGY, 作成2X2 + MAGX, 作成2Y2 + MAGY)
         d.Dispose()
     End Sub
 
