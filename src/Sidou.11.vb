@@ -1070,4 +1070,27 @@ ORE1:
     Private Sub 印刷選択BT_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 印刷選択BT.SelectedIndexChanged
         印刷選択SW = 印刷選択BT.SelectedIndex
     End Sub
+
+    ''' <summary>
+    ''' A print size chosen for the student on view goes into his codes at once, as DATALOAD reads
+    ''' them: X545-547 for 表 of years 1-3, first character from RBT17/18, 27/28, 37/38, second from
+    ''' RBT71/72, 73/74, 75/76; X548-550 for 裏 of years 1-3 from RBT47-410, 57-510, 67-610. Only the
+    ''' character of the group that changed is written, so DATALOAD, setting the groups one by one,
+    ''' reads back what it wrote.
+    ''' </summary>
+    Private Sub RBT_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBT17.CheckedChanged, RBT18.CheckedChanged, RBT27.CheckedChanged, RBT28.CheckedChanged, RBT37.CheckedChanged, RBT38.CheckedChanged, RBT71.CheckedChanged, RBT72.CheckedChanged, RBT73.CheckedChanged, RBT74.CheckedChanged, RBT75.CheckedChanged, RBT76.CheckedChanged, RBT47.CheckedChanged, RBT48.CheckedChanged, RBT49.CheckedChanged, RBT410.CheckedChanged, RBT57.CheckedChanged, RBT58.CheckedChanged, RBT59.CheckedChanged, RBT510.CheckedChanged, RBT67.CheckedChanged, RBT68.CheckedChanged, RBT69.CheckedChanged, RBT610.CheckedChanged
+        If KN < 1 Or X Is Nothing Or Not sender.Checked Then Exit Sub
+        Dim N As String = sender.Name.Substring(3)
+        Dim F As Integer
+        Select Case N.Substring(0, 1)
+            Case "1", "2", "3"
+                F = 544 + Val(N.Substring(0, 1))
+                X(KN, F) = N.Substring(1) & Mid(X(KN, F), 2, 1)
+            Case "7"
+                F = 544 + (Val(N.Substring(1)) + 1) \ 2
+                X(KN, F) = Mid(X(KN, F), 1, 1) & IIf(Val(N.Substring(1)) Mod 2 = 1, "7", "8")
+            Case Else
+                X(KN, 544 + Val(N.Substring(0, 1))) = N.Substring(1)
+        End Select
+    End Sub
 End Class

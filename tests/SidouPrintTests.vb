@@ -185,6 +185,12 @@ Public Class SidouPrintTests
         CallOn(s, "位置TB_KeyUp", s.印鑑校サイズ１年TB, New KeyEventArgs(Keys.D0))
         Assert.True(Ink(Pages(s)(0)) > small + 300)
         Assert.Equal("40", File.ReadAllLines(":\S4930\fileTyuGakuDormevoSidou.txt")(3))
+        ' a size for the student's text: the code that print reads follows the choice
+        Dim x = CType(FieldOf(s, "X").GetValue(s), String(,))
+        s.RBT17.Checked = True : s.RBT74.Checked = True : s.RBT410.Checked = True
+        Assert.Equal({"78", "88", "10"}, {x(1, 545), x(1, 546), x(1, 548)})
+        s.RBT71.Checked = True
+        Assert.Equal("77", x(1, 545))
         s.Dispose() : m.Dispose()
     End Sub
 End Class
