@@ -166,6 +166,8 @@ Public Class SidouPrintTests
         Assert.Equal("5.0", s.上下TB.Text)
         Ink(Pages(s)(0), bottom1)
         Assert.True(bottom1 < bottom0 - 10, "moved up from " & bottom0 & " to " & bottom1)
+        CallOn(s, "情報保管")
+        Assert.Equal("5.0", File.ReadAllLines(":\S4930\fileTyuGakuDormevoSidou.txt")(46))
         ' the frame box goes with its two siblings
         s.印刷外枠CHB.Checked = False
         Assert.False(s.印刷外枠3CHB.Checked)
