@@ -716,6 +716,7 @@ Partial Public Class Sidou
         MAXMIN = CInt(sr.ReadLine())
         mecolor = CInt(sr.ReadLine())
         印刷選択SW = CInt(sr.ReadLine())
+        印刷選択BT.SelectedIndex = 印刷選択SW
 
         sr.Close()
         sr.Dispose()

@@ -112,9 +112,12 @@ Public Class SidouPrintTests
     <Fact>
     Public Sub Print_gives_a_page_a_student_and_表_with_裏_when_印刷選択_says_so()
         Dim m = NewMenu()
+        ' the settings file asks for 表 and 裏 together
+        Directory.CreateDirectory(":\S4930")
+        File.WriteAllLines(":\S4930\fileTyuGakuDormevoSidou.txt", Enumerable.Repeat("", 54).Concat({"1"}))
         Dim s = OpenClass(m)
+        Assert.Equal(1, s.印刷選択BT.SelectedIndex)
         Screen(s, 3)
-        s.印刷選択BT.SelectedIndex = 1
         FieldOf(s, "KNN").SetValue(s, 1) : FieldOf(s, "ENDP").SetValue(s, 2)
         Assert.Equal(4, Pages(s, False).Length)
         Assert.Equal(3, FieldOf(s, "画面SW").GetValue(s))
