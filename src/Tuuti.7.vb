@@ -540,7 +540,7 @@ TATE:
     ''' </summary>
     Private Sub 上下Num_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 上下Num.ValueChanged, 左右Num.ValueChanged, 上下Num2.ValueChanged, 左右Num2.ValueChanged, 上下Num3.ValueChanged, 左右Num3.ValueChanged, 校章左右Num.ValueChanged, 校章上下Num.ValueChanged, 印鑑校長左右Num.ValueChanged, 印鑑校長上下Num.ValueChanged, 印鑑担左右Num.ValueChanged, 印鑑担上下Num.ValueChanged
         Dim TB As Control = Controls.Find(sender.Name.Replace("Num", "TB"), True)(0)
-        If Val(TB.Text) <> sender.Value Then TB.Text = sender.Value.ToString("0.0")
+        If Val(TB.Text) <> sender.Value Then TB.Text = Format(sender.Value, "0.0")
     End Sub
 
     Private Sub 印削校長BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印削校長BT.Click
