@@ -986,6 +986,8 @@ Partial Class Tuuti
         学校名1TB.Name = "学校名1TB"
         学校名1TB.Size = New Size(220, 19)
         学校名1TB.TabIndex = 5
+        学校名1TB.ReadOnly = True
+        学校名1TB.BackColor = Color.LightGray
         学年1TB.Location = New Point(292, 32)
         学年1TB.Name = "学年1TB"
         学年1TB.Size = New Size(30, 19)
@@ -1020,6 +1022,8 @@ Partial Class Tuuti
         学校名2TB.Name = "学校名2TB"
         学校名2TB.Size = New Size(220, 19)
         学校名2TB.TabIndex = 13
+        学校名2TB.ReadOnly = True
+        学校名2TB.BackColor = Color.LightGray
         校長2TB.Location = New Point(390, 56)
         校長2TB.Name = "校長2TB"
         校長2TB.Size = New Size(140, 19)

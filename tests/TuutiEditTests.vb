@@ -62,4 +62,14 @@ Public Class TuutiEditTests
         Assert.Equal(Enumerable.Range(1, 13).Select(Function(i) "活動の文" & i), lines)
         TuutiPrintTests.Done(t)
     End Sub
+
+    <Fact>
+    Public Sub The_school_button_unlocks_the_school_names()
+        Dim t = TuutiPrintTests.NewClass()
+        Assert.True(t.学校名1TB.ReadOnly And t.学校名2TB.ReadOnly)
+        t.学校TSB.PerformClick()
+        Assert.False(t.学校名1TB.ReadOnly Or t.学校名2TB.ReadOnly)
+        Assert.Equal(1, FieldOf(t, "保存済みSW").GetValue(t))
+        TuutiPrintTests.Done(t)
+    End Sub
 End Class
