@@ -322,6 +322,13 @@ Partial Public Class Chousa
             Next
         End If
 
+        ' An empty cell gives Nothing; X keeps "" there, as 空文字セット leaves it, for the readers
+        ' that call String members on its fields (printing).
+        For K = 1 To 1000
+            For I = 1 To 273
+                If X(K, I) Is Nothing Then X(K, I) = ""
+            Next
+        Next
         ' KN is forced back to 1 when it falls outside 1 to 1000, the row range X is filled over,
         ' before DATALOAD runs.
         If KN < 1 Or KN > 1000 Then KN = 1
@@ -420,7 +427,7 @@ Partial Public Class Chousa
     ''' the grid of the current screen; on 登録 the one of its two grids that has the focus.
     ''' </summary>
     Private Function 編集G(ByVal E As Object) As DataGridView
-        If E = 1 Then Return TryCast(ContextMenuStrip1.SourceControl, DataGridView)
+        If E = 1 AndAlso TypeOf ContextMenuStrip1.SourceControl Is DataGridView Then Return ContextMenuStrip1.SourceControl
         If 画面SW = 1 Then
             If 高校G.ContainsFocus Then Return 高校G
             Return クラスG
