@@ -656,10 +656,10 @@ TATE:
     End Sub
 
     ''' <summary>
-    ''' Puts back the cells that the last cut, paste or delete changed.
+    ''' Puts back the cells that the last cut, paste or delete changed, while their grid is shown.
     ''' </summary>
     Private Sub 元戻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 元戻ToolStripMenuItem.Click
-        If MODOG Is Nothing Then Exit Sub
+        If MODOG Is Nothing OrElse MODOG IsNot 編集G() Then Exit Sub
         For RR = 0 To MODOV - 1
             For CC = 0 To MODOH - 1
                 MODOG.Item(MODOX + CC, MODOY + RR).Value = MODO(RR, CC)
