@@ -129,6 +129,7 @@ Public Class TuutiPrintTests
         t.印鑑校長左右TB.Text = "10"
         CallOn(t, "印鑑校長サイズTB_KeyUp", t.印鑑校長左右TB, New KeyEventArgs(Keys.D0))
         Assert.Equal(10D, t.印鑑校長左右Num.Value)
+        Assert.Equal({"40", "10"}, File.ReadAllLines(":\S4930\fileTyuTuutiGunma.txt").Skip(3).Take(2).ToArray())
         t.印削校長BT.PerformClick()
         Assert.Equal(plain, Preview(t, t.DBPrintDocument)(0))
         Done(t)
