@@ -38,6 +38,60 @@ Partial Public Class Chousa
         End If
     End Sub
 
+    ''' <summary>
+    ''' The spin boxes set the offsets in millimetres that the print code reads: 上下TB and 左右TB
+    ''' for the sheet, IMGSAYUU and IMGUESITA (shown in 印鑑TB3 and 印鑑TB4) for the seal.
+    ''' </summary>
+    Private Sub 上下Num_ValueChanged(sender As Object, e As EventArgs) Handles 上下Num.ValueChanged, 左右Num.ValueChanged, 印鑑左右Num.ValueChanged, 印鑑上下Num.ValueChanged
+        Dim T As String = Format(sender.Value, "0.0")
+        If sender Is 上下Num Then 上下TB.Text = T
+        If sender Is 左右Num Then 左右TB.Text = T
+        If sender Is 印鑑左右Num Then 印鑑TB3.Text = T : IMGSAYUU = T
+        If sender Is 印鑑上下Num Then 印鑑TB4.Text = T : IMGUESITA = T
+    End Sub
+
+    Private Sub 様式CHB_CheckedChanged(sender As Object, e As EventArgs) Handles 様式CHB.CheckedChanged
+        情報保管()
+    End Sub
+
+    Private Sub 印鑑TB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印鑑TB1.Click, 印鑑Lb1.Click, 印鑑PB.Click
+        Dim SFDialog1_csv As New OpenFileDialog
+        '印鑑を取り込む
+        SFDialog1_csv.Filter = "印鑑画像のファイル (*.*)|*.*"
+        If SFDialog1_csv.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            IMGNAME = SFDialog1_csv.FileName
+            印鑑TB1.Text = IMGNAME
+            印鑑表示()
+            調整IMGBIG()
+            情報保管()
+        End If
+    End Sub
+
+    Private Sub 印鑑TB2_TextChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 印鑑TB4.KeyUp, 印鑑TB3.KeyUp, 印鑑TB2.KeyUp
+        ' All three values are saved on every key release.
+        IMGBIG = 印鑑TB2.Text
+        IMGSAYUU = 印鑑TB3.Text
+        IMGUESITA = 印鑑TB4.Text
+
+        情報保管()
+    End Sub
+
+    Private Sub 印鑑削除BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 印鑑削除BT.Click
+        印鑑TB1.Text = ""
+        IMGNAME = ""
+        印鑑PB.Image = Nothing
+        情報保管()
+    End Sub
+
+    Private Sub 調整IMGBIG()
+        ' Val gives 0 for blank or non-numeric text. Anything below 3, for example "2", becomes
+        ' 10, while "3" is kept.
+        If Val(IMGBIG) < 3 Then
+            IMGBIG = 10
+            印鑑TB2.Text = IMGBIG
+        End If
+    End Sub
+
 
     Private Sub PrinTDropDown_Click(sender As Object, e As EventArgs) Handles PrinTDropDown.Click
 
