@@ -168,12 +168,17 @@ Public Class ChousaPrintTests
         Dim name1 = Spot(Preview(c, 1), unnamed1)
         Assert.InRange(name1.X - name0.X, 77, 80)
         Assert.InRange(name1.Y - name0.Y, 77, 80)
-        ' The seal: 5 mm right and up, then deleted.
+        ' The seal: 5 mm right and up, larger, then deleted.
         Dim sealed0 = Preview(c, 1)
         c.印鑑左右Num.Value = 5
         c.印鑑上下Num.Value = 5
         Assert.Equal({"5.0", "5.0"}, {c.IMGSAYUU, c.IMGUESITA})
         Dim sealed1 = Preview(c, 1)
+        ' Its size, typed in 印鑑TB2, is kept in the settings file.
+        c.印鑑TB2.Text = "40"
+        CallOn(c, "印鑑TB2_TextChanged", c.印鑑TB2, New KeyEventArgs(Keys.D0))
+        Assert.Equal("40", File.ReadAllLines(":\S4930\filegun1.txt")(3))
+        Assert.True(Ink(Preview(c, 1), 600, 940, 200, 200) > 3 * Ink(sealed1, 600, 940, 200, 200))
         c.印鑑削除BT.PerformClick()
         Dim bare = Preview(c, 1)
         Dim seal0 = Spot(sealed0, bare), seal1 = Spot(sealed1, bare)
