@@ -986,6 +986,8 @@ Partial Class Tuuti
         学校名1TB.Name = "学校名1TB"
         学校名1TB.Size = New Size(220, 19)
         学校名1TB.TabIndex = 5
+        学校名1TB.ReadOnly = True
+        学校名1TB.BackColor = Color.LightGray
         学年1TB.Location = New Point(292, 32)
         学年1TB.Name = "学年1TB"
         学年1TB.Size = New Size(30, 19)
@@ -1020,6 +1022,8 @@ Partial Class Tuuti
         学校名2TB.Name = "学校名2TB"
         学校名2TB.Size = New Size(220, 19)
         学校名2TB.TabIndex = 13
+        学校名2TB.ReadOnly = True
+        学校名2TB.BackColor = Color.LightGray
         校長2TB.Location = New Point(390, 56)
         校長2TB.Name = "校長2TB"
         校長2TB.Size = New Size(140, 19)
@@ -3341,6 +3345,7 @@ Partial Class Tuuti
         TB468.TabIndex = 50
         TB468.TextAlign = HorizontalAlignment.Center
         TB468.ReadOnly = True
+        TB468.TabStop = False
         TB469.Location = New Point(170, 380)
         TB469.Name = "TB469"
         TB469.Size = New Size(36, 19)
@@ -3372,6 +3377,7 @@ Partial Class Tuuti
         TB474.TabIndex = 56
         TB474.TextAlign = HorizontalAlignment.Center
         TB474.ReadOnly = True
+        TB474.TabStop = False
         TB475.Location = New Point(170, 401)
         TB475.Name = "TB475"
         TB475.Size = New Size(36, 19)
@@ -3403,6 +3409,7 @@ Partial Class Tuuti
         TB480.TabIndex = 62
         TB480.TextAlign = HorizontalAlignment.Center
         TB480.ReadOnly = True
+        TB480.TabStop = False
         TB481.Location = New Point(170, 422)
         TB481.Name = "TB481"
         TB481.Size = New Size(36, 19)
@@ -3434,6 +3441,7 @@ Partial Class Tuuti
         TB486.TabIndex = 68
         TB486.TextAlign = HorizontalAlignment.Center
         TB486.ReadOnly = True
+        TB486.TabStop = False
         TB487.Location = New Point(170, 443)
         TB487.Name = "TB487"
         TB487.Size = New Size(36, 19)
@@ -3465,6 +3473,7 @@ Partial Class Tuuti
         TB492.TabIndex = 74
         TB492.TextAlign = HorizontalAlignment.Center
         TB492.ReadOnly = True
+        TB492.TabStop = False
         TB493.Location = New Point(170, 464)
         TB493.Name = "TB493"
         TB493.Size = New Size(36, 19)
@@ -3496,6 +3505,7 @@ Partial Class Tuuti
         TB498.TabIndex = 80
         TB498.TextAlign = HorizontalAlignment.Center
         TB498.ReadOnly = True
+        TB498.TabStop = False
         TB499.Location = New Point(170, 485)
         TB499.Name = "TB499"
         TB499.Size = New Size(36, 19)
@@ -3527,6 +3537,7 @@ Partial Class Tuuti
         TB504.TabIndex = 86
         TB504.TextAlign = HorizontalAlignment.Center
         TB504.ReadOnly = True
+        TB504.TabStop = False
         TB505.Location = New Point(170, 506)
         TB505.Name = "TB505"
         TB505.Size = New Size(36, 19)
@@ -3558,6 +3569,7 @@ Partial Class Tuuti
         TB510.TabIndex = 92
         TB510.TextAlign = HorizontalAlignment.Center
         TB510.ReadOnly = True
+        TB510.TabStop = False
         TB511.Location = New Point(170, 527)
         TB511.Name = "TB511"
         TB511.Size = New Size(36, 19)
@@ -3589,6 +3601,7 @@ Partial Class Tuuti
         TB516.TabIndex = 98
         TB516.TextAlign = HorizontalAlignment.Center
         TB516.ReadOnly = True
+        TB516.TabStop = False
         TB517.Location = New Point(170, 548)
         TB517.Name = "TB517"
         TB517.Size = New Size(36, 19)
@@ -3620,6 +3633,7 @@ Partial Class Tuuti
         TB522.TabIndex = 104
         TB522.TextAlign = HorizontalAlignment.Center
         TB522.ReadOnly = True
+        TB522.TabStop = False
         TB523.Location = New Point(170, 569)
         TB523.Name = "TB523"
         TB523.Size = New Size(36, 19)
@@ -3651,6 +3665,7 @@ Partial Class Tuuti
         TB528.TabIndex = 110
         TB528.TextAlign = HorizontalAlignment.Center
         TB528.ReadOnly = True
+        TB528.TabStop = False
         TB529.Location = New Point(170, 590)
         TB529.Name = "TB529"
         TB529.Size = New Size(36, 19)
@@ -3682,6 +3697,7 @@ Partial Class Tuuti
         TB534.TabIndex = 116
         TB534.TextAlign = HorizontalAlignment.Center
         TB534.ReadOnly = True
+        TB534.TabStop = False
         TB535.Location = New Point(170, 611)
         TB535.Name = "TB535"
         TB535.Size = New Size(36, 19)
@@ -3698,36 +3714,42 @@ Partial Class Tuuti
         TB537.TabIndex = 119
         TB537.TextAlign = HorizontalAlignment.Center
         TB537.ReadOnly = True
+        TB537.TabStop = False
         TB538.Location = New Point(50, 632)
         TB538.Name = "TB538"
         TB538.Size = New Size(36, 19)
         TB538.TabIndex = 120
         TB538.TextAlign = HorizontalAlignment.Center
         TB538.ReadOnly = True
+        TB538.TabStop = False
         TB539.Location = New Point(90, 632)
         TB539.Name = "TB539"
         TB539.Size = New Size(36, 19)
         TB539.TabIndex = 121
         TB539.TextAlign = HorizontalAlignment.Center
         TB539.ReadOnly = True
+        TB539.TabStop = False
         TB540.Location = New Point(130, 632)
         TB540.Name = "TB540"
         TB540.Size = New Size(36, 19)
         TB540.TabIndex = 122
         TB540.TextAlign = HorizontalAlignment.Center
         TB540.ReadOnly = True
+        TB540.TabStop = False
         TB541.Location = New Point(170, 632)
         TB541.Name = "TB541"
         TB541.Size = New Size(36, 19)
         TB541.TabIndex = 123
         TB541.TextAlign = HorizontalAlignment.Center
         TB541.ReadOnly = True
+        TB541.TabStop = False
         TB542.Location = New Point(210, 632)
         TB542.Name = "TB542"
         TB542.Size = New Size(36, 19)
         TB542.TabIndex = 124
         TB542.TextAlign = HorizontalAlignment.Center
         TB542.ReadOnly = True
+        TB542.TabStop = False
         Label29.Location = New Point(260, 380)
         Label29.Name = "Label29"
         Label29.Size = New Size(50, 16)
