@@ -147,7 +147,7 @@ Public Class SidouPrintTests
         s.DBPrintDocument.Print()
         Dim found As String = Nothing
         For i = 1 To 60
-            found = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTime(f) >= start AndAlso New FileInfo(f).Length > 0), Nothing)
+            found = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTime(f) >= start AndAlso File.ReadAllText(f, Text.Encoding.GetEncoding(28591)).Contains("/Count 2")), Nothing)
             If found IsNot Nothing Then Exit For
             Threading.Thread.Sleep(500)
         Next
