@@ -894,66 +894,35 @@ Partial Public Class Sidou
     End Sub
 
     Private Sub 印鑑表示111()
-        ' If loading fails, the previous image stays shown.
-        On Error GoTo 10
-        印鑑校１年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME1 <> "" Then
-            印鑑校１年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME1)
-        End If
-10:
-        On Error GoTo 0
+        印鑑表示(印鑑校１年PB, IMGNAME1)
     End Sub
 
     Private Sub 印鑑表示211()
-        ' If loading fails, the previous image stays shown.
-        On Error GoTo 10
-        印鑑担１年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME2 <> "" Then
-            印鑑担１年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME2)
-        End If
-10:
-        On Error GoTo 0
+        印鑑表示(印鑑担１年PB, IMGNAME2)
     End Sub
 
     Private Sub 印鑑表示112()
-        ' If loading fails, the previous image stays shown.
-        On Error GoTo 10
-        印鑑校２年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME3 <> "" Then
-            印鑑校２年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME3)
-        End If
-10:
-        On Error GoTo 0
+        印鑑表示(印鑑校２年PB, IMGNAME3)
     End Sub
 
     Private Sub 印鑑表示212()
-        ' If loading fails, the previous image stays shown.
-        On Error GoTo 10
-        印鑑担２年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME4 <> "" Then
-            印鑑担２年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME4)
-        End If
-10:
-        On Error GoTo 0
+        印鑑表示(印鑑担２年PB, IMGNAME4)
     End Sub
 
     Private Sub 印鑑表示113()
-        ' If loading fails, the previous image stays shown.
-        On Error GoTo 10
-        印鑑校３年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME5 <> "" Then
-            印鑑校３年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME5)
-        End If
-10:
-        On Error GoTo 0
+        印鑑表示(印鑑校３年PB, IMGNAME5)
     End Sub
 
     Private Sub 印鑑表示213()
-        ' If loading fails, the previous image stays shown.
+        印鑑表示(印鑑担３年PB, IMGNAME6)
+    End Sub
+
+    ' Shows the seal image 名前 in PB. If loading fails, the previous image stays shown.
+    Private Sub 印鑑表示(ByVal PB As PictureBox, ByVal 名前 As String)
         On Error GoTo 10
-        印鑑担３年PB.SizeMode = PictureBoxSizeMode.Zoom
-        If IMGNAME6 <> "" Then
-            印鑑担３年PB.Image = System.Drawing.Bitmap.FromFile(IMGNAME6)
+        PB.SizeMode = PictureBoxSizeMode.Zoom
+        If 名前 <> "" Then
+            PB.Image = System.Drawing.Bitmap.FromFile(名前)
         End If
 10:
         On Error GoTo 0

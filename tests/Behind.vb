@@ -13,6 +13,17 @@ Public Class MenuuBehindCheck
     End Sub
 End Class
 
+''' <summary>Renders pages without paper, as a real print: IsPreview is False, so all pages flow.</summary>
+Public Class PaperlessController
+    Inherits System.Drawing.Printing.PreviewPrintController
+
+    Public Overrides ReadOnly Property IsPreview As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+End Class
+
 Public Module Behind
 
     ''' <summary>A new working folder and a menu behind the check as the program's default instance.</summary>

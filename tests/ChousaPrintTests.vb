@@ -4,16 +4,6 @@ Imports 中学校システム_群馬_
 ''' <summary>Issue 5: the 調査書 sheet printed and previewed, one page a student.</summary>
 Public Class ChousaPrintTests
 
-    ''' <summary>Renders the pages as a printer would get them (IsPreview False), to images.</summary>
-    Private Class PagesController
-        Inherits PreviewPrintController
-        Public Overrides ReadOnly Property IsPreview As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-    End Class
-
     Private Shared ReadOnly Kinds As String() = {"前期", "後期", "中高", "２次", "前期"}
 
     ''' <summary>Chousa behind the check, with the seal of the settings file and a class of five students.</summary>
@@ -139,11 +129,11 @@ Public Class ChousaPrintTests
     Public Sub The_filters_print_only_the_students_of_their_kind()
         Dim m As MenuuBehindCheck = Nothing
         Dim c = OpenClass(m)
-        Dim all = PrintKind(c, "全員", New PagesController())
+        Dim all = PrintKind(c, "全員", New PaperlessController())
         Assert.Equal(5, all.Length)
         Dim names = all.Select(Function(p) NameOf_(p)).ToList()
         For Each kind In {"前期", "後期", "中高", "２次"}
-            Dim pages = PrintKind(c, kind, New PagesController())
+            Dim pages = PrintKind(c, kind, New PaperlessController())
             Dim want = Enumerable.Range(0, 5).Where(Function(k) Kinds(k) = kind).ToArray()
             Assert.Equal(want, pages.Select(Function(p) names.FindIndex(Function(n) n.SequenceEqual(NameOf_(p)))).ToArray())
         Next

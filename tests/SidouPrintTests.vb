@@ -4,16 +4,6 @@ Imports System.Runtime.InteropServices
 
 Public Class SidouPrintTests
 
-    ''' <summary>Renders pages without paper, as a real print: IsPreview is False, so all pages flow.</summary>
-    Private Class PaperlessController
-        Inherits PreviewPrintController
-        Public Overrides ReadOnly Property IsPreview As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-    End Class
-
     ''' <summary>Sidou opened as the menu opens it, with a class of two students on the 学籍 screen.</summary>
     Private Shared Function OpenClass(m As MenuuBehindCheck) As Sidou
         m.Show()
