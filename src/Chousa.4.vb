@@ -163,6 +163,7 @@ Partial Public Class Chousa
             JRT = FS.ReadLine
             If 画面SW = 1 And JRT <> "初期登録" Then
                 MsgBox("初期登録用のファイルがありません。", MsgBoxStyle.Exclamation)
+                FS.Close()
                 Exit Sub
             End If
             ' The read order must match the write order in MYSAVE: header, 7 school lines, 20×3
@@ -205,6 +206,7 @@ Partial Public Class Chousa
 100:        JRT = FS.ReadLine
             If 画面SW >= 2 And JRT <> "個人データ" Then
                 MsgBox("このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
+                FS.Close()
                 Exit Sub
             End If
             ' The student count is a text line converted implicitly to Integer.

@@ -245,6 +245,7 @@ Partial Public Class Chousa
                 End If
                 page = 1
 
+                DBPrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
                 DBPrintDocument.Print()
 
             End If

@@ -171,6 +171,7 @@ Partial Public Class Form1
                 SUPERSW = 0
                 SUPERSW2 = 0
                 POIP = 0
+                学習PrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
                 学習PrintDocument.Print()
             End If
         End If

@@ -88,6 +88,7 @@ Partial Public Class Form1
                 SUPERSW = 0
                 SUPERSW2 = 0
                 領収証PrintDocument.DocumentName = "納付書"
+                領収証PrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
                 領収証PrintDocument.Print()
 
             End If

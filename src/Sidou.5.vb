@@ -565,6 +565,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     Exit Sub
                 End If
                 page = 1
+                DBPrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
                 DBPrintDocument.Print()
             End If
 

@@ -112,6 +112,7 @@ Partial Public Class Tuuti
             SUPERSW = 0
             SUPERSW2 = 0
             POIP = 0
+            DBPrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             DBPrintDocument.Print()
         Else
         End If

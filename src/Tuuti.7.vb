@@ -272,6 +272,7 @@ Partial Public Class Tuuti
             ' POIP is cleared so the POIP = 2 branch in PrintPage does not stop after the first
             ' page.
             SUPERSW = 0 : SUPERSW2 = 0 : POIP = 0
+            DBPrintDocument2.PrintController = New System.Drawing.Printing.StandardPrintController
             DBPrintDocument2.Print()
         End If
 

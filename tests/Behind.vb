@@ -36,6 +36,22 @@ Public Module Behind
         Return m
     End Function
 
+    ''' <summary>
+    ''' Runs code that opens modal dialogs (MsgBox, print dialogs, the preview) and answers each one
+    ''' as a user pressing its OK button would; a dialog without one is closed.
+    ''' </summary>
+    Public Sub Answered(action As Action)
+        Using t As New Windows.Forms.Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                       If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+    End Sub
+
     ''' <summary>Calls a member of the program that has no public way in (an event handler, a Private Sub).</summary>
     Public Function CallOn(target As Object, name As String, ParamArray args() As Object) As Object
         Dim t = target.GetType()

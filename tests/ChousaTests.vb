@@ -206,6 +206,32 @@ Public Class ChousaTests
     End Sub
 
     <Fact>
+    Public Sub A_file_refused_by_FILEOPEN_is_closed_so_the_next_save_writes_into_it()
+        Dim m = NewMenu()
+        Dim c = OpenChousa(m)
+        Dim syo = Path.Combine(Environment.CurrentDirectory, "学校.syo")
+        Dim gun = Path.Combine(Environment.CurrentDirectory, "組.gun")
+        File.WriteAllLines(syo, {"初期登録", "桜中学校"})
+        File.WriteAllLines(gun, {"個人データ", "1"})
+        ' 個人調査書 refuses the setup file, then 上書き保存 (OK) writes the class into it.
+        c.氏名.Text = "青木 一"
+        c.FileName2 = syo : c.FileName = syo
+        Answered(Sub() CallOn(c, "FILEOPEN"))
+        CallOn(c, "UWASAVE", 0)
+        Assert.StartsWith("個人データ", File.ReadAllText(syo))
+        Assert.Contains("""青木 一""", File.ReadAllText(syo))
+        ' 登録 refuses the class file, then writes the school into it.
+        c.TabControl1.SelectTab(Tab登録)
+        c.中学名.Text = "桜中学校"
+        c.FileName1 = gun : c.FileName = gun
+        Answered(Sub() CallOn(c, "FILEOPEN"))
+        CallOn(c, "UWASAVE", 0)
+        Assert.Equal({"初期登録", "桜中学校"}, File.ReadAllLines(gun).Take(2))
+        c.Dispose()
+        m.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub DATASAVE_keeps_a_field_that_the_screen_shows_as_DATALOAD_derived_it()
         Dim m = NewMenu()
         Dim c = OpenChousa(m)

@@ -227,16 +227,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Receipts_print_to_the_printer()
+    Public Sub Receipts_print_to_the_printer_after_a_preview()
         Dim f = OpenSheet()
         LoadSlots(f, TwoClasses())
         f.CheckBox全員.Checked = True
         CallOn(f, "ChB全員", f.CheckBox全員, EventArgs.Empty)
-        ' What PRIN2 sets once its print and page-setup dialogs return OK for all pages.
-        f.POIP = 0
+        f.Show()
+        ' The preview window draws its pages, then is closed; 印刷 answers its dialogs with OK.
+        Answered(Sub() f.領収証PreviewButton.PerformClick())
         Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
         Dim start = Date.Now.AddSeconds(-1)
-        f.領収証PrintDocument.Print()
+        Answered(Sub() f.領収証印刷Button.PerformClick())
         Dim found = False
         For i = 1 To 60
             found = Directory.GetFiles(pdfs, "*.pdf").Select(Function(p) New FileInfo(p)).Any(Function(p) p.LastWriteTime >= start AndAlso p.Length > 0)
