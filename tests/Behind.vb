@@ -52,6 +52,19 @@ Public Module Behind
         End Using
     End Sub
 
+    ''' <summary>The newest PDF the stand-in printer wrote into ~/PDF since start, once it stops growing (Nothing after 30 s).</summary>
+    Public Function PrintedPdf(start As Date) As FileInfo
+        Dim dir As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF"))
+        Dim size As Long = -1
+        For i = 1 To 60
+            Dim pdf = If(dir.Exists, dir.GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= start).OrderBy(Function(f) f.LastWriteTime).LastOrDefault(), Nothing)
+            If pdf IsNot Nothing AndAlso pdf.Length > 0 AndAlso pdf.Length = size Then Return pdf
+            size = If(pdf Is Nothing, -1, pdf.Length)
+            Threading.Thread.Sleep(500)
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>Calls a member of the program that has no public way in (an event handler, a Private Sub).</summary>
     Public Function CallOn(target As Object, name As String, ParamArray args() As Object) As Object
         Dim t = target.GetType()

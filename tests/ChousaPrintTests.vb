@@ -109,17 +109,10 @@ Public Class ChousaPrintTests
     Public Sub Printing_the_class_writes_a_PDF_on_the_stand_in_printer()
         Dim m As MenuuBehindCheck = Nothing
         Dim c = OpenClass(m)
-        Dim dir = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim start = Date.Now.AddSeconds(-1)
         PrintKind(c, "全員", New StandardPrintController())
-        Dim pdf As FileInfo = Nothing
-        For i = 1 To 60
-            pdf = New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime > start).OrderBy(Function(f) f.LastWriteTime).LastOrDefault()
-            If pdf IsNot Nothing AndAlso pdf.Length > 0 Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
+        Dim pdf = PrintedPdf(start)
         Assert.NotNull(pdf)
-        Threading.Thread.Sleep(500)
         Assert.StartsWith("%PDF", File.ReadAllText(pdf.FullName).Substring(0, 4))
         c.Dispose()
         m.Dispose()

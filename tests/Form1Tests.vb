@@ -235,16 +235,9 @@ Public Class Form1Tests
         f.Show()
         ' The preview window draws its pages, then is closed; 印刷 answers its dialogs with OK.
         Answered(Sub() f.領収証PreviewButton.PerformClick())
-        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
         Dim start = Date.Now.AddSeconds(-1)
         Answered(Sub() f.領収証印刷Button.PerformClick())
-        Dim found = False
-        For i = 1 To 60
-            found = Directory.GetFiles(pdfs, "*.pdf").Select(Function(p) New FileInfo(p)).Any(Function(p) p.LastWriteTime >= start AndAlso p.Length > 0)
-            If found Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.True(found)
+        Assert.NotNull(PrintedPdf(start))
         Done(f)
     End Sub
 

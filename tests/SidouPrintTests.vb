@@ -129,19 +129,14 @@ Public Class SidouPrintTests
     Public Sub Print_to_the_printer_writes_a_PDF()
         Dim m = NewMenu()
         Dim s = OpenClass(m)
-        Dim pdfDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
         Dim start = Date.Now.AddSeconds(-1)
         Screen(s, 2)
         FieldOf(s, "KNN").SetValue(s, 1) : FieldOf(s, "ENDP").SetValue(s, 2)
         s.DBPrintDocument.PrintController = New StandardPrintController()
         s.DBPrintDocument.Print()
-        Dim found As String = Nothing
-        For i = 1 To 60
-            found = If(Directory.Exists(pdfDir), Directory.GetFiles(pdfDir, "*.pdf").FirstOrDefault(Function(f) File.GetLastWriteTime(f) >= start AndAlso File.ReadAllText(f, Text.Encoding.GetEncoding(28591)).Contains("/Count 2")), Nothing)
-            If found IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
+        Dim found = PrintedPdf(start)
         Assert.NotNull(found)
+        Assert.Contains("/Count 2", File.ReadAllText(found.FullName, Text.Encoding.GetEncoding(28591)))
         s.Dispose() : m.Dispose()
     End Sub
 

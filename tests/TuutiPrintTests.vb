@@ -190,13 +190,7 @@ Public Class TuutiPrintTests
         FieldOf(t, "KNN").SetValue(t, 1) : FieldOf(t, "ENDP").SetValue(t, 2)
         doc.PrintController = New StandardPrintController
         doc.Print()
-        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim found As FileInfo = Nothing
-        For i = 1 To 60
-            found = New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime > start).OrderBy(Function(f) f.LastWriteTime).LastOrDefault()
-            If found IsNot Nothing AndAlso found.Length > 0 Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
+        Dim found = PrintedPdf(start)
         Assert.NotNull(found)
         Assert.Contains("/Count 2", File.ReadAllText(found.FullName, Text.Encoding.GetEncoding(28591)))
         Done(t)
