@@ -22,7 +22,7 @@ Partial Public Class Chousa
         Dim sr As System.IO.StreamReader
         Dim dlg As New OpenFileDialog()
 
-100:    dlg.Filter = "通知票ﾌｧｲﾙ(*.tuu) 指導要録ﾌｧｲﾙ(*.tyu) |*.*|*.tuu|"
+100:    dlg.Filter = "通知票ﾌｧｲﾙ(*.tuu) 指導要録ﾌｧｲﾙ(*.tyu) |*.tuu;*.tyu"
 
 
         'OKボタンがクリックされたとき、選択されたファイル名を表示する
@@ -55,6 +55,7 @@ Partial Public Class Chousa
         If INTEXT = "個人データ" Then
         Else
             MsgBox("このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
+            sr.Close()
             ' Same loop back to the picker as for a wrong extension.
             GoTo 100
         End If
