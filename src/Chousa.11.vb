@@ -209,6 +209,7 @@ Partial Public Class Chousa
                 If B = 34 Then
 23:
                     C = objSR.Read()
+                    If C = -1 Then GoTo 24
                     If C <> 34 Then
                         A = A & ChrW(C)
                         GoTo 23
@@ -240,7 +241,7 @@ Partial Public Class Chousa
 25:
             ' Trailing records without a name in field 2 are dropped from the count, so the next
             ' file starts right after the last named row.
-            If XX(ZENNIN + NINZUU, 2) = "" Then
+            If NINZUU > 0 AndAlso XX(ZENNIN + NINZUU, 2) = "" Then
                 NINZUU = NINZUU - 1
                 GoTo 25
             End If
@@ -502,6 +503,7 @@ Partial Public Class Chousa
                 If B = 34 Then
 230:
                     C = objSR2.Read()
+                    If C = -1 Then GoTo 240
                     If C <> 34 Then
                         A = A & ChrW(C)
                         GoTo 230
@@ -527,7 +529,7 @@ Partial Public Class Chousa
             On Error GoTo 0
 250:
             ' In this format the name is field 4, not field 2.
-            If XX(ZENNIN + NINZUU, 4) = "" Then
+            If NINZUU > 0 AndAlso XX(ZENNIN + NINZUU, 4) = "" Then
                 NINZUU = NINZUU - 1
                 GoTo 250
             End If
