@@ -1126,9 +1126,10 @@ Partial Public Class Chousa
         If u >= X3 - 1 Or v >= C1(ii, 2) Then GoTo 700
         l = u
 
+        f.Dispose()
         GoTo 600
 700:
-        ' The font is disposed only on this path; skipped empty fields never create one.
+        ' The last line's font is disposed here; skipped empty fields never create one.
         f.Dispose()
 
 750:
@@ -1136,6 +1137,8 @@ Partial Public Class Chousa
         If ii < 17 Then GoTo 550
 
 800:
+        LINE.Dispose()
+        LINE2.Dispose()
         ' Once SYUS reaches 種別枚数, the job ends here before KNN advances, even if students remain
         ' up to ENDP.
         If SYUS = 種別枚数 And SYUS > 0 Then e.HasMorePages = False : Exit Sub
