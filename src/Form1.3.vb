@@ -35,12 +35,19 @@ Partial Public Class Form1
                 GoTo 3000
             End If
             On Error Resume Next
+            reader = Nothing
             reader = New StreamReader(FILEN(K), System.Text.Encoding.Default)
+            If reader Is Nothing Then
+                MsgBox(FILEN(K) + vbCrLf + Err.Description, MsgBoxStyle.Exclamation)
+                GoTo 3100
+            End If
 
             Z = reader.ReadLine
 
             If Z <> "個人データ" Then
                 MsgBox(FILEN(K) + vbCrLf + "このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
+                reader.Close()
+                reader.Dispose()
                 GoTo 3100
             End If
 
@@ -70,6 +77,8 @@ Partial Public Class Form1
             If DEC <> 34 Then GoTo 2007
 1607:       M = reader.Read()
             Select Case M
+                Case -1
+                    GoTo 2007
                 ' A quote followed by carriage return closes the field; the character after the
                 ' return is skipped at 109.
                 Case 34
@@ -92,7 +101,7 @@ Partial Public Class Form1
             reader.Dispose()
             On Error GoTo 0
 
-2500:       If XX(ZENNIN + NINZUU, 3) = "" Then
+2500:       If NINZUU > 0 AndAlso XX(ZENNIN + NINZUU, 3) = "" Then
                 NINZUU = NINZUU - 1
                 GoTo 2500
             End If
