@@ -82,6 +82,7 @@ Partial Public Class Form1
                     SUPERSW2 = 0
                     PAGESW = 0
                     POIP = 0
+                    e.Cancel = True
                     Exit Sub
             End Select
         End If
