@@ -50,6 +50,7 @@ Partial Public Class Form1
                     COUNTP = 0
                 Case MsgBoxResult.Cancel
                     POIP = 0
+                    e.Cancel = True
                     ' Leaving here sets no HasMorePages, so no further page is requested.
                     SUPERSW2 = 0
                     Exit Sub
@@ -230,6 +231,7 @@ Partial Public Class Form1
                 終了位置 = 文字数 - 1
                 X1 = 終了位置
             End If
+            If 文字フォント IsNot Nothing Then 文字フォント.Dispose()
             文字フォント = New Font("ＭＳ 明朝", 印字設定(行, 5), FontStyle.Regular)
             文字幅 = 印字設定(行, 6) / 2.54
             Y1 = Y1 + 1
