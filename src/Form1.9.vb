@@ -14,13 +14,19 @@ Partial Public Class Form1
                 Exit Sub
         End Select
         一連番号保存()
-        MessageBox.Show("調査書に一連番号をを保存しました")
+        If saveFailed Then
+            MessageBox.Show("一部の調査書に一連番号を保存できませんでした")
+        Else
+            MessageBox.Show("調査書に一連番号をを保存しました")
+        End If
     End Sub
+    Private saveFailed As Boolean
     ''' <summary>
     ''' Rewrites every slot file with the running numbers, without asking.
     ''' </summary>
     Private Sub 一連番号保存()
         Dim wkNo As Integer
+        saveFailed = False
         Dim MYF As System.IO.StreamWriter
 100:        MYF = Nothing
         wkNo = 0
@@ -53,13 +59,14 @@ Partial Public Class Form1
                         End If
                     End If
                 Next J
-                wkNo = wkNo + NINZUH(K)
 300:
             Catch ex As Exception
+                saveFailed = True
                 MessageBox.Show("次のエラーが発生したため保存できません。" & vbCrLf & ex.Message, "調査書")
             Finally
                 If MYF IsNot Nothing Then MYF.Close() : MYF.Dispose()
             End Try
+            wkNo = wkNo + NINZUH(K)
 Jump1:
 3000:
         Next K
