@@ -326,6 +326,8 @@ L1:
                 MsgBox(FILEN(K) + vbCrLf + "このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
                 ' A file whose header does not match skips to the next slot without adding to the
                 ' total. Its NINZU stays 0 and its count label keeps its old text.
+                sr.Close()
+                sr.Dispose()
                 GoTo 310
             End If
             RDE = sr.ReadLine
@@ -365,6 +367,7 @@ L1:
             ' doubled quote "" inside a field reads as one quote.
             If A = Asc("""") Then
 230:            B = sr.Read
+                If B = -1 Then GoTo 240
                 If B <> Asc("""") Then
                     H = H + ChrW(B)
                     GoTo 230
