@@ -158,6 +158,7 @@ Partial Public Class Sidou
                 If R = 34 Then
 160:
                     R1 = SR.Read()
+                    If R1 = -1 Then GoTo 170
                     ' The field ends only at a quote followed by a carriage return. Any other
                     ' quote is kept as part of the text.
                     If R1 = 34 Then
