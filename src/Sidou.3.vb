@@ -59,7 +59,7 @@ Partial Public Class Sidou
 				' held.
 				ProcessTabKey(Not e.Shift)
 				' Marks the Enter as consumed so the focused control does not also act on it.
-				e.Handled = True
+				e.SuppressKeyPress = True
 		End Select
 	End Sub
 
