@@ -386,7 +386,7 @@ Partial Class Sidou
         Me.道徳3TB_Multi.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.道徳3TB_Multi.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.道徳3TB_Multi.Location = New System.Drawing.Point(0, 0)
-        Me.道徳3TB_Multi.MaxLength = 2000
+        Me.道徳3TB_Multi.MaxLength = 3000
         Me.道徳3TB_Multi.Multiline = True
         Me.道徳3TB_Multi.Name = "道徳3TB_Multi"
         Me.道徳3TB_Multi.Size = New System.Drawing.Size(331, 54)
@@ -857,7 +857,7 @@ Partial Class Sidou
         Me.生徒会活動3TB.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.生徒会活動3TB.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.生徒会活動3TB.Location = New System.Drawing.Point(762, 1063)
-        Me.生徒会活動3TB.MaxLength = 50
+        Me.生徒会活動3TB.MaxLength = 2
         Me.生徒会活動3TB.Name = "生徒会活動3TB"
         Me.生徒会活動3TB.Size = New System.Drawing.Size(26, 19)
         Me.生徒会活動3TB.TabIndex = 177
