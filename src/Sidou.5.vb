@@ -67,8 +67,6 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If dg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             FileName = dg.FileName
-            If 画面SW = 1 Then FileName1 = FileName
-            If 画面SW >= 2 Then FileName2 = FileName
             FILEOPEN()
         End If
     End Sub
@@ -104,6 +102,11 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' Read errors below are skipped without a message, so a bad file can load only in part.
         On Error Resume Next
         r = New StreamReader(FileName, System.Text.Encoding.Default)
+        If r Is Nothing Then
+            On Error GoTo 0
+            MsgBox("ファイルを開けませんでした。" & vbCrLf & FileName, 48)
+            Exit Sub
+        End If
 
         If 画面SW < 2 Then
 
@@ -164,6 +167,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If DK3 = 34 Then
                     Do
 160:                    DKO4 = r.Read
+                        If DKO4 = -1 Then GoTo 200
                         If DKO4 <> 34 Then
                             DK1 = DK1 & ChrW(DKO4)
                         Else
@@ -195,6 +199,8 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         r.Close()
         r.Dispose()
         On Error GoTo 0
+        If 画面SW = 1 Then FileName1 = FileName
+        If 画面SW >= 2 Then FileName2 = FileName
         If 画面SW >= 2 Then
             KN = 1
             DATALOAD()
@@ -265,6 +271,11 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         Dim w As StreamWriter = Nothing
         On Error Resume Next
         w = New StreamWriter(FileName, False, System.Text.Encoding.Default)
+        If w Is Nothing Then
+            On Error GoTo 0
+            MsgBox("ファイルを保存できませんでした。" & vbCrLf & FileName, 48)
+            Exit Sub
+        End If
         w.NewLine = vbCrLf
 
         If 画面SW < 2 Then
@@ -395,6 +406,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             End If
             If W = Windows.Forms.DialogResult.Yes Then
                 Call ENDSUB()
+                If 保存済みSW <> 0 Then e.Cancel = True
             End If
         End If
     End Sub
@@ -411,6 +423,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         Else
             MYSAVE0()
         End If
+        If 保存済みSW <> 0 Then Exit Sub
         Me.Hide()
 
         Menuu.Show()
@@ -432,7 +445,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 End If
             Next
 
-            If r = False Then
+            If r = False And printpaper <> System.Drawing.Printing.PaperKind.A4 Then
                 printpaper = System.Drawing.Printing.PaperKind.A4
             Else
                 Exit Do
@@ -500,7 +513,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 End If
             Next
 
-            If r = False Then
+            If r = False And printpaper <> System.Drawing.Printing.PaperKind.A4 Then
                 printpaper = System.Drawing.Printing.PaperKind.A4
             Else
                 Exit Do
