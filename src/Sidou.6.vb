@@ -61,14 +61,14 @@ Partial Public Class Sidou
         MAGY = 0
 
         L300 = 0
-        ' The checks run in order. On a real print with WAKUNASI at 1 this empty branch is taken
-        ' whatever 画面SW holds, so no seals or frame are drawn. The enrolment data below then
+        ' The checks run in order. On a real print of the enrolment page with WAKUNASI at 1 the
+        ' empty branch is taken, so no seals or frame are drawn. The enrolment data below then
         ' prints with the default baseline 2590 and zero offset.
-        If WAKUNASI = 1 And SW2 = 0 Then
-        ElseIf 画面SW = 3 Then
+        If 画面SW = 3 Then
             GoTo 3
         ElseIf 画面SW = 4 Then
             GoTo 900
+        ElseIf WAKUNASI = 1 And SW2 = 0 Then
         Else
             ' Each unit in the vertical box moves the page up by 10 layout units: a value of 3
             ' gives a baseline of 2620 instead of 2650. Val reads a non-numeric box as 0.
@@ -775,6 +775,7 @@ Partial Public Class Sidou
         ' Text past the line limit in column 2 is not drawn.
         If Y2 >= JJ2 - 1 Or SW >= Z1(K, 2) Then GoTo 700
         L = Y2
+        APF.Dispose()
         GoTo 600
 700:
         APF.Dispose()
@@ -1445,6 +1446,7 @@ Partial Public Class Sidou
         Next
         If Y2 >= JJ2 - 1 Or SW >= Z2(K, 2) Then GoTo 2700
         L = Y2
+        APF2.Dispose()
         GoTo 2600
 2700:
         APF2.Dispose()
@@ -1917,6 +1919,7 @@ Partial Public Class Sidou
         Next
         If Y2 >= JJ2 - 1 Or SW >= Z4(K, 2) Then GoTo 4700
         L = Y2
+        APF4.Dispose()
         GoTo 4600
 4700:
         APF4.Dispose()
