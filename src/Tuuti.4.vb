@@ -56,6 +56,7 @@ Partial Public Class Tuuti
 
             Case DialogResult.Yes
                 If FileName <> "" Then MYSAVE() Else MYSAVE0()
+                If FileName = "" Then GoTo 20
 
             Case DialogResult.No
 
@@ -113,6 +114,11 @@ Partial Public Class Tuuti
         'ファイルを開く
         On Error Resume Next
         streamReader = New System.IO.StreamReader(FileName, System.Text.Encoding.Default)
+        If streamReader Is Nothing Then
+            On Error GoTo 0
+            MsgBox("ファイルを開けませんでした。" & vbCrLf & FileName, vbExclamation)
+            Exit Sub
+        End If
 
 100:
         ss = streamReader.ReadLine()
@@ -168,6 +174,7 @@ Partial Public Class Tuuti
                 Do
 160:
                     i2 = streamReader.Read
+                    If i2 = -1 Then GoTo 200
                     ' A quote followed by anything other than CR stays part of the text. Only
                     ' quote plus CR closes the field, matching the one-field-per-line layout
                     ' MYSAVE writes.
@@ -206,6 +213,7 @@ Partial Public Class Tuuti
             Call 画面チェンジ(-1)
         End If
         Me.Text = "通知表 － " & FileName
+        保存済みSW = 0
     End Sub
 
     ''' <summary>
@@ -565,7 +573,7 @@ Private Sub MYSAVE()
     Dim streamWriter As System.IO.StreamWriter = Nothing
     Dim ss2 As Integer
     'ファイルを開く
-    On Error Resume Next
+    On Error GoTo 900
     streamWriter = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
     streamWriter.NewLine = vbCrLf
 
@@ -659,6 +667,12 @@ Private Sub MYSAVE()
     If H画面SW > 0 And H画面SW <> 画面SW And H画面SW = 1 Then Exit Sub
     If 画面SW = 1 Then Me.Text = "通知表 － " & FileName1 Else Me.Text = "通知表 － " & FileName2
     保存済みSW = 0
+    Exit Sub
+900:
+    MsgBox(Err.Description, vbExclamation)
+    On Error GoTo -1
+    On Error Resume Next
+    streamWriter.Dispose()
 End Sub
 
     ''' <summary>
@@ -697,7 +711,7 @@ End Sub
         For K = 1 To 1000
             For J = 1 To 700
                 ' Exit For leaves only the J loop. The remaining rows are still scanned, but
-                ' 保存済みSW stays 1 once set. The routine never sets it back to 0; MYSAVE does that.
+                ' 保存済みSW stays 1 once set. The routine never sets it back to 0; MYSAVE and a completed FILEOPEN do that.
                 If XH(K, J) <> X(K, J) And J <> 1 Then
                     保存済みSW = 1 : Exit For
                 End If
@@ -739,6 +753,7 @@ End Sub
             End If
             If dr2 = DialogResult.Yes Then
                 Call ENDSUB()
+                If FileName = "" Then e.Cancel = True
             End If
 
         End If
@@ -752,6 +767,7 @@ End Sub
         FileName = FileName2
 
         If FileName <> "" Then MYSAVE() Else MYSAVE0()
+        If FileName = "" Then Exit Sub
         Me.Hide()
         Menuu.Show()
     End Sub
