@@ -750,8 +750,8 @@ Partial Class Tuuti
                     MJ1G = MJ1G + 1
                 End If
                 If MJ1G > 40 Then
-                    TXT1 = Mid(MJ1, 1, MJ1G - 1)
-                    TXT2 = Mid(MJ1, MJ1G, 100)
+                    TXT1 = Mid(MJ1, 1, CJ)
+                    TXT2 = Mid(MJ1, CJ + 1, 100)
                     CJ = MJ1N
                 End If
             Next CJ
@@ -1268,6 +1268,7 @@ Partial Class Tuuti
         ' not printed.
         If Y1E >= LENG - 1 Or KARIY >= 販売class(IDX, 2) Then GoTo 2700
         Y1 = Y1E
+        fontnt.Dispose()
         GoTo 2600
 2700:
 
