@@ -21,6 +21,7 @@ Partial Public Class Chousa
                     Else
                         MYSAVE0()
                     End If
+                    If FileName = "" Then GoTo 100
                 Case MsgBoxResult.No
                 Case Else
                     GoTo 100
@@ -428,6 +429,11 @@ Partial Public Class Chousa
         Dim FS As System.IO.StreamWriter = Nothing
         On Error Resume Next
         FS = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+        If FS Is Nothing Then
+            On Error GoTo 0
+            MsgBox("ファイルを保存できませんでした。" & vbCrLf & FileName, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' FILEOPEN ends a field on a quote followed by CR.
         FS.NewLine = vbCrLf
         If 画面SW < 2 Then
@@ -622,7 +628,7 @@ Partial Public Class Chousa
             A = MessageBox.Show("保存して終了しますか?", "確認", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             If A = Windows.Forms.DialogResult.Cancel Then e.Cancel = True
             If A = Windows.Forms.DialogResult.No Then Me.Hide() : Menuu.Show()
-            If A = DialogResult.Yes Then ENDSUB()
+            If A = DialogResult.Yes Then ENDSUB() : If Me.Visible Then e.Cancel = True
         End If
     End Sub
     Private Sub ENDSUB()
@@ -653,6 +659,7 @@ Partial Public Class Chousa
             ' The tab matching the file being named is shown before the Save As dialog.
             TabControl1.SelectTab(0)
             MYSAVE0()
+            If FileName = "" Then Exit Sub
         End If
 2:
         For K = 1 To 1000
@@ -672,6 +679,7 @@ Partial Public Class Chousa
         Else
             TabControl1.SelectTab(1)
             MYSAVE0()
+            If FileName = "" Then Exit Sub
         End If
 4:
         Me.Hide() : Menuu.Show()
