@@ -17,6 +17,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     Else
                         MYSAVE0()
                     End If
+                    If FileName = "" Then GoTo 500
                 Case DialogResult.No
                 Case Else
                     GoTo 500
@@ -208,6 +209,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         End If
 
         Me.Text = "指導要録 － " & FileName
+        保存済みSW = 0
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveTSMI.Click, SaveB.Click
