@@ -40,7 +40,7 @@ Partial Public Class Tuuti
         ElseIf e.KeyCode = Keys.Enter Then
             ' Shift+Enter moves focus backward; plain Enter moves forward.
             ProcessTabKey(Not e.Shift)
-            e.Handled = True
+            e.SuppressKeyPress = True
 
 
         End If
