@@ -52,6 +52,26 @@ Public Module Behind
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Runs a whole test, forms and all, on a thread of its own and tells whether it ended within
+    ''' 30 s; one that loops for ever is left behind. A failed assertion comes back to the caller.
+    ''' </summary>
+    Public Function Ends(test As Action) As Boolean
+        Dim failure As Exception = Nothing
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              test()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          End Try
+                                      End Sub) With {.IsBackground = True}
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(30000) Then Return False
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+        Return True
+    End Function
+
     ''' <summary>The newest PDF the stand-in printer wrote into ~/PDF since start, once it stops growing (Nothing after 30 s).</summary>
     Public Function PrintedPdf(start As Date) As FileInfo
         Dim dir As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF"))

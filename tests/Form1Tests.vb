@@ -134,6 +134,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub A_class_file_cut_off_inside_a_field_loads_up_to_there()
+        Assert.True(Ends(Sub()
+                             Dim f = OpenSheet()
+                             Dim files = TwoClasses()
+                             File.WriteAllText(files(1), File.ReadAllText(files(1)).Split({"大野"}, StringSplitOptions.None)(0) & "大野")
+                             LoadSlots(f, files)
+                             Assert.Equal("江口", f.XX(4, 3))
+                             Done(f)
+                         End Sub))
+    End Sub
+
+    <Fact>
     Public Sub Applicants_are_chosen_by_school_and_round_or_all()
         Dim f = OpenSheet()
         LoadSlots(f, TwoClasses())
@@ -275,6 +287,10 @@ Public Class Form1Tests
         Assert.Equal({"4", "5"}, {c.X(1, 16), c.X(2, 16)})
         Assert.Equal("5", c.基本G.Item(16, 1).Value)
         Assert.Equal("4", c.一覧表番号TB.Text)
+        ' A file that cannot be written still counts its students for the files after it.
+        File.Delete(files(0)) : Directory.CreateDirectory(files(0))
+        Answered(Sub() CallOn(f, "一連番号保存"))
+        Assert.Contains("""4""" & vbCrLf & """""" & vbCrLf, File.ReadAllText(files(1)))
         Done(f)
     End Sub
 End Class

@@ -100,6 +100,22 @@ Public Class SidouClassTests
     End Sub
 
     <Fact>
+    Public Sub A_class_file_cut_off_inside_a_field_is_taken_in_up_to_there()
+        Assert.True(Ends(Sub()
+                             Dim m = NewMenu()
+                             Dim s = OpenSidou(m)
+                             Dim name = Path.GetFullPath("1年1組.tyu")
+                             WriteClassFile(name, New List(Of Dictionary(Of Integer, String)) From {Student("女1", "女", 1, 1), Student("男1", "男", 1, 1)})
+                             File.WriteAllText(name, File.ReadAllText(name).Split({"男1"}, StringSplitOptions.None)(0) & "男1")
+                             CType(FieldOf(s, "FILEN").GetValue(s), String())(1) = name
+                             s.学級ﾌｧｲﾙ取込BT.PerformClick()
+                             CallOn(s, "取込実行BT_Click", s.取込実行BT, EventArgs.Empty)
+                             Assert.Equal("女1", s.総合G.Item(1, 0).Value)
+                             s.Dispose() : m.Dispose()
+                         End Sub))
+    End Sub
+
+    <Fact>
     Public Sub Cut_copy_paste_and_undo_in_a_grid()
         Dim m = NewMenu()
         Dim s = OpenSidou(m)

@@ -162,6 +162,22 @@ Public Class SidouTests
     End Sub
 
     <Fact>
+    Public Sub A_class_file_cut_off_inside_a_field_loads_up_to_there_and_counts_as_saved()
+        Assert.True(Ends(Sub()
+                             Dim m = NewMenu()
+                             Dim s = OpenSidou(m)
+                             Dim file = SaveTwoStudents(s)
+                             IO.File.WriteAllText(file, IO.File.ReadAllText(file).Split({"鈴木"}, StringSplitOptions.None)(0) & "鈴木")
+                             FieldOf(s, "保存済みSW").SetValue(s, 1)
+                             FieldOf(s, "FileName").SetValue(s, file)
+                             CallOn(s, "FILEOPEN")
+                             Assert.Equal("山田 太郎", s.氏名TB.Text)
+                             Assert.Equal(0, FieldOf(s, "保存済みSW").GetValue(s))
+                             Finish(m, s)
+                         End Sub))
+    End Sub
+
+    <Fact>
     Public Sub Edit_a_student_on_the_three_screens_and_move_between_students()
         Dim m = NewMenu()
         Dim s = OpenSidou(m)

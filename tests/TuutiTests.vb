@@ -150,6 +150,25 @@ Public Class TuutiTests
     End Sub
 
     <Fact>
+    Public Sub A_class_file_cut_off_inside_a_field_loads_up_to_there_and_counts_as_saved()
+        Assert.True(Ends(Sub()
+                             Dim t = OpenTuuti()
+                             Student(t, "1", "1", "青木　一郎")
+                             Student(t, "1", "2", "井上　花子")
+                             Dim f = Path.GetFullPath("1組.tuu")
+                             FieldOf(t, "FileName2").SetValue(t, f)
+                             CallOn(t, "UWASAVE", 0)
+                             File.WriteAllText(f, File.ReadAllText(f).Split({"井上"}, StringSplitOptions.None)(0) & "井上")
+                             FieldOf(t, "保存済みSW").SetValue(t, 1)
+                             FieldOf(t, "FileName").SetValue(t, f)
+                             CallOn(t, "FILEOPEN")
+                             Assert.Equal("青木　一郎", XOf(t)(1, 4))
+                             Assert.Equal(0, Sw(t))
+                             Done(t)
+                         End Sub))
+    End Sub
+
+    <Fact>
     Public Sub Student_screens_keep_each_student_and_move_to_a_class_first_student()
         Dim t = OpenTuuti()
         Student(t, "1", "1", "青木　一郎")
