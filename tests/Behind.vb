@@ -54,7 +54,8 @@ Public Module Behind
 
     ''' <summary>
     ''' Runs a whole test, forms and all, on a thread of its own and tells whether it ended within
-    ''' 30 s; one that loops for ever is left behind. A failed assertion comes back to the caller.
+    ''' 30 s. One that loops for ever is left behind, and keeps the test process from exiting once
+    ''' the results are in. A failed assertion comes back to the caller.
     ''' </summary>
     Public Function Ends(test As Action) As Boolean
         Dim failure As Exception = Nothing
