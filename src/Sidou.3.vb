@@ -3,17 +3,17 @@ Partial Public Class Sidou
 
 #Region "生徒数変更"
 
-	Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub Sidou_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		' Without KeyPreview the form's KeyDown would not see keys aimed at the focused control,
 		' so Enter would never be turned into Tab.
 		KeyPreview = True
-		AddHandler KeyDown, New KeyEventHandler(AddressOf Form1_KeyDown)
+		AddHandler KeyDown, New KeyEventHandler(AddressOf Sidou_KeyDown)
 	End Sub
 
 	''' <summary>
 	''' Makes Enter act like Tab: Enter moves focus forward and Shift+Enter moves it back.
 	''' </summary>
-	Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
+	Private Sub Sidou_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
 		ふりがなTB.KeyDown, 保護者ふりTB.KeyDown, 保護者住所1TB.KeyDown, 保護者住所2TB.KeyDown, 保護者氏名TB.KeyDown, 保護者郵便TB.KeyDown, 備考1TB.KeyDown, 備考2TB.KeyDown, 備考3TB.KeyDown, _
 		入学事由TB_Multi.KeyDown, 入学前小学校TB.KeyDown, 入学前経歴TB_Multi.KeyDown, 入学年TB.KeyDown, 入学年号TB.KeyDown, 入学日TB.KeyDown, 入学月TB.KeyDown, 出席べき1TB.KeyDown, _
 		出席べき2TB.KeyDown, 出席べき3TB.KeyDown, 出席停止1TB.KeyDown, 出席停止2TB.KeyDown, 出席停止3TB.KeyDown, 出席日数1TB.KeyDown, 出席日数2TB.KeyDown, 出席日数3TB.KeyDown, _

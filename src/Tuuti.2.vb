@@ -1,14 +1,14 @@
 Partial Public Class Tuuti
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Tuuti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Lets the form see keys before the focused control handles them.
         Me.KeyPreview = True
-        AddHandler Me.KeyDown, AddressOf Form1_KeyDown
+        AddHandler Me.KeyDown, AddressOf Tuuti_KeyDown
     End Sub
 
     ' The data-entry boxes' own KeyDown joins here too; with KeyPreview on, the form takes Enter first.
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles TB465.KeyDown, TB466.KeyDown, TB467.KeyDown, TB469.KeyDown, TB470.KeyDown, TB471.KeyDown, TB472.KeyDown, TB473.KeyDown, TB475.KeyDown, TB476.KeyDown, TB477.KeyDown, TB478.KeyDown, _
+    Private Sub Tuuti_KeyDown(sender As Object, e As KeyEventArgs) Handles TB465.KeyDown, TB466.KeyDown, TB467.KeyDown, TB469.KeyDown, TB470.KeyDown, TB471.KeyDown, TB472.KeyDown, TB473.KeyDown, TB475.KeyDown, TB476.KeyDown, TB477.KeyDown, TB478.KeyDown, _
             TB479.KeyDown, TB481.KeyDown, TB482.KeyDown, TB483.KeyDown, TB484.KeyDown, TB485.KeyDown, TB487.KeyDown, TB488.KeyDown, TB489.KeyDown, TB490.KeyDown, TB491.KeyDown, TB493.KeyDown, _
             TB494.KeyDown, TB495.KeyDown, TB496.KeyDown, TB497.KeyDown, TB499.KeyDown, TB500.KeyDown, TB501.KeyDown, TB502.KeyDown, TB503.KeyDown, TB505.KeyDown, TB506.KeyDown, TB507.KeyDown, _
             TB508.KeyDown, TB509.KeyDown, TB511.KeyDown, TB512.KeyDown, TB513.KeyDown, TB514.KeyDown, TB515.KeyDown, TB517.KeyDown, TB518.KeyDown, TB519.KeyDown, TB520.KeyDown, TB521.KeyDown, _

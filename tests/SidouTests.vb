@@ -70,10 +70,10 @@ Public Class SidouTests
         Dim s = OpenSidou(m)
         Assert.True(s.KeyPreview)
         s.ActiveControl = s.氏名TB
-        CallOn(s, "Form1_KeyDown", s, New KeyEventArgs(Keys.Enter))
+        CallOn(s, "Sidou_KeyDown", s, New KeyEventArgs(Keys.Enter))
         Assert.NotSame(s.氏名TB, s.ActiveControl)
         s.ActiveControl = s.入学事由TB_Multi
-        CallOn(s, "Form1_KeyDown", s, New KeyEventArgs(Keys.Enter))
+        CallOn(s, "Sidou_KeyDown", s, New KeyEventArgs(Keys.Enter))
         Assert.Same(s.入学事由TB_Multi, s.ActiveControl)
         Finish(m, s)
     End Sub

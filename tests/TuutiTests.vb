@@ -56,13 +56,13 @@ Public Class TuutiTests
         Dim t = OpenTuuti()
         t.Activate()
         t.年度TB.Select()
-        CallOn(t, "Form1_KeyDown", t, New KeyEventArgs(Keys.Enter))
+        CallOn(t, "Tuuti_KeyDown", t, New KeyEventArgs(Keys.Enter))
         Assert.Same(t.学校名1TB, t.ActiveControl)
-        CallOn(t, "Form1_KeyDown", t, New KeyEventArgs(Keys.Enter Or Keys.Shift))
+        CallOn(t, "Tuuti_KeyDown", t, New KeyEventArgs(Keys.Enter Or Keys.Shift))
         Assert.Same(t.年度TB, t.ActiveControl)
         t.TabControl1.SelectedTab = t.Tab出欠活動行動
         t.TB467.Select()
-        CallOn(t, "Form1_KeyDown", t, New KeyEventArgs(Keys.Enter))
+        CallOn(t, "Tuuti_KeyDown", t, New KeyEventArgs(Keys.Enter))
         Assert.Same(t.TB469, t.ActiveControl)
         Done(t)
     End Sub
