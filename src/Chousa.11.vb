@@ -7,7 +7,7 @@ Partial Public Class Chousa
     ''' Reads every listed .tyu file and copies matching rows into the student records, then does
     ''' the same for .tuu files, then resets the screen and reloads.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, _
+    Private Sub 取込開始BT_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) Handles 取込開始BT.Click
         ' Labels used when filling the twelve subject slots. Subjects 1 to 7 take a name and three
         ' items each (stride 4: names at 0, 4, ... 24); the last two take a name and four items

@@ -6,7 +6,7 @@ Partial Public Class Sidou
     ''' the master row (X) with the same name. The data goes into the block for the year given in
     ''' XX(K, 0). All loaded class data is then cleared and the screen reloaded.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles 取込開始BT.Click
+    Private Sub 取込開始BT_Click(sender As Object, e As EventArgs) Handles 取込開始BT.Click
         Dim WW32 As Integer
         WW32 = 0
 

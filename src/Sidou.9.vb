@@ -244,10 +244,7 @@ Partial Public Class Sidou
             End If
         Next I
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handler is wired through Handles to 坦任１全員BT.
-    ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任１全員BT.Click
+    Private Sub 坦任１全員BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任１全員BT.Click
         If MsgBox("全員に １年担任を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then
             Exit Sub
         End If
@@ -265,7 +262,7 @@ Partial Public Class Sidou
             End If
         Next I
     End Sub
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任２全員BT.Click
+    Private Sub 坦任２全員BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任２全員BT.Click
         If MsgBox("全員に ２年担任を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then
             Exit Sub
         End If
@@ -281,7 +278,7 @@ Partial Public Class Sidou
             End If
         Next I
     End Sub
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任３全員BT.Click
+    Private Sub 坦任３全員BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 坦任３全員BT.Click
         If MsgBox("全員に ３年担任を一括入力", MsgBoxStyle.OkCancel, "確認") = MsgBoxResult.Cancel Then
             Exit Sub
         End If
