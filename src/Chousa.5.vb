@@ -184,9 +184,8 @@ Partial Public Class Chousa
                 STAP = PrintDialog1.PrinterSettings.FromPage
                 ENDP = PrintDialog1.PrinterSettings.ToPage
                 POIP = PrintDialog1.PrinterSettings.PrintRange
-                ' 4194304 is PrintRange.CurrentPage and 1 is PrintRange.Selection; either one
-                ' prints only record KN, as the single page from KN to KN.
-                If POIP = 4194304 Or POIP = 1 Then  '選択の時
+                ' Current page or selection prints only record KN, as the single page from KN to KN.
+                If POIP = System.Drawing.Printing.PrintRange.CurrentPage Or POIP = System.Drawing.Printing.PrintRange.Selection Then  '選択の時
                     KNN = KN
                     ENDP = KNN
                 ElseIf POIP = 0 Then  '全員

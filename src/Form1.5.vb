@@ -60,7 +60,7 @@ Partial Public Class Form1
                 POIP = 領収証PrintDialog.PrinterSettings.PrintRange
                 '領収書
 
-                If POIP = 4194304 Or POIP = 1 Then
+                If POIP = System.Drawing.Printing.PrintRange.CurrentPage Or POIP = System.Drawing.Printing.PrintRange.Selection Then
                     ' Current page and selection are refused, with a prompt to choose all pages or
                     ' a page range.
                     MsgBox("すべて印刷　か　ページ指定　を　選択してください")

@@ -242,7 +242,7 @@ Partial Public Class Tuuti
             ' PrintRange values: 1 is Selection and 4194304 is CurrentPage, and both stop at KN. 0
             ' is AllPages, which scans for the last filled row. 2 is SomePages, which needs both
             ' page numbers above zero.
-            If POIP = 4194304 Or POIP = 1 Then
+            If POIP = System.Drawing.Printing.PrintRange.CurrentPage Or POIP = System.Drawing.Printing.PrintRange.Selection Then
                 KNN = KN : ENDP = KNN
             ElseIf POIP = 0 Then
                 For J = 1000 To 1 Step -1
