@@ -105,7 +105,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         r = New StreamReader(FileName, System.Text.Encoding.Default)
         If r Is Nothing Then
             On Error GoTo 0
-            MsgBox("ファイルを開けませんでした。" & vbCrLf & FileName, 48)
+            MsgBox("ファイルを開けませんでした。" & vbCrLf & FileName, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
@@ -120,7 +120,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' dropped.
         If 画面SW >= 2 And DK2 <> "個人データ" Then
             r.Close()
-            MsgBox("このファイルは個人データ用ではありません。", 48)
+            MsgBox("このファイルは個人データ用ではありません。", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
@@ -223,7 +223,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     ''' </summary>
     Private Sub UWASAVE(e)
         If e = 0 Then GoTo 2000
-        If MsgBox(FileName1 & vbCrLf & FileName2, 1, "上書き保存確認") = MsgBoxResult.Cancel Then Exit Sub
+        If MsgBox(FileName1 & vbCrLf & FileName2, MsgBoxStyle.OkCancel, "上書き保存確認") = MsgBoxResult.Cancel Then Exit Sub
 2000:
         If 画面SW = 1 Then FileName = FileName1
         If 画面SW >= 2 Then FileName = FileName2
@@ -275,7 +275,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         w = New StreamWriter(FileName, False, System.Text.Encoding.Default)
         If w Is Nothing Then
             On Error GoTo 0
-            MsgBox("ファイルを保存できませんでした。" & vbCrLf & FileName, 48)
+            MsgBox("ファイルを保存できませんでした。" & vbCrLf & FileName, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         w.NewLine = vbCrLf
@@ -541,7 +541,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 ' PrintRange CurrentPage (4194304) and Selection (1) print only the student on
                 ' screen. AllPages (0) asks for a count starting at 1. SomePages (2) uses From and
                 ' To.
-                If POIP = 4194304 Or POIP = 1 Then
+                If POIP = System.Drawing.Printing.PrintRange.CurrentPage Or POIP = System.Drawing.Printing.PrintRange.Selection Then
                     KNN = KN
 
                     ENDP = KNN
