@@ -88,7 +88,6 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             End Select
         End If
         FileName = sender.Text
-        FileName2 = FileName
         FILEOPEN()
     End Sub
 

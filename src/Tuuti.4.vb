@@ -100,8 +100,6 @@ Partial Public Class Tuuti
         If 画面SW >= 2 Then openfiledialog1.Filter = "通知表データ ファイル (*.tuu)|*.tuu"
         If openfiledialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             FileName = openfiledialog1.FileName
-            If 画面SW = 1 Then FileName1 = FileName
-            If 画面SW >= 2 Then FileName2 = FileName
             Call FILEOPEN()
         End If
     End Sub
@@ -207,6 +205,8 @@ Partial Public Class Tuuti
         streamReader.Close()
         streamReader.Dispose()
         On Error GoTo 0
+        If 画面SW = 1 Then FileName1 = FileName
+        If 画面SW >= 2 Then FileName2 = FileName
         If 画面SW >= 2 Then
             KN = 1
             Call DATALOAD()
@@ -496,7 +496,6 @@ Partial Public Class Tuuti
             End Select
         End If
         FileName = sender.Text
-        FileName2 = FileName
         Call FILEOPEN()
     End Sub
 
