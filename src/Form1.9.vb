@@ -13,20 +13,19 @@ Partial Public Class Form1
             Case MsgBoxResult.No
                 Exit Sub
         End Select
-        一連番号保存()
-        If saveFailed Then
-            MessageBox.Show("一部の調査書に一連番号を保存できませんでした")
-        Else
+        If 一連番号保存() Then
             MessageBox.Show("調査書に一連番号をを保存しました")
+        Else
+            MessageBox.Show("一部の調査書に一連番号を保存できませんでした")
         End If
     End Sub
-    Private saveFailed As Boolean
     ''' <summary>
-    ''' Rewrites every slot file with the running numbers, without asking.
+    ''' Rewrites every slot file with the running numbers, without asking. False when a file could
+    ''' not be written.
     ''' </summary>
-    Private Sub 一連番号保存()
+    Private Function 一連番号保存() As Boolean
         Dim wkNo As Integer
-        saveFailed = False
+        Dim saveFailed As Boolean = False
         Dim MYF As System.IO.StreamWriter
 100:        MYF = Nothing
         wkNo = 0
@@ -70,5 +69,6 @@ Partial Public Class Form1
 Jump1:
 3000:
         Next K
-    End Sub
+        Return Not saveFailed
+    End Function
 End Class
