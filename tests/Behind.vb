@@ -73,6 +73,11 @@ Public Module Behind
         Return True
     End Function
 
+    ''' <summary>Cuts a file off right after the first place that text stands, inside its field.</summary>
+    Public Sub CutOffAfter(path As String, text As String)
+        File.WriteAllText(path, File.ReadAllText(path).Split({text}, StringSplitOptions.None)(0) & text)
+    End Sub
+
     ''' <summary>The newest PDF the stand-in printer wrote into ~/PDF since start, once it stops growing (Nothing after 30 s).</summary>
     Public Function PrintedPdf(start As Date) As FileInfo
         Dim dir As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF"))

@@ -138,7 +138,7 @@ Public Class Form1Tests
         Assert.True(Ends(Sub()
                              Dim f = OpenSheet()
                              Dim files = TwoClasses()
-                             File.WriteAllText(files(1), File.ReadAllText(files(1)).Split({"大野"}, StringSplitOptions.None)(0) & "大野")
+                             CutOffAfter(files(1), "大野")
                              LoadSlots(f, files)
                              Assert.Equal("江口", f.XX(4, 3))
                              Done(f)

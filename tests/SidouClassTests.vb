@@ -106,7 +106,7 @@ Public Class SidouClassTests
                              Dim s = OpenSidou(m)
                              Dim name = Path.GetFullPath("1年1組.tyu")
                              WriteClassFile(name, New List(Of Dictionary(Of Integer, String)) From {Student("女1", "女", 1, 1), Student("男1", "男", 1, 1)})
-                             File.WriteAllText(name, File.ReadAllText(name).Split({"男1"}, StringSplitOptions.None)(0) & "男1")
+                             CutOffAfter(name, "男1")
                              CType(FieldOf(s, "FILEN").GetValue(s), String())(1) = name
                              s.学級ﾌｧｲﾙ取込BT.PerformClick()
                              CallOn(s, "取込実行BT_Click", s.取込実行BT, EventArgs.Empty)

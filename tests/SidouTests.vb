@@ -167,7 +167,7 @@ Public Class SidouTests
                              Dim m = NewMenu()
                              Dim s = OpenSidou(m)
                              Dim file = SaveTwoStudents(s)
-                             IO.File.WriteAllText(file, IO.File.ReadAllText(file).Split({"鈴木"}, StringSplitOptions.None)(0) & "鈴木")
+                             CutOffAfter(file, "鈴木")
                              FieldOf(s, "保存済みSW").SetValue(s, 1)
                              FieldOf(s, "FileName").SetValue(s, file)
                              CallOn(s, "FILEOPEN")

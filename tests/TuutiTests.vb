@@ -158,7 +158,7 @@ Public Class TuutiTests
                              Dim f = Path.GetFullPath("1組.tuu")
                              FieldOf(t, "FileName2").SetValue(t, f)
                              CallOn(t, "UWASAVE", 0)
-                             File.WriteAllText(f, File.ReadAllText(f).Split({"井上"}, StringSplitOptions.None)(0) & "井上")
+                             CutOffAfter(f, "井上")
                              FieldOf(t, "保存済みSW").SetValue(t, 1)
                              FieldOf(t, "FileName").SetValue(t, f)
                              CallOn(t, "FILEOPEN")
