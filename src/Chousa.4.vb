@@ -496,13 +496,9 @@ Partial Public Class Chousa
             For K = 1 To NINZUU
                 For I = 1 To 300
                     If X(K, I) <> "" Then
-                        ' The replacement is done on X itself, so the snapshot copied below holds
-                        ' the replaced text.
-                        X(K, I) = X(K, I).Replace(CHR34, CHR344)
-                    End If
-                    If X(K, I) <> "" Then
-                        ' Trailing spaces are trimmed only in the file. X keeps them.
-                        FS.WriteLine("""" & X(K, I).TrimEnd & """")
+                        ' Quotes are replaced and trailing spaces trimmed only in the file. X and
+                        ' the snapshot copied below keep the text as the screen shows it.
+                        FS.WriteLine("""" & X(K, I).Replace(CHR34, CHR344).TrimEnd & """")
                     Else
                         FS.WriteLine("""" & X(K, I) & """")
                     End If

@@ -190,6 +190,10 @@ NextSkip:
             myStream = Nothing
             ' False overwrites an existing file. Encoding.Default is the system ANSI code page.
             myStream = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+            If myStream Is Nothing Then
+                MsgBox("ファイルを保存できませんでした。" & vbCrLf & FileName, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             ' The readers end a field on a quote followed by CR.
             myStream.NewLine = vbCrLf
 

@@ -320,12 +320,11 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             ' checks leave it out.
             X(K, 1) = K.ToString
             For I = 1 To 550
-                If X(K, I) <> "" Then X(K, I) = X(K, I).Replace(CHR34, CHR344)
-
                 If X(K, I) <> "" Then
-                    ' Trailing spaces are trimmed. An empty field is still written as "", so field
-                    ' positions stay aligned when the file is read back.
-                    w.WriteLine("""" & X(K, I).TrimEnd & """")
+                    ' Quotes are replaced and trailing spaces trimmed in the file only, so X and
+                    ' XH keep the text as the screen shows it. An empty field is still written as
+                    ' "", so field positions stay aligned when the file is read back.
+                    w.WriteLine("""" & X(K, I).Replace(CHR34, CHR344).TrimEnd & """")
                 Else
                     w.WriteLine("""" & X(K, I) & """")
                 End If

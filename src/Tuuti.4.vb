@@ -635,11 +635,10 @@ Private Sub MYSAVE()
         ' and the unsaved-change check both ignore column 1.
         X(K, 1) = K.ToString
         For I = 1 To 700
-            If X(K, I) <> "" Then X(K, I) = X(K, I).Replace(CHR34, CHR344)
             If X(K, I) <> "" Then
                 ' Each field goes on its own line wrapped in quotes. FILEOPEN ends a field only on
-                ' a quote followed by CR.
-                streamWriter.WriteLine(Chr(34) & X(K, I).TrimEnd() & Chr(34))
+                ' a quote followed by CR, so quotes are replaced in the file; X and XH keep them.
+                streamWriter.WriteLine(Chr(34) & X(K, I).Replace(CHR34, CHR344).TrimEnd() & Chr(34))
             Else
                 streamWriter.WriteLine(Chr(34) & X(K, I) & Chr(34))
             End If

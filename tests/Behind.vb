@@ -38,19 +38,23 @@ Public Module Behind
 
     ''' <summary>
     ''' Runs code that opens modal dialogs (MsgBox, print dialogs, the preview) and answers each one
-    ''' as a user pressing its OK button would; a dialog without one is closed.
+    ''' as a user pressing its OK button would; a dialog without one is closed. Gives the count of
+    ''' dialogs answered.
     ''' </summary>
-    Public Sub Answered(action As Action)
+    Public Function Answered(action As Action) As Integer
+        Dim n = 0
         Using t As New Windows.Forms.Timer With {.Interval = 300}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                       n += 1
                                        If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()
                                    Next
                                End Sub
             t.Start()
             action()
         End Using
-    End Sub
+        Return n
+    End Function
 
     ''' <summary>
     ''' Runs a whole test, forms and all, on a thread of its own and tells whether it ended within

@@ -182,9 +182,13 @@ Public Class ChousaTests
         c.総合学習TB.Text = "調べ学習" & vbCrLf & "発表 ""良"""
         c.行動203.Checked = True
         Move(c, 1)
+        ' a quote on the shown student: saved twice, it still counts as saved
+        c.総合学習TB.Text = "発表 ""優"""
         Dim f = Path.Combine(Environment.CurrentDirectory, "組.gun")
         c.FileName2 = f
         CallOn(c, "UWASAVE", 0)
+        CallOn(c, "UWASAVE", 0)
+        Assert.Contains("""発表 " & ChrW(&H201D) & "優" & ChrW(&H201D) & """", File.ReadAllText(f, Text.Encoding.Default))
         Assert.Contains("""青木 一""" & vbCrLf, File.ReadAllText(f))
         Assert.Equal(0, Unsaved(c))
         CallOn(c, "NewFile", c, EventArgs.Empty)
@@ -200,6 +204,10 @@ Public Class ChousaTests
         Assert.Equal("○", c.X(2, 250))
         Assert.Equal(0, Unsaved(c))
         c.欠数1.Text = "3"
+        Assert.Equal(1, Unsaved(c))
+        ' a file that cannot be written is told, and the data stays unsaved
+        c.FileName2 = Environment.CurrentDirectory
+        Assert.Equal(1, Answered(Sub() CallOn(c, "UWASAVE", 0)))
         Assert.Equal(1, Unsaved(c))
         c.Dispose()
         m.Dispose()

@@ -81,6 +81,9 @@ Public Class SidouClassTests
                 CallOn(s, "新学級ﾌｧｲﾙ書込")
             End If
         Next
+        ' a place that cannot be written is told
+        FieldOf(s, "FileName").SetValue(s, Environment.CurrentDirectory)
+        Assert.Equal(1, Answered(Sub() CallOn(s, "新学級ﾌｧｲﾙ書込")))
 
         ' each opens again in Sidou with every field in its place
         For kk = 1 To 2

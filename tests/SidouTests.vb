@@ -131,6 +131,9 @@ Public Class SidouTests
         Dim m = NewMenu()
         Dim s = OpenSidou(m)
         Dim file = SaveTwoStudents(s)
+        ' the shown student's quote is saved as it stands on screen
+        CallOn(s, "保存済みかどうか確認")
+        Assert.Equal(0, FieldOf(s, "保存済みSW").GetValue(s))
         Dim lines = IO.File.ReadAllLines(file)
         Assert.Equal({"個人データ", "桜中学校"}, lines.Take(2).ToArray())
         Assert.Equal("2", lines(21))

@@ -146,6 +146,11 @@ Public Class TuutiTests
         Assert.Equal("井上　花子", XOf(t)(2, 4))
         CallOn(t, "保存済みかどうか確認")
         Assert.Equal(0, Sw(t))
+        ' a quote on the shown student, saved, counts as saved
+        t.TB545.Text = "よく""頑張り""ました。"
+        CallOn(t, "UWASAVE", 0)
+        CallOn(t, "保存済みかどうか確認")
+        Assert.Equal(0, Sw(t))
         Done(t)
     End Sub
 
