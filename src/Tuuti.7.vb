@@ -239,7 +239,7 @@ Partial Public Class Tuuti
             ENDP = PrintDialog2.PrinterSettings.ToPage
             POIP = PrintDialog2.PrinterSettings.PrintRange
 
-            ' PrintRange values: 1 is Selection and 4194304 is CurrentPage, and both stop at KN. 0
+            ' PrintRange values: 1 is Selection and 4194304 is CurrentPage, and both print KN alone. 0
             ' is AllPages, which scans for the last filled row. 2 is SomePages, which needs both
             ' page numbers above zero.
             If POIP = System.Drawing.Printing.PrintRange.CurrentPage Or POIP = System.Drawing.Printing.PrintRange.Selection Then
@@ -268,7 +268,8 @@ Partial Public Class Tuuti
             Else
                 Exit Sub
             End If
-            COUNTNIN = 0 : PAGE = 1 : クラスNO = ""
+            ' The strips start at student KNN, the first of the chosen range.
+            COUNTNIN = KNN - 1 : PAGE = 1 : クラスNO = ""
             ' POIP is cleared so the POIP = 2 branch in PrintPage does not stop after the first
             ' page.
             SUPERSW = 0 : SUPERSW2 = 0 : POIP = 0

@@ -174,6 +174,17 @@ Public Class TuutiPrintTests
         Assert.True(Ink(less) < Ink(strips(0)))
         FieldOf(t, "横切寸法").SetValue(t, "20")
         Assert.NotEqual(less, Preview(t, t.DBPrintDocument2)(0))
+        ' 切貼印刷 of students 2 to 3 starts at student 2
+        Dim doc = t.DBPrintDocument2
+        doc.DefaultPageSettings.PaperSize = doc.PrinterSettings.PaperSizes.Cast(Of PaperSize).First(Function(p) p.PaperName = "A3")
+        doc.PrinterSettings.PrintRange = PrintRange.SomePages : doc.PrinterSettings.FromPage = 2 : doc.PrinterSettings.ToPage = 3
+        Dim first = 0
+        AddHandler doc.BeginPrint, Sub(s, e)
+                                       first = FieldOf(t, "COUNTNIN").GetValue(t) + 1
+                                       e.Cancel = True
+                                   End Sub
+        Answered(Sub() t.切貼印刷B.PerformClick())
+        Assert.Equal(2, first)
         Done(t)
     End Sub
 
