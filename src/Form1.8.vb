@@ -127,6 +127,8 @@ Partial Public Class Form1
                         ' across CSV lines.
                         If Asc(LSTRING) <> 13 And Asc(LSTRING) <> 10 Then MOZI2 &= LSTRING
                     Next J
+                    ' A cell holding a comma or a quote is quoted, its quotes doubled, as CSV reads it.
+                    If MOZI2.Contains(",") Or MOZI2.Contains("""") Then MOZI2 = """" & MOZI2.Replace("""", """""") & """"
                     MOZI1 &= MOZI2 & ","
 
                 End If
@@ -138,6 +140,7 @@ Partial Public Class Form1
                 LSTRING = Mid(FIRM1, J, 1)
                 If Asc(LSTRING) <> 13 And Asc(LSTRING) <> 10 Then MOZI2 &= LSTRING
             Next J
+            If MOZI2.Contains(",") Or MOZI2.Contains("""") Then MOZI2 = """" & MOZI2.Replace("""", """""") & """"
             MOZI1 &= MOZI2
             'ファイルに書き込む
             sw.WriteLine(MOZI1)

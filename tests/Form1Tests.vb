@@ -76,7 +76,7 @@ Public Class Form1Tests
                          Pupil("井上", "後期", "前　橋"),
                          Pupil("上田", "前期", "高崎")),
                 WriteGun("2組.gun",
-                         Pupil("江口", "前期", "前橋", 273, "参考" & vbCrLf & "事項"),
+                         Pupil("江口", "前期", "前橋", 36, "前橋市1,2", 273, "参考" & vbCrLf & "事項"),
                          Pupil("大野", "第２次", "前橋"))}
     End Function
 
@@ -263,9 +263,11 @@ Public Class Form1Tests
         Assert.True(CallOn(f, "出願CSV保存"))
         Dim lines = File.ReadAllLines(f.FileName)
         Assert.Equal(3, lines.Length)
-        Dim row = lines(2).Split(","c)
+        Dim csv As New FileIO.TextFieldParser(New StringReader(lines(2))) With {.Delimiters = {","}}
+        Dim row = csv.ReadFields()
         Assert.Equal(225, row.Length)
         Assert.Equal("江口", row(2))
+        Assert.Equal("前橋市1,2", row(35))
         Assert.Equal("参考事項", row(224))
         Assert.Equal("青木", lines(1).Split(","c)(2))
         Done(f)
