@@ -570,10 +570,10 @@ Partial Public Class Chousa
                 End If
 100:
                 If AA = 3 Then
-                    X(KK, 40) = XX(K, 66) '作曲回数
+                    X(KK, 40) = XX(K, 66) '校長氏名
                 End If
                 If AA = 3 Then
-                    X(KK, 39) = XX(K, 67) '読書冊数
+                    X(KK, 39) = XX(K, 67) '記載責任者氏名
                 End If
 
                 ' Source columns here are fixed; only the target columns depend on the grade.

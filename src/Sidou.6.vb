@@ -754,8 +754,7 @@ Partial Public Class Sidou
         Next
         If Y1 = 0 Then Y1 = JJ2 - 1 : Y2 = Y1
         APF = New System.Drawing.Font("ＭＳ 明朝", Z1(K, 5), Drawing.FontStyle.Regular)
-        ' The first page divides the advance by B254; the other two pages divide it by H254.
-        WIDTH1 = Z1(K, 6) / B254
+        WIDTH1 = Z1(K, 6) / H254
         SW = SW + 1
         X1 = Z1(K, 3) / H254
         ' Layout y values count up from the bottom of the form, and the page position is I2800
