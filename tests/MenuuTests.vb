@@ -57,6 +57,9 @@ Public Class MenuuTests
         m.学校名TB.Text = "閉中学校"
         m.Show()
         m.Close()
+        ' The menu's Application.Exit leaves a quit message on this thread; taken now, it cannot end
+        ' the first dialog of a later test on the same thread.
+        Application.DoEvents()
         Assert.Equal("閉中学校", File.ReadAllLines(SettingsFile)(2))
     End Sub
 End Class
